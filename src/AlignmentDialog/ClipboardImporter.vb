@@ -1,0 +1,177 @@
+Namespace AlignmentDialog
+Module ClipboardImporter
+    Public Sub ImportClipboard()
+        Form1.cmdカット_セル範囲.TabIndex = 0
+        Dim Gyou As Integer
+        Dim IchiRanSTR, STR_ As String
+        Dim MS As String = ""
+        Dim boolKuppuBod As Boolean = System.Windows.Forms.Clipboard.ContainsText
+        If boolKuppuBod = False Then
+            MS = ""
+            MS &= "   ｸﾘｯﾌﾟﾎﾞｰﾄﾞにﾃｷｽﾄﾃﾞｰﾀが無いと思われます。   " & vbCrLf & vbCrLf
+            MS &= "          ﾃﾞｰﾀがあるにもかかわらず            " & vbCrLf & vbCrLf
+            MS &= "このﾒｯｾｰｼﾞが発生する時は、作者に御連絡下さい。" & vbCrLf
+            MsgBox(MS, MsgBoxStyle.OkOnly, "7845_ｸﾘｯﾌﾟﾎﾞｰﾄﾞにﾃﾞｰﾀが無い？？")
+            Exit Sub
+        End If
+        Dim S As String
+        Dim STR() As String
+        Dim MOJI_1gyou As String
+        Dim DataMOJI As String = System.Windows.Forms.Clipboard.GetText
+        Dim byte数 As ULong = CULng(DataMOJI.Length)
+        Dim MOJI As String
+        Dim VBTHIS_GOSA As Integer = 0
+        AppState.j_ = 0
+        Gyou = 0
+        MOJI = ""
+        AppState.X = Split(DataMOJI, vbCrLf)
+        MOJI_1gyou = AppState.X(0)
+        Dim RetuKazu As Integer
+        Dim GyouKazu As Integer = UBound(AppState.X)
+        GyouKazu -= 1
+        Dim NiRanReturn As Integer
+        ' Text with no CRLF leaves GyouKazu at -1, so this index throws and the import reports 失敗.
+        Try
+            Dim STRNIYO As String = AppState.X(GyouKazu)
+        Catch ex As Exception
+            AppState.MODULE_LDD_リターン = "失敗"
+            Exit Sub
+        End Try
+        AppState.j_ = GyouKazu
+        ReDim Preserve AppState.X(AppState.j_)
+        ReDim STR(1000)
+        STR = Split(MOJI_1gyou, vbTab)
+        AppState.i_ = UBound(STR)
+        ' The first row's field count sizes the grid, so a later row may hold at most MAX_GYO+1
+        ' fields.
+        AppState.MAX_GYO = AppState.i_ + 1
+        STR = Split(DataMOJI, vbTab)
+        S = STR(0)
+        RetuKazu = UBound(STR)
+        ReDim Preserve STR(RetuKazu)
+        ReDim AppState.STR(AppState.MAX_GYO, AppState.j_)
+        IchiRanSTR = ""
+        NiRanReturn = 0
+        STR_ = ""
+        '=========　　通常ｼｽﾃﾑ
+        For L As Integer = 0 To AppState.j_
+            MOJI = AppState.X(L)
+            STR = Split(MOJI, vbTab)
+            AppState.i_ = UBound(STR)
+            For K As Integer = 0 To AppState.i_
+                IchiRanSTR = STR(K)
+                NiRanReturn = K
+                Call MJ_STR_4(IchiRanSTR, STR_, NiRanReturn)
+                ' The grid is indexed column first, then row.
+                AppState.STR(K, L) = STR_
+            Next
+        Next
+        STR_ = AppState.STR(1, AppState.j_)
+        AppState.MODULE_LDD_リターン = "成功"
+    End Sub
+
+    ''' <summary>
+    ''' Trims the field, then removes Chr(22), CR, LF and tab characters.
+    ''' </summary>
+    Private Sub MJ_STR_4(ByVal STR As Object, ByRef STR_ As Object, ByVal ｼｮｷ3 As Object)
+        STR_ = Trim(CStr(STR))
+        Dim N_LEN As Integer = Len(STR_)
+        Dim RTN_MOJI As String
+        Dim DD_STR_ As String = ""
+        RTN_MOJI = ""
+        Dim TST_MOJI As String = ""
+        For K As Integer = 1 To N_LEN
+            RTN_MOJI = Mid$(STR_, K, 1)
+            TST_MOJI = "有効"
+            Select Case RTN_MOJI
+                Case Chr(22)
+                    TST_MOJI = "無効"
+                Case vbCr
+                    TST_MOJI = "無効"
+                Case vbLf
+                    TST_MOJI = "無効"
+                Case vbTab
+                    TST_MOJI = "無効"
+            End Select
+
+            If TST_MOJI = "有効" Then
+                DD_STR_ = DD_STR_ & (RTN_MOJI)
+            End If
+        Next
+
+        STR_ = DD_STR_
+    End Sub
+
+    Public Sub SaveLines(ByVal BOD As Object, ByVal Ltbox As Object)
+        Dim GY As Object
+        Dim iRetu As Integer
+        Dim SENTO As String
+        Dim LEN_, LEN_COMMENT, KENSU As Object
+        Dim LL As String = ""
+        SENTO = ""
+        Dim KOMOKUMEI_, SrcName, MOJI As String
+        Dim STR2 As String = ""
+        Dim Tst() As String
+        ' This holds at most 51 lines of the settings file.
+        ReDim Tst(50)
+        KENSU = FreeFile()
+        Dim Ks1 As String
+        Ks1 = CStr(Ltbox)
+        FileOpen(KENSU, Ks1, OpenMode.Input)
+
+        GY = 0
+        Do While Not EOF(KENSU)
+            MOJI = LineInput(KENSU)
+            ' Quotes are stripped here, and every line is written back wrapped in quotes.
+            STR2 = MOJI.Replace(Chr(34), "")
+            Tst(GY) = STR2
+            GY += 1
+        Loop
+        GY -= 1
+        FileClose(KENSU)
+        KENSU = FreeFile()
+        FileOpen(KENSU, Ks1, OpenMode.Output)
+        iRetu = 0
+        For i As Object = 0 To GY
+            MOJI = Tst(i)              '1rowｽﾄﾘﾝｸﾞを取得
+            SENTO = Mid$(MOJI, 1, 1)
+
+            If SENTO = ";" Then
+                PrintLine(KENSU, Chr(34) & MOJI & Chr(34))
+            Else
+                LEN_ = Len(MOJI)
+                LEN_COMMENT = InStr(MOJI, "=")
+                ' This keeps the text through the "=". A line without "=" keeps nothing and
+                ' becomes only the item name.
+                MOJI = Mid$(MOJI, 1, LEN_COMMENT)
+
+                iRetu += 1
+                ' Names are taken from index 1, one per non-comment line, in file order.
+                KOMOKUMEI_ = AppState.KomokuMei(iRetu)
+                SrcName = Chr(34) & MOJI & KOMOKUMEI_ & Chr(34)
+                PrintLine(KENSU, SrcName)
+            End If
+        Next
+        FileClose(KENSU)
+    End Sub
+
+    ''' <summary>
+    ''' Pads with spaces to Keta Shift-JIS bytes. "あa" is 3 bytes, so Keta 6 adds 3 spaces. Longer
+    ''' text is left unchanged.
+    ''' </summary>
+    Public Sub PadShiftJis(ByVal Keta As Object, ByRef MOJI As Object)
+        Dim SJIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift_jis")
+        Dim ByteSu As Integer
+        ByteSu = SJIS.GetByteCount(MOJI)
+        Dim Yohaku As Integer = CInt(Keta - ByteSu)
+        If Yohaku < 0 Then Yohaku = 0
+        MOJI = MOJI & New String(" "c, Yohaku)
+    End Sub
+
+    Public Sub ShiftJisByteCount(ByVal Keta As Object, ByRef MOJI As Object)
+        Dim SJIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift_jis")
+        Dim ByteSu As Integer
+        ByteSu = SJIS.GetByteCount(MOJI)
+    End Sub
+End Module
+End Namespace

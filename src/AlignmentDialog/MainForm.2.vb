@@ -1,0 +1,462 @@
+Imports microsoft.VisualBasic.FileIO
+
+Namespace AlignmentDialog
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+
+#Region "メニュー関連"
+    Private Sub LoadInputValues()
+
+        ' nw picks which of the five text-box groups (1 to 5) is loaded; any other value leaves
+        ' every field unchanged. Each text is kept as typed and also converted with CSng, which
+        ' throws InvalidCastException on text that is not a number. The box order per group
+        ' matches WriteCharacterTypeFile, so change both together.
+        Select Case AppState.nw
+            Case 1
+                AppState.of = ThirdTextBox.Text : AppState.ol = CSng(AppState.of) : AppState.og = SecondTextBox.Text : AppState.om = CSng(AppState.og)
+                AppState.oh = FirstTextBox.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = SixthTextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = FifthTextBox.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = FourthTextBox.Text : AppState.os = CSng(AppState.ok)
+            Case 2
+                AppState.of = ThirteenthTextBox.Text : AppState.ol = CSng(AppState.of) : AppState.og = FourteenthTextBox.Text : AppState.om = CSng(AppState.og)
+                AppState.oh = FifteenthTextBox.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = SixteenthTextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = SeventeenthTextBox.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = EighteenthTextBox.Text : AppState.os = CSng(AppState.ok)
+            Case 3
+                AppState.of = SeventhTextBox.Text : AppState.ol = CSng(AppState.of) : AppState.og = EighthTextBox.Text : AppState.om = CSng(AppState.og)
+                AppState.oh = NinthTextBox.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = TenthTextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = EleventhTextBox.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = TwelfthTextBox.Text : AppState.os = CSng(AppState.ok)
+            Case 4
+                AppState.of = NineteenthTextBox.Text : AppState.ol = CSng(AppState.of) : AppState.og = TwentiethTextBox.Text : AppState.om = CSng(AppState.og)
+                AppState.oh = TwentyFirstTextBox.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = TwentySecondTextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = TwentyThirdTextBox.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = PrimaryTextBox.Text : AppState.os = CSng(AppState.ok)
+            Case 5
+                AppState.of = ThirdTextBox2.Text : AppState.ol = CSng(AppState.of) : AppState.og = FourthTextBox2.Text : AppState.om = CSng(AppState.og)
+                AppState.oh = FifthTextBox2.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = SixthTextBox2.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = SeventhTextBox2.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = EighthTextBox2.Text : AppState.os = CSng(AppState.ok)
+        End Select
+
+        AppState.nz = AppState.nz
+        SecondButton.Focus()
+    End Sub
+
+    Private Sub SelectSize8Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstLeftRadio.CheckedChanged
+        Dim state As String
+
+        ' Only acts after startup has finished, so setting the radio buttons during load does not
+        ' redraw the grids.
+        If AppState.nt = "起動完了" Then
+
+            ' pt is stored even before any data is loaded, so the grids built later use this size.
+            AppState.pt = 8 : state = AppState.pu
+            Select Case state
+                Case "未読込み"
+                Case "読込み済み"
+                    ' CheckedChanged also fires on the radio being cleared, so this check keeps
+                    ' the work to the newly chosen size.
+                    If FirstLeftRadio.Checked = True Then
+                        RecordsGrid.Font = AppState.oy : SecondGrid.Font = AppState.oy : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                    End If
+            End Select
+        End If
+    End Sub
+
+    Private Sub SelectSize9Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstCenterRadio.CheckedChanged
+        Dim state As String
+
+        If AppState.nt = "起動完了" Then
+
+            AppState.pt = 9 : state = AppState.pu
+            Select Case state
+                Case "未読込み"
+                Case "読込み済み"
+                    If FirstCenterRadio.Checked = True Then
+                        RecordsGrid.Font = AppState.ox : SecondGrid.Font = AppState.ox : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                    End If
+            End Select
+        End If
+    End Sub
+
+    Private Sub SelectSize10Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstRightRadio.CheckedChanged
+        Dim state As String
+
+        If AppState.nt = "起動完了" Then
+
+            AppState.pt = 10 : state = AppState.pu
+            Select Case state
+                Case "未読込み"
+                Case "読込み済み"
+                    If FirstRightRadio.Checked = True Then
+                        RecordsGrid.Font = AppState.ow : SecondGrid.Font = AppState.ow : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                    End If
+            End Select
+        End If
+    End Sub
+
+    Private Sub ApplyRowHeightsAndColumnWidths()
+
+        ' Row height follows the font size: 8 gives 16, 9 gives 18 and 10 gives 20 pixels.
+        Dim rowHeight As Integer : Select Case AppState.pt
+            Case 8 : rowHeight = 16 : Case 9 : rowHeight = 18 : Case 10 : rowHeight = 20
+        End Select
+
+        Dim row1 As System.Windows.Forms.DataGridViewRow : For Each row1 In RecordsGrid.Rows : row1.Height = rowHeight : Next
+        Dim row2 As System.Windows.Forms.DataGridViewRow : For Each row2 In SecondGrid.Rows : row2.Height = rowHeight : Next
+        ' AllCells sizing is switched on only to measure the content width of each column.
+        AppState.nz = AppState.nz : RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells : SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+
+        ' Both grids must have at least pr + 1 columns.
+        Dim widths() As Integer : ReDim widths(AppState.pr) : Dim colNo As Integer : For colNo = 1 To AppState.pr + 1
+            Dim colIndex As Integer = colNo - 1
+            Dim leftWidth As Single = RecordsGrid.Columns(colIndex).Width : Dim rightWidth As Single = SecondGrid.Columns(colIndex).Width
+
+            Dim maxWidth As Single : maxWidth = leftWidth : If maxWidth < rightWidth Then
+                maxWidth = rightWidth : End If
+            ' Both grids get the wider of the two widths plus 1, so their columns line up; for
+            ' example 45 and 60 give 61.
+            maxWidth = maxWidth + 1
+
+            widths(colIndex) = maxWidth : AppState.nz = AppState.nz : Next
+        ' Sizing is turned off before the widths are set, or the grid would size the columns
+        ' again.
+        RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None : SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+
+        Dim colNo2 As Integer : For colNo2 = 1 To AppState.pr + 1
+            Dim colIndex As Integer = colNo2 - 1
+            Dim maxWidth As Single = widths(colIndex) : RecordsGrid.Columns(colIndex).Width = maxWidth : SecondGrid.Columns(colIndex).Width = maxWidth : AppState.nz = AppState.nz
+        Next
+    End Sub
+
+    Private Sub ShowCopyrightText()
+
+        Dim fileNo As Integer : fileNo = FreeFile()
+        Dim filePath As String : filePath = AppState.nn & "\著作権など.dat"
+
+        ' The file is read with the system default ANSI encoding. A read error is shown in a
+        ' message box rather than thrown.
+        Try : SecondaryTextBox.Text = Global.Settings.e.TextFileReader.FileSystem.ReadAllText(filePath, System.Text.Encoding.Default)
+        Catch ex As Exception : MessageBox.Show(ex.Message, "エラー") : End Try
+
+    End Sub
+
+    Private Sub WriteConfirmationLogAndExit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstButton.Click
+
+        ' The settings files are written before the log, because End below stops the process at
+        ' once.
+        AppState.nz = AppState.nz : WriteCharacterTypeFile() : WriteConditionsFile()
+
+        Dim logPath As String : logPath = AppState.nn & "\繰り返し確認.txt"
+        ' OpenMode.Output replaces any earlier log.
+        Dim f As Integer = FreeFile() : FileOpen(f, logPath, OpenMode.Output)
+
+        AppState.nx = "外部変形の終了　----→　" & Date.Now.ToString : PrintLine(f, AppState.nx)
+        AppState.nx = "" : PrintLine(f, AppState.nx)
+        AppState.nx = "著作権者　→　山田太郎　2013.1.17" : PrintLine(f, AppState.nx)
+
+        ' End ends the process without the form's closing events.
+        FileClose(f) : End
+    End Sub
+
+    Private Sub Placeholder()
+    End Sub
+
+    Private Sub WriteCharacterTypeFile()
+
+        Dim ia As Integer : ia = 0 'ヘルプでの必要な文字種
+        Dim f As Integer 'ファイル番号
+        Dim ex As String : ex = ""
+        Dim b1 As String : b1 = ""
+        Dim b2 As String : b2 = ""
+        Dim b3 As String : b3 = ""
+        Dim b4 As String : b4 = ""
+        Dim b5 As String : b5 = ""
+
+        Dim filePath As String : filePath = AppState.nn & "\文字種.dat"
+
+        f = FreeFile()
+
+        FileOpen(f, filePath, OpenMode.Output)
+
+        ' The file always has five lines, one per group, in group order 1 to 5, each holding six
+        ' quoted fields separated by commas.
+        Dim ie As Integer : For ie = 1 To 5
+
+            Select Case ie
+                Case 1
+                    ex = ThirdTextBox.Text : b1 = SecondTextBox.Text : b2 = FirstTextBox.Text
+                    b3 = SixthTextBox.Text : b4 = FifthTextBox.Text : b5 = FourthTextBox.Text
+                Case 2
+                    ex = ThirteenthTextBox.Text : b1 = FourteenthTextBox.Text : b2 = FifteenthTextBox.Text
+                    b3 = SixteenthTextBox.Text : b4 = SeventeenthTextBox.Text : b5 = EighteenthTextBox.Text
+                Case 3
+                    ex = SeventhTextBox.Text : b1 = EighthTextBox.Text : b2 = NinthTextBox.Text
+                    b3 = TenthTextBox.Text : b4 = EleventhTextBox.Text : b5 = TwelfthTextBox.Text
+                Case 4
+                    ex = NineteenthTextBox.Text : b1 = TwentiethTextBox.Text : b2 = TwentyFirstTextBox.Text
+                    b3 = TwentySecondTextBox.Text : b4 = TwentyThirdTextBox.Text : b5 = PrimaryTextBox.Text
+                Case 5
+                    ex = ThirdTextBox2.Text : b1 = FourthTextBox2.Text : b2 = FifthTextBox2.Text
+                    b3 = SixthTextBox2.Text : b4 = SeventhTextBox2.Text : b5 = EighthTextBox2.Text
+            End Select
+
+            AppState.nx = ""
+            AppState.nx = AppState.nx & """" & ex & """" & "," & """" & b1 & """" & ","
+            AppState.nx = AppState.nx & """" & b2 & """" & "," & """" & b3 & """" & ","
+            AppState.nx = AppState.nx & """" & b4 & """" & "," & """" & b5 & """"
+            PrintLine(f, AppState.nx)
+        Next
+        FileClose(f)
+
+    End Sub
+
+    Private Sub WriteConditionsFile()
+
+        Dim f As Short : f = 9 : Dim filePath As String
+        ' ny runs from 0 to 9; index 0 is not written, and the entries 1 to 9 keep a fixed order
+        ' in the file.
+        filePath = AppState.nn & "\諸条件.DAT" : ReDim AppState.ny(f)
+
+        AppState.ny(1) = Me.Top : AppState.ny(2) = Me.Left
+        AppState.ny(3) = AppState.pw : AppState.ny(4) = AppState.px : AppState.ny(5) = AppState.py
+        ' Entry 6 is the group number nw, entry 8 the font size pt and entry 9 the data folder nn.
+        AppState.ny(6) = AppState.nw.ToString : AppState.ny(7) = AppState.nv : AppState.ny(8) = AppState.pt : AppState.ny(9) = AppState.nn
+        ' ny is shrunk again once the file is written.
+        ClipboardImporter.SaveLines(f, filePath) : ReDim AppState.ny(1)
+
+    End Sub
+#End Region
+
+
+#Region "表関連"
+
+    Private Sub OnLoadClipboardClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondButton.Click
+        LoadClipboardData() : End Sub
+
+    Private Sub LoadClipboardData()
+
+        ' pv is preset to failure, so the message below shows unless the import sets success.
+        AppState.pv = "失敗" : ClipboardImporter.ImportClipboard() : Dim status As String : status = AppState.pv : Select Case status
+
+            Case "失敗"
+                Dim message As String : message = "" : message = message & " ｸﾘｯﾌﾟﾎﾞｰﾄﾞ適切なﾃｷｽﾄﾃﾞｰﾀが無いと思われます。" & vbCrLf & vbCrLf
+                message = message & "          ﾃﾞｰﾀがあるにもかかわらず            " & vbCrLf & vbCrLf
+                message = message & "このﾒｯｾｰｼﾞが発生する時は、作者に御連絡下さい。" & vbCrLf
+                MsgBox(message, , "4152_ｸﾘｯﾌﾟﾎﾞｰﾄﾞに適切なﾃﾞｰﾀが無い？？")
+
+            Case "成功"
+                ' qc and qd are filled from index 1 to pr + 1; index 0 is left unset.
+                ReDim AppState.qc(AppState.pr + 1)
+                Dim ia As Integer : For ia = 1 To AppState.pr + 1
+                    AppState.qc(ia) = AppState.qa
+                Next
+
+                ReDim AppState.qd(AppState.pr + 1)
+                Dim ib As Integer : For ib = 1 To AppState.pr + 1
+                    AppState.qd(ib) = AppState.qb
+                Next
+
+                ' Marked as loaded before the grids are built, so the font radios act from now on.
+                AppState.pu = "読込み済み"
+                RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                RecordsGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+                SecondGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+                ' The grids are built first, then row heights and shared column widths are
+                ' applied, because those need the filled cells.
+                InitializeLeftGrid() : InitializeRightGrid() : RefreshGridAlignment() : ApplyRowHeightsAndColumnWidths()
+                RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                RecordsGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+                SecondGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+                MainTabControl.SelectedIndex = 0
+        End Select
+        AppState.nz = AppState.nz
+    End Sub
+
+    Private Sub InitializeLeftGrid()
+
+        ' The top grid always has two rows; only the first row is shaded.
+        RecordsGrid.ColumnCount = AppState.pr + 1 : Dim ir, ic, ia As Integer : RecordsGrid.RowCount = 2
+        RecordsGrid.ColumnHeadersVisible = False : RecordsGrid.RowHeadersVisible = False
+
+        Select Case AppState.pt
+            Case 8
+                RecordsGrid.Font = AppState.oy
+            Case 9
+                RecordsGrid.Font = AppState.ox
+            Case 10
+                RecordsGrid.Font = AppState.ow
+        End Select
+
+        ir = 0 : ic = 0
+        ' The first column is 30 wide and the next ones 60; the last column (index pr) keeps its
+        ' default width until the widths are applied.
+        Dim ix As Integer : For ix = 1 To AppState.pr
+            ir = ix - 1 : If ix = 1 Then : ic = 30 : Else : ic = 60 : End If : RecordsGrid.Columns(ir).Width = ic
+        Next
+
+        ia = 0 : Dim el As Integer : el = 17
+        Dim iy As Integer : For iy = 1 To 2
+            ia = iy - 1 : RecordsGrid.Rows(ia).Height = el
+        Next
+
+        Dim iz As Integer : For iz = 1 To AppState.pr + 1
+            ir = iz - 1 : RecordsGrid(ir, 0).Style.BackColor = System.Drawing.Color.MistyRose
+        Next
+
+    End Sub
+
+    Private Sub InitializeRightGrid()
+
+        SecondGrid.ColumnCount = AppState.pr + 1
+        ' One row per record, from index 0 to pq.
+        SecondGrid.RowCount = AppState.pq + 1
+
+        SecondGrid.ColumnHeadersVisible = False
+        SecondGrid.RowHeadersVisible = False
+
+        Select Case AppState.pt
+            Case 8
+                SecondGrid.Font = AppState.oy
+            Case 9
+                SecondGrid.Font = AppState.ox
+            Case 10
+                SecondGrid.Font = AppState.ow
+        End Select
+
+        Dim ir, ic As Integer : ir = 0 : ic = 0
+        Dim it As Integer : For it = 1 To AppState.pr
+            ir = it - 1 : If it = 1 Then : ic = 30 : Else : ic = 60 : End If
+            SecondGrid.Columns(ir).Width = ic
+        Next
+
+        Dim ir2, el2 As Integer : ir2 = 0 : el2 = 17
+        Dim iu As Integer : For iu = 1 To AppState.pq + 1
+            ir2 = iu - 1 : SecondGrid.Rows(ir2).Height = el2
+        Next
+
+        Dim sdt As String : sdt = ""
+        Dim element(10) As String : Dim st As String : st = "" : Dim ct As String : ct = ""
+
+        Dim bg, ib, if1 As Integer : bg = 0 : ib = 0
+
+        Dim ic2 As Integer : For ic2 = 0 To AppState.pq
+
+            ' Column 0 holds a row number counting from 1; the data fill columns 1 to ps + 1, so
+            ' ps must be less than pr.
+            bg = bg + 1 : ib = ic2 : SecondGrid.Item(0, ib).Value = bg
+
+            Dim id As Integer : For id = 0 To AppState.ps
+                st = AppState.ot(id, ic2) : SecondGrid.Item(id + 1, ib).Value = st : AppState.nz = AppState.nz
+            Next
+
+            If ic2 >= 500 Then : AppState.nz = AppState.nz : End If
+
+        Next
+
+        Dim iv As Integer : For iv = 1 To AppState.pr + 1
+            ' The first py rows are shaded across all columns; py must not exceed pq + 1.
+            ir = iv - 1 : Select Case AppState.py
+                Case 0
+                Case Is >= 1
+                    if1 = 0 : Dim it1 As Integer : For it1 = 1 To AppState.py
+                        if1 = it1 - 1 : SecondGrid.Item(ir, if1).Style.BackColor = System.Drawing.Color.MistyRose
+                    Next
+            End Select
+        Next
+
+    End Sub
+
+    Private Sub ParseClipboardText(ByVal expectedCount As System.Object, ByRef lineCount As System.Object, ByRef result As System.Object)
+
+        Dim tabs As Integer
+
+        Dim i As UInt64
+
+        'クリップボードの文字列を取得
+        Dim displantStr As String = System.Windows.Forms.Clipboard.GetText()
+        ' lineCount is added to, so the caller passes it in at 0.
+        Dim StrLen As UInt64 = displantStr.Length
+        tabs = 0
+        Dim kariStr As String = ""
+        Dim currentField As String = ""
+        For i = 1 To StrLen
+            kariStr = displantStr.Substring(i - 1, 1)
+
+            Select Case kariStr
+
+                Case Chr(9)
+                    AppState.nz = AppState.nz : tabs = tabs + 1
+                    If tabs >= 1 Then
+                        currentField = ""
+                    End If
+
+                Case Chr(10)
+                    ' A line feed ends the last field of a line, so it counts as a separator like
+                    ' a tab. For 3 lines of 4 fields: 9 tabs plus 3 line feeds give 12, and 12 / 3
+                    ' = 4 fields per line.
+                    tabs = tabs + 1 : lineCount = lineCount + 1
+                    If lineCount >= 1 Then : currentField = "------------- " & lineCount.ToString & " ---" : currentField = "" : End If : AppState.nz = AppState.nz
+
+                Case Else
+                    currentField = currentField + kariStr
+
+            End Select : AppState.nz = AppState.nz
+
+        Next
+
+        ' The text needs at least one line feed, or lineCount is 0 here. The quotient is rounded
+        ' into an Integer.
+        Dim tab As Integer = tabs / lineCount : AppState.nz = AppState.nz
+        If tab = expectedCount Then
+        Else
+            ' result is only set on a mismatch; on a match it keeps the caller's value.
+            result = "ﾃﾞｰﾀ不適切" : Dim msg As String = ""
+            msg = msg & "   読込み項目の数量   → " & expectedCount.ToString & " 件/行" & vbNewLine & vbNewLine
+            msg = msg & "   読込んだﾃﾞｰﾀの数量 → " & tab.ToString & " 件/行" & vbNewLine & vbNewLine
+            msg = msg & "      双方のﾃﾞｰﾀ数に矛盾があります。" & vbNewLine & vbNewLine
+            msg = msg & "双方の数量が同じになるように、調整して下さい。" & vbNewLine & vbNewLine
+            MsgBox(msg, , "4444_ﾃﾞｰﾀの数量に矛盾がある")
+
+        End If
+
+    End Sub
+
+    Private Sub OnPlotClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdButton.Click
+        PlotDrawing() : End Sub
+
+    Private Sub PlotDrawing()
+
+        ReDim RecordStore.Records(AppState.pr) : Dim answer As String : answer = ""
+        ' pq of 0 is taken to mean there is no data to draw.
+        If AppState.pq = 0 Then : Beep()
+            answer = "作図するデータがありません．" & vbNewLine & vbNewLine
+            answer = answer & "作図不可能です．" & vbNewLine & vbNewLine
+            Dim msgskip As MsgBoxResult
+            msgskip = MsgBox(answer, , "4736_データなし、作図不可能") : Exit Sub
+        Else
+            ' The drawing file is written first, then the settings, and End closes the program
+            ' once the command files are done.
+            WriteDrawingFile() : WriteCharacterTypeFile() : WriteConditionsFile() : End
+        End If
+    End Sub
+
+    Private Sub WriteDrawingFile()
+
+        ' The two steps before this prepare the command file under oc, and the closing lines here
+        ' are written to it before it is closed.
+        PreprocessSourceFile() : WriteLayoutLines() : AppState.nx = "cn0 20 30 0 2" : PrintLine(AppState.oc, AppState.nx)
+        AppState.nx = "cn " & Chr(34) & "$" & "<ＭＳ ゴシック>  " : PrintLine(AppState.oc, AppState.nx)
+
+        AppState.nx = "h#---  ｊｗｗ作表  (" & AppState.ns & ")  by T.Yamada ---" : PrintLine(AppState.oc, AppState.nx) : FileClose(AppState.oc)
+
+        ' Writes the same completion log as the exit button, keeping its path in ob.
+        AppState.ob = AppState.nn & "\繰り返し確認.txt" : Dim f As Integer : f = FreeFile()
+        FileOpen(f, AppState.ob, OpenMode.Output) : AppState.nx = "外部変形の終了　----→　" & Date.Now.ToString : PrintLine(f, AppState.nx)
+        AppState.nx = "" : PrintLine(f, AppState.nx) : AppState.nx = "著作権者　→　山田太郎　2013.1.15" : PrintLine(f, AppState.nx) : FileClose(f)
+
+    End Sub
+#End Region
+
+End Class
+End Namespace

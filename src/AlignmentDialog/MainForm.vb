@@ -1,0 +1,252 @@
+Option Strict Off
+Option Explicit On
+
+Namespace AlignmentDialog
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PrimaryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SecondaryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FirstGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SecondGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ThirdGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FourthGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FirstAlignGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents FirstLeftRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FirstCenterRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FirstRightRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FirstGroupLabel As System.Windows.Forms.Label
+    Friend WithEvents SettingLabel As System.Windows.Forms.Label
+    Friend WithEvents ModeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SecondAlignGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents SecondLeftRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents SecondCenterRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents SecondRightRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FirstApplyButton As System.Windows.Forms.Button
+    Friend WithEvents FirstResetButton As System.Windows.Forms.Button
+    Friend WithEvents SecondGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents FifthGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SixthGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SeventhGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EighthGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ReloadButton As System.Windows.Forms.Button
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents ThirdTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents FourthTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents FifthTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents SixthTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents SeventhTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents EighthTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents StartupRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ValueLabel As System.Windows.Forms.Label
+    Friend WithEvents RunButton As System.Windows.Forms.Button
+
+    ''' <summary>
+    ''' CheckedChanged fires both for the radio being checked and for the one being unchecked, so
+    ''' the Checked test keeps only the newly selected button writing state. ThirdRadioButton is the
+    ''' left choice, SecondRadioButton is centre and FirstRadioButton is right.
+    ''' </summary>
+    Private Sub OnFirstLeftAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdRadioButton.CheckedChanged
+
+        ' Events raised before StartupStatus becomes "起動完了" are ignored.
+        If AppState.StartupStatus = "起動完了" Then
+            If ThirdRadioButton.Checked Then
+                ' RefreshGridAlignment matches the short code, not the display text, so the short
+                ' code must stay one of 左寄, 中央 or 右寄.
+                AppState.FirstAlignmentText = "左寄せ" : AppState.FirstAlignment = "左寄"
+                ' Before data is loaded only the choice is stored, and the grids are left
+                ' untouched.
+                If AppState.LoadStatus = "読込み済み" Then Call ApplyFirstGroupAlignment()
+            End If
+        End If
+
+    End Sub
+    Private Sub OnFirstCenterAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondRadioButton.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" Then
+            If SecondRadioButton.Checked Then
+                AppState.FirstAlignmentText = "中央寄" : AppState.FirstAlignment = "中央"
+                If AppState.LoadStatus = "読込み済み" Then Call ApplyFirstGroupAlignment()
+            End If
+        End If
+
+    End Sub
+    Private Sub OnFirstRightAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstRadioButton.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" Then
+            If FirstRadioButton.Checked Then
+                AppState.FirstAlignmentText = "右寄せ" : AppState.FirstAlignment = "右寄"
+                If AppState.LoadStatus = "読込み済み" Then Call ApplyFirstGroupAlignment()
+            End If
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' Writes the one chosen code over every column's stored code, then redraws both grids. Index f
+    ''' starts at 1 while grid columns start at 0. With LastColumnIndex 3, entries 1 to 4 fill
+    ''' columns 0 to 3, so the array needs an upper bound of at least LastColumnIndex + 1.
+    ''' </summary>
+    Private Sub ApplyFirstGroupAlignment()
+
+        For f As Integer = 1 To AppState.LastColumnIndex + 1
+            AppState.FirstAlignments(f) = AppState.FirstAlignment
+        Next
+        Call RefreshGridAlignment()
+
+    End Sub
+    Private Sub OnSecondLeftAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondLeftRadio.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" Then
+            If SecondLeftRadio.Checked Then
+                AppState.SecondAlignmentText = "左寄せ" : AppState.SecondAlignment = "左寄"
+                If AppState.LoadStatus = "読込み済み" Then Call ApplySecondGroupAlignment()
+            End If
+        End If
+
+    End Sub
+    Private Sub OnSecondCenterAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondCenterRadio.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" Then
+            If SecondCenterRadio.Checked Then
+                AppState.SecondAlignmentText = "中央寄" : AppState.SecondAlignment = "中央"
+                If AppState.LoadStatus = "読込み済み" Then Call ApplySecondGroupAlignment()
+            End If
+        End If
+
+    End Sub
+    Private Sub OnSecondRightAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondRightRadio.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" Then
+            If SecondRightRadio.Checked Then
+                AppState.SecondAlignmentText = "右寄せ" : AppState.SecondAlignment = "右寄"
+                If AppState.LoadStatus = "読込み済み" Then Call ApplySecondGroupAlignment()
+            End If
+        End If
+
+    End Sub
+    Private Sub ApplySecondGroupAlignment()
+
+        For f As Integer = 1 To AppState.LastColumnIndex + 1
+            AppState.SecondAlignments(f) = AppState.SecondAlignment
+        Next
+        Call RefreshGridAlignment()
+
+    End Sub
+    ''' <summary>
+    ''' Leaves FirstAlignment and SecondAlignment holding the last column's stored codes, replacing
+    ''' whatever the radio handlers set.
+    ''' </summary>
+    Private Sub RefreshGridAlignment()
+
+        Dim alignment As Integer, rowAlignment As Integer
+        Dim columnIndex As Integer, rowIndex As Integer
+
+        'ﾃﾞｰﾀｸﾘｱ時
+        If AppState.LoadStatus = "未読込み" Then
+            'ﾃﾞｰﾀ読込時
+        ElseIf AppState.LoadStatus = "読込み済み" Then
+
+            For f As Integer = 1 To AppState.LastColumnIndex + 1
+                columnIndex = f - 1 : AppState.FirstAlignment = AppState.FirstAlignments(f)
+                ' An unmatched code keeps the previous column's alignment. On the first column
+                ' that value is 0, which is NotSet.
+                Select Case AppState.FirstAlignment
+                    Case "左寄" : alignment = DataGridViewContentAlignment.MiddleLeft
+                    Case "中央" : alignment = DataGridViewContentAlignment.MiddleCenter
+                    Case "右寄" : alignment = DataGridViewContentAlignment.MiddleRight
+                End Select
+                RecordsGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+                ' Row 0 of RecordsGrid shows the first group's code and row 1 shows the second's,
+                ' so the grid needs at least two rows.
+                RecordsGrid.Item(columnIndex, 0).Value = AppState.FirstAlignment
+            Next
+            For f As Integer = 1 To AppState.LastColumnIndex + 1
+                columnIndex = f - 1 : AppState.SecondAlignment = AppState.SecondAlignments(f)
+                Select Case AppState.SecondAlignment
+                    Case "左寄" : alignment = DataGridViewContentAlignment.MiddleLeft
+                    Case "中央" : alignment = DataGridViewContentAlignment.MiddleCenter
+                    Case "右寄" : alignment = DataGridViewContentAlignment.MiddleRight
+                End Select
+                ' A cell Style overrides the column DefaultCellStyle, so row 1 shows the second
+                ' alignment while row 0 keeps the column's first alignment.
+                RecordsGrid.Rows(1).Cells(f - 1).Style.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+                RecordsGrid.Item(columnIndex, 1).Value = AppState.SecondAlignment
+            Next
+            For f As Integer = 1 To AppState.LastColumnIndex + 1
+                columnIndex = f - 1 : AppState.SecondAlignment = AppState.SecondAlignments(f)
+                Select Case AppState.SecondAlignment
+                    Case "左寄" : alignment = DataGridViewContentAlignment.MiddleLeft
+                    Case "中央" : alignment = DataGridViewContentAlignment.MiddleCenter
+                    Case "右寄" : alignment = DataGridViewContentAlignment.MiddleRight
+                End Select
+                ' In SecondGrid the column default is the second alignment. The loop below
+                ' overrides rows 0 to DataRowCount - 1 with the first alignment, so only rows past
+                ' that count keep the second.
+                SecondGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+            Next
+            For f As Integer = 1 To AppState.LastColumnIndex + 1
+                columnIndex = f - 1 : AppState.FirstAlignment = AppState.FirstAlignments(f)
+                '文字列位置
+                Select Case AppState.FirstAlignment
+                    Case "左寄" : rowAlignment = DataGridViewContentAlignment.MiddleLeft
+                    Case "中央" : rowAlignment = DataGridViewContentAlignment.MiddleCenter
+                    Case "右寄" : rowAlignment = DataGridViewContentAlignment.MiddleRight
+                End Select
+                ' With no data rows nothing is overridden. Otherwise SecondGrid must hold at least
+                ' DataRowCount rows.
+                Select Case AppState.DataRowCount
+                    Case 0
+                    Case Is >= 1
+                        For rowIndex = 0 To AppState.DataRowCount - 1
+                            SecondGrid.Rows(rowIndex).Cells(f - 1).Style.Alignment = CType(rowAlignment, System.Windows.Forms.DataGridViewContentAlignment)
+                        Next
+                End Select
+            Next
+            ' Every redraw switches back to the first tab.
+            MainTabControl.SelectedIndex = 0
+
+        End If
+
+    End Sub
+    Private Sub OnRequiredChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthRadioButton.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" Then AppState.RequirementSetting = "必要"
+
+    End Sub
+    Private Sub OnNotRequiredChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthRadioButton.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" Then AppState.RequirementSetting = "不要"
+
+    End Sub
+    Private Sub OnOption1Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NinthRadioButton.CheckedChanged
+
+        ' In a single-line If, both statements after Then are conditional, so LoadInputValues runs
+        ' only for the button being checked. The number is fixed per handler: NinthRadioButton is
+        ' 1, counting down to StartupRadio as 5.
+        If AppState.StartupStatus = "起動完了" And NinthRadioButton.Checked Then AppState.SelectedOption = 1 : Call LoadInputValues()
+
+    End Sub
+    Private Sub OnOption2Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EighthRadioButton.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" And EighthRadioButton.Checked Then AppState.SelectedOption = 2 : Call LoadInputValues()
+
+    End Sub
+    Private Sub OnOption3Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeventhRadioButton.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" And SeventhRadioButton.Checked Then AppState.SelectedOption = 3 : Call LoadInputValues()
+
+    End Sub
+    Private Sub OnOption4Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixthRadioButton.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" And SixthRadioButton.Checked Then AppState.SelectedOption = 4 : Call LoadInputValues()
+
+    End Sub
+    Private Sub OnOption5Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartupRadio.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" And StartupRadio.Checked Then AppState.SelectedOption = 5 : Call LoadInputValues()
+
+    End Sub
+
+End Class
+End Namespace
