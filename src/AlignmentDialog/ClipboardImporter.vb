@@ -1,7 +1,7 @@
 Namespace AlignmentDialog
 Module ClipboardImporter
     Public Sub ImportClipboard()
-        Form1.cmdカット_セル範囲.TabIndex = 0
+        MainForm.SecondButton.TabIndex = 0
         Dim Gyou As Integer
         Dim IchiRanSTR, STR_ As String
         Dim MS As String = ""
@@ -21,7 +21,7 @@ Module ClipboardImporter
         Dim byte数 As ULong = CULng(DataMOJI.Length)
         Dim MOJI As String
         Dim VBTHIS_GOSA As Integer = 0
-        AppState.j_ = 0
+        AppState.LastRowIndex = 0
         Gyou = 0
         MOJI = ""
         AppState.X = Split(DataMOJI, vbCrLf)
@@ -34,27 +34,27 @@ Module ClipboardImporter
         Try
             Dim STRNIYO As String = AppState.X(GyouKazu)
         Catch ex As Exception
-            AppState.MODULE_LDD_リターン = "失敗"
+            AppState.LoadResult = "失敗"
             Exit Sub
         End Try
-        AppState.j_ = GyouKazu
-        ReDim Preserve AppState.X(AppState.j_)
+        AppState.LastRowIndex = GyouKazu
+        ReDim Preserve AppState.X(AppState.LastRowIndex)
         ReDim STR(1000)
         STR = Split(MOJI_1gyou, vbTab)
         AppState.i_ = UBound(STR)
         ' The first row's field count sizes the grid, so a later row may hold at most MAX_GYO+1
         ' fields.
-        AppState.MAX_GYO = AppState.i_ + 1
+        AppState.ColumnCount = AppState.i_ + 1
         STR = Split(DataMOJI, vbTab)
         S = STR(0)
         RetuKazu = UBound(STR)
         ReDim Preserve STR(RetuKazu)
-        ReDim AppState.STR(AppState.MAX_GYO, AppState.j_)
+        ReDim AppState.CellTexts(AppState.ColumnCount, AppState.LastRowIndex)
         IchiRanSTR = ""
         NiRanReturn = 0
         STR_ = ""
         '=========　　通常ｼｽﾃﾑ
-        For L As Integer = 0 To AppState.j_
+        For L As Integer = 0 To AppState.LastRowIndex
             MOJI = AppState.X(L)
             STR = Split(MOJI, vbTab)
             AppState.i_ = UBound(STR)
@@ -63,11 +63,11 @@ Module ClipboardImporter
                 NiRanReturn = K
                 Call MJ_STR_4(IchiRanSTR, STR_, NiRanReturn)
                 ' The grid is indexed column first, then row.
-                AppState.STR(K, L) = STR_
+                AppState.CellTexts(K, L) = STR_
             Next
         Next
-        STR_ = AppState.STR(1, AppState.j_)
-        AppState.MODULE_LDD_リターン = "成功"
+        STR_ = AppState.CellTexts(1, AppState.LastRowIndex)
+        AppState.LoadResult = "成功"
     End Sub
 
     ''' <summary>

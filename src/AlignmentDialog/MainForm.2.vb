@@ -13,27 +13,27 @@ Partial Public Class MainForm
         ' every field unchanged. Each text is kept as typed and also converted with CSng, which
         ' throws InvalidCastException on text that is not a number. The box order per group
         ' matches WriteCharacterTypeFile, so change both together.
-        Select Case AppState.nw
+        Select Case AppState.SelectedOption
             Case 1
-                AppState.of = ThirdTextBox.Text : AppState.ol = CSng(AppState.of) : AppState.og = SecondTextBox.Text : AppState.om = CSng(AppState.og)
-                AppState.oh = FirstTextBox.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = SixthTextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = FifthTextBox.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = FourthTextBox.Text : AppState.os = CSng(AppState.ok)
+                AppState.CharWidthText = ThirdTextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = SecondTextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = FirstTextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = SixthTextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = FifthTextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = FourthTextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 2
-                AppState.of = ThirteenthTextBox.Text : AppState.ol = CSng(AppState.of) : AppState.og = FourteenthTextBox.Text : AppState.om = CSng(AppState.og)
-                AppState.oh = FifteenthTextBox.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = SixteenthTextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = SeventeenthTextBox.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = EighteenthTextBox.Text : AppState.os = CSng(AppState.ok)
+                AppState.CharWidthText = ThirteenthTextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = FourteenthTextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = FifteenthTextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = SixteenthTextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = SeventeenthTextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = EighteenthTextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 3
-                AppState.of = SeventhTextBox.Text : AppState.ol = CSng(AppState.of) : AppState.og = EighthTextBox.Text : AppState.om = CSng(AppState.og)
-                AppState.oh = NinthTextBox.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = TenthTextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = EleventhTextBox.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = TwelfthTextBox.Text : AppState.os = CSng(AppState.ok)
+                AppState.CharWidthText = SeventhTextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = EighthTextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = NinthTextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = TenthTextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = EleventhTextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = TwelfthTextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 4
-                AppState.of = NineteenthTextBox.Text : AppState.ol = CSng(AppState.of) : AppState.og = TwentiethTextBox.Text : AppState.om = CSng(AppState.og)
-                AppState.oh = TwentyFirstTextBox.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = TwentySecondTextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = TwentyThirdTextBox.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = PrimaryTextBox.Text : AppState.os = CSng(AppState.ok)
+                AppState.CharWidthText = NineteenthTextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = TwentiethTextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = TwentyFirstTextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = TwentySecondTextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = TwentyThirdTextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = PrimaryTextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 5
-                AppState.of = ThirdTextBox2.Text : AppState.ol = CSng(AppState.of) : AppState.og = FourthTextBox2.Text : AppState.om = CSng(AppState.og)
-                AppState.oh = FifthTextBox2.Text : AppState.oo = CSng(AppState.oh) : AppState.oi = SixthTextBox2.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = SeventhTextBox2.Text : AppState.oq = CSng(AppState.oj) : AppState.ok = EighthTextBox2.Text : AppState.os = CSng(AppState.ok)
+                AppState.CharWidthText = ThirdTextBox2.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = FourthTextBox2.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = FifthTextBox2.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = SixthTextBox2.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = SeventhTextBox2.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = EighthTextBox2.Text : AppState.LineGap = CSng(AppState.LineGapText)
         End Select
 
         AppState.nz = AppState.nz
@@ -45,10 +45,10 @@ Partial Public Class MainForm
 
         ' Only acts after startup has finished, so setting the radio buttons during load does not
         ' redraw the grids.
-        If AppState.nt = "起動完了" Then
+        If AppState.StartupStatus = "起動完了" Then
 
             ' pt is stored even before any data is loaded, so the grids built later use this size.
-            AppState.pt = 8 : state = AppState.pu
+            AppState.TextSizeOption = 8 : state = AppState.LoadStatus
             Select Case state
                 Case "未読込み"
                 Case "読込み済み"
@@ -64,9 +64,9 @@ Partial Public Class MainForm
     Private Sub SelectSize9Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstCenterRadio.CheckedChanged
         Dim state As String
 
-        If AppState.nt = "起動完了" Then
+        If AppState.StartupStatus = "起動完了" Then
 
-            AppState.pt = 9 : state = AppState.pu
+            AppState.TextSizeOption = 9 : state = AppState.LoadStatus
             Select Case state
                 Case "未読込み"
                 Case "読込み済み"
@@ -80,9 +80,9 @@ Partial Public Class MainForm
     Private Sub SelectSize10Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstRightRadio.CheckedChanged
         Dim state As String
 
-        If AppState.nt = "起動完了" Then
+        If AppState.StartupStatus = "起動完了" Then
 
-            AppState.pt = 10 : state = AppState.pu
+            AppState.TextSizeOption = 10 : state = AppState.LoadStatus
             Select Case state
                 Case "未読込み"
                 Case "読込み済み"
@@ -96,7 +96,7 @@ Partial Public Class MainForm
     Private Sub ApplyRowHeightsAndColumnWidths()
 
         ' Row height follows the font size: 8 gives 16, 9 gives 18 and 10 gives 20 pixels.
-        Dim rowHeight As Integer : Select Case AppState.pt
+        Dim rowHeight As Integer : Select Case AppState.TextSizeOption
             Case 8 : rowHeight = 16 : Case 9 : rowHeight = 18 : Case 10 : rowHeight = 20
         End Select
 
@@ -106,7 +106,7 @@ Partial Public Class MainForm
         AppState.nz = AppState.nz : RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells : SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
         ' Both grids must have at least pr + 1 columns.
-        Dim widths() As Integer : ReDim widths(AppState.pr) : Dim colNo As Integer : For colNo = 1 To AppState.pr + 1
+        Dim widths() As Integer : ReDim widths(AppState.LastColumnIndex) : Dim colNo As Integer : For colNo = 1 To AppState.LastColumnIndex + 1
             Dim colIndex As Integer = colNo - 1
             Dim leftWidth As Single = RecordsGrid.Columns(colIndex).Width : Dim rightWidth As Single = SecondGrid.Columns(colIndex).Width
 
@@ -121,7 +121,7 @@ Partial Public Class MainForm
         ' again.
         RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None : SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
 
-        Dim colNo2 As Integer : For colNo2 = 1 To AppState.pr + 1
+        Dim colNo2 As Integer : For colNo2 = 1 To AppState.LastColumnIndex + 1
             Dim colIndex As Integer = colNo2 - 1
             Dim maxWidth As Single = widths(colIndex) : RecordsGrid.Columns(colIndex).Width = maxWidth : SecondGrid.Columns(colIndex).Width = maxWidth : AppState.nz = AppState.nz
         Next
@@ -130,11 +130,11 @@ Partial Public Class MainForm
     Private Sub ShowCopyrightText()
 
         Dim fileNo As Integer : fileNo = FreeFile()
-        Dim filePath As String : filePath = AppState.nn & "\著作権など.dat"
+        Dim filePath As String : filePath = AppState.WorkFolder & "\著作権など.dat"
 
         ' The file is read with the system default ANSI encoding. A read error is shown in a
         ' message box rather than thrown.
-        Try : SecondaryTextBox.Text = Global.Settings.e.TextFileReader.FileSystem.ReadAllText(filePath, System.Text.Encoding.Default)
+        Try : SecondaryTextBox.Text = My.Computer.FileSystem.ReadAllText(filePath, System.Text.Encoding.Default)
         Catch ex As Exception : MessageBox.Show(ex.Message, "エラー") : End Try
 
     End Sub
@@ -145,7 +145,7 @@ Partial Public Class MainForm
         ' once.
         AppState.nz = AppState.nz : WriteCharacterTypeFile() : WriteConditionsFile()
 
-        Dim logPath As String : logPath = AppState.nn & "\繰り返し確認.txt"
+        Dim logPath As String : logPath = AppState.WorkFolder & "\繰り返し確認.txt"
         ' OpenMode.Output replaces any earlier log.
         Dim f As Integer = FreeFile() : FileOpen(f, logPath, OpenMode.Output)
 
@@ -171,7 +171,7 @@ Partial Public Class MainForm
         Dim b4 As String : b4 = ""
         Dim b5 As String : b5 = ""
 
-        Dim filePath As String : filePath = AppState.nn & "\文字種.dat"
+        Dim filePath As String : filePath = AppState.WorkFolder & "\文字種.dat"
 
         f = FreeFile()
 
@@ -214,14 +214,14 @@ Partial Public Class MainForm
         Dim f As Short : f = 9 : Dim filePath As String
         ' ny runs from 0 to 9; index 0 is not written, and the entries 1 to 9 keep a fixed order
         ' in the file.
-        filePath = AppState.nn & "\諸条件.DAT" : ReDim AppState.ny(f)
+        filePath = AppState.WorkFolder & "\諸条件.dat" : ReDim AppState.KomokuMei(f)
 
-        AppState.ny(1) = Me.Top : AppState.ny(2) = Me.Left
-        AppState.ny(3) = AppState.pw : AppState.ny(4) = AppState.px : AppState.ny(5) = AppState.py
+        AppState.KomokuMei(1) = Me.Top : AppState.KomokuMei(2) = Me.Left
+        AppState.KomokuMei(3) = AppState.FirstAlignmentSetting : AppState.KomokuMei(4) = AppState.SecondAlignmentSetting : AppState.KomokuMei(5) = AppState.HeaderRowCount
         ' Entry 6 is the group number nw, entry 8 the font size pt and entry 9 the data folder nn.
-        AppState.ny(6) = AppState.nw.ToString : AppState.ny(7) = AppState.nv : AppState.ny(8) = AppState.pt : AppState.ny(9) = AppState.nn
+        AppState.KomokuMei(6) = AppState.SelectedOption.ToString : AppState.KomokuMei(7) = AppState.FrameLineSetting : AppState.KomokuMei(8) = AppState.TextSizeOption : AppState.KomokuMei(9) = AppState.WorkFolder
         ' ny is shrunk again once the file is written.
-        ClipboardImporter.SaveLines(f, filePath) : ReDim AppState.ny(1)
+        ClipboardImporter.SaveLines(f, filePath) : ReDim AppState.KomokuMei(1)
 
     End Sub
 #End Region
@@ -235,7 +235,7 @@ Partial Public Class MainForm
     Private Sub LoadClipboardData()
 
         ' pv is preset to failure, so the message below shows unless the import sets success.
-        AppState.pv = "失敗" : ClipboardImporter.ImportClipboard() : Dim status As String : status = AppState.pv : Select Case status
+        AppState.LoadResult = "失敗" : ClipboardImporter.ImportClipboard() : Dim status As String : status = AppState.LoadResult : Select Case status
 
             Case "失敗"
                 Dim message As String : message = "" : message = message & " ｸﾘｯﾌﾟﾎﾞｰﾄﾞ適切なﾃｷｽﾄﾃﾞｰﾀが無いと思われます。" & vbCrLf & vbCrLf
@@ -245,18 +245,18 @@ Partial Public Class MainForm
 
             Case "成功"
                 ' qc and qd are filled from index 1 to pr + 1; index 0 is left unset.
-                ReDim AppState.qc(AppState.pr + 1)
-                Dim ia As Integer : For ia = 1 To AppState.pr + 1
-                    AppState.qc(ia) = AppState.qa
+                ReDim AppState.FirstAlignments(AppState.LastColumnIndex + 1)
+                Dim ia As Integer : For ia = 1 To AppState.LastColumnIndex + 1
+                    AppState.FirstAlignments(ia) = AppState.FirstAlignment
                 Next
 
-                ReDim AppState.qd(AppState.pr + 1)
-                Dim ib As Integer : For ib = 1 To AppState.pr + 1
-                    AppState.qd(ib) = AppState.qb
+                ReDim AppState.SecondAlignments(AppState.LastColumnIndex + 1)
+                Dim ib As Integer : For ib = 1 To AppState.LastColumnIndex + 1
+                    AppState.SecondAlignments(ib) = AppState.SecondAlignment
                 Next
 
                 ' Marked as loaded before the grids are built, so the font radios act from now on.
-                AppState.pu = "読込み済み"
+                AppState.LoadStatus = "読込み済み"
                 RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
                 SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
                 RecordsGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
@@ -276,10 +276,10 @@ Partial Public Class MainForm
     Private Sub InitializeLeftGrid()
 
         ' The top grid always has two rows; only the first row is shaded.
-        RecordsGrid.ColumnCount = AppState.pr + 1 : Dim ir, ic, ia As Integer : RecordsGrid.RowCount = 2
+        RecordsGrid.ColumnCount = AppState.LastColumnIndex + 1 : Dim ir, ic, ia As Integer : RecordsGrid.RowCount = 2
         RecordsGrid.ColumnHeadersVisible = False : RecordsGrid.RowHeadersVisible = False
 
-        Select Case AppState.pt
+        Select Case AppState.TextSizeOption
             Case 8
                 RecordsGrid.Font = AppState.oy
             Case 9
@@ -291,7 +291,7 @@ Partial Public Class MainForm
         ir = 0 : ic = 0
         ' The first column is 30 wide and the next ones 60; the last column (index pr) keeps its
         ' default width until the widths are applied.
-        Dim ix As Integer : For ix = 1 To AppState.pr
+        Dim ix As Integer : For ix = 1 To AppState.LastColumnIndex
             ir = ix - 1 : If ix = 1 Then : ic = 30 : Else : ic = 60 : End If : RecordsGrid.Columns(ir).Width = ic
         Next
 
@@ -300,7 +300,7 @@ Partial Public Class MainForm
             ia = iy - 1 : RecordsGrid.Rows(ia).Height = el
         Next
 
-        Dim iz As Integer : For iz = 1 To AppState.pr + 1
+        Dim iz As Integer : For iz = 1 To AppState.LastColumnIndex + 1
             ir = iz - 1 : RecordsGrid(ir, 0).Style.BackColor = System.Drawing.Color.MistyRose
         Next
 
@@ -308,14 +308,14 @@ Partial Public Class MainForm
 
     Private Sub InitializeRightGrid()
 
-        SecondGrid.ColumnCount = AppState.pr + 1
+        SecondGrid.ColumnCount = AppState.LastColumnIndex + 1
         ' One row per record, from index 0 to pq.
-        SecondGrid.RowCount = AppState.pq + 1
+        SecondGrid.RowCount = AppState.LastRowIndex + 1
 
         SecondGrid.ColumnHeadersVisible = False
         SecondGrid.RowHeadersVisible = False
 
-        Select Case AppState.pt
+        Select Case AppState.TextSizeOption
             Case 8
                 SecondGrid.Font = AppState.oy
             Case 9
@@ -325,13 +325,13 @@ Partial Public Class MainForm
         End Select
 
         Dim ir, ic As Integer : ir = 0 : ic = 0
-        Dim it As Integer : For it = 1 To AppState.pr
+        Dim it As Integer : For it = 1 To AppState.LastColumnIndex
             ir = it - 1 : If it = 1 Then : ic = 30 : Else : ic = 60 : End If
             SecondGrid.Columns(ir).Width = ic
         Next
 
         Dim ir2, el2 As Integer : ir2 = 0 : el2 = 17
-        Dim iu As Integer : For iu = 1 To AppState.pq + 1
+        Dim iu As Integer : For iu = 1 To AppState.LastRowIndex + 1
             ir2 = iu - 1 : SecondGrid.Rows(ir2).Height = el2
         Next
 
@@ -340,26 +340,26 @@ Partial Public Class MainForm
 
         Dim bg, ib, if1 As Integer : bg = 0 : ib = 0
 
-        Dim ic2 As Integer : For ic2 = 0 To AppState.pq
+        Dim ic2 As Integer : For ic2 = 0 To AppState.LastRowIndex
 
             ' Column 0 holds a row number counting from 1; the data fill columns 1 to ps + 1, so
             ' ps must be less than pr.
             bg = bg + 1 : ib = ic2 : SecondGrid.Item(0, ib).Value = bg
 
-            Dim id As Integer : For id = 0 To AppState.ps
-                st = AppState.ot(id, ic2) : SecondGrid.Item(id + 1, ib).Value = st : AppState.nz = AppState.nz
+            Dim id As Integer : For id = 0 To AppState.i_
+                st = AppState.CellTexts(id, ic2) : SecondGrid.Item(id + 1, ib).Value = st : AppState.nz = AppState.nz
             Next
 
             If ic2 >= 500 Then : AppState.nz = AppState.nz : End If
 
         Next
 
-        Dim iv As Integer : For iv = 1 To AppState.pr + 1
+        Dim iv As Integer : For iv = 1 To AppState.LastColumnIndex + 1
             ' The first py rows are shaded across all columns; py must not exceed pq + 1.
-            ir = iv - 1 : Select Case AppState.py
+            ir = iv - 1 : Select Case AppState.HeaderRowCount
                 Case 0
                 Case Is >= 1
-                    if1 = 0 : Dim it1 As Integer : For it1 = 1 To AppState.py
+                    if1 = 0 : Dim it1 As Integer : For it1 = 1 To AppState.HeaderRowCount
                         if1 = it1 - 1 : SecondGrid.Item(ir, if1).Style.BackColor = System.Drawing.Color.MistyRose
                     Next
             End Select
@@ -427,9 +427,9 @@ Partial Public Class MainForm
 
     Private Sub PlotDrawing()
 
-        ReDim RecordStore.Records(AppState.pr) : Dim answer As String : answer = ""
+        ReDim RecordStore.Records(AppState.LastColumnIndex) : Dim answer As String : answer = ""
         ' pq of 0 is taken to mean there is no data to draw.
-        If AppState.pq = 0 Then : Beep()
+        If AppState.LastRowIndex = 0 Then : Beep()
             answer = "作図するデータがありません．" & vbNewLine & vbNewLine
             answer = answer & "作図不可能です．" & vbNewLine & vbNewLine
             Dim msgskip As MsgBoxResult
@@ -445,13 +445,13 @@ Partial Public Class MainForm
 
         ' The two steps before this prepare the command file under oc, and the closing lines here
         ' are written to it before it is closed.
-        PreprocessSourceFile() : WriteLayoutLines() : AppState.nx = "cn0 20 30 0 2" : PrintLine(AppState.oc, AppState.nx)
-        AppState.nx = "cn " & Chr(34) & "$" & "<ＭＳ ゴシック>  " : PrintLine(AppState.oc, AppState.nx)
+        PreprocessSourceFile() : WriteLayoutLines() : AppState.nx = "cn0 20 30 0 2" : PrintLine(AppState.OutputFileNumber, AppState.nx)
+        AppState.nx = "cn " & Chr(34) & "$" & "<ＭＳ ゴシック>  " : PrintLine(AppState.OutputFileNumber, AppState.nx)
 
-        AppState.nx = "h#---  ｊｗｗ作表  (" & AppState.ns & ")  by T.Yamada ---" : PrintLine(AppState.oc, AppState.nx) : FileClose(AppState.oc)
+        AppState.nx = "h#---  ｊｗｗ作表  (" & AppState.VersionText & ")  by T.Yamada ---" : PrintLine(AppState.OutputFileNumber, AppState.nx) : FileClose(AppState.OutputFileNumber)
 
         ' Writes the same completion log as the exit button, keeping its path in ob.
-        AppState.ob = AppState.nn & "\繰り返し確認.txt" : Dim f As Integer : f = FreeFile()
+        AppState.ob = AppState.WorkFolder & "\繰り返し確認.txt" : Dim f As Integer : f = FreeFile()
         FileOpen(f, AppState.ob, OpenMode.Output) : AppState.nx = "外部変形の終了　----→　" & Date.Now.ToString : PrintLine(f, AppState.nx)
         AppState.nx = "" : PrintLine(f, AppState.nx) : AppState.nx = "著作権者　→　山田太郎　2013.1.15" : PrintLine(f, AppState.nx) : FileClose(f)
 

@@ -223,9 +223,9 @@ Partial Public Class MainForm
                 ' alignment. A count of 0 sends every row to body alignment.
                 Select Case 文字数
                     Case Is <= AppState.HeaderRowCount
-                        文字 = AppState.HeaderAlignments(Y列)
+                        文字 = AppState.FirstAlignments(Y列)
                     Case Else
-                        文字 = AppState.BodyAlignments(Y列)
+                        文字 = AppState.SecondAlignments(Y列)
                 End Select
                 Select Case 文字
                     Case "左寄"
@@ -347,7 +347,7 @@ Partial Public Class MainForm
     ''' PlotDrawing runs only on "成功". On "失敗", focus moves to SecondButton, and any other result
     ''' does nothing.
     ''' </summary>
-    Private Sub HandleCompletion(ByVal sender As Object, ByVal e As System.EventArgs) Handles CompleteButton.Click
+    Private Sub HandleCompletion(ByVal sender As Object, ByVal e As System.EventArgs) Handles FourthButton.Click
 
         LoadClipboardData()
         Select Case AppState.LoadResult
@@ -445,7 +445,7 @@ Partial Public Class MainForm
         ' folder that holds them.
         AppState.WorkFolder = My.Computer.FileSystem.CurrentDirectory
         AppState.VersionText = "Ver 1.30　(H17.8.17版)"
-        AppState.StartupState = "起動未完了"
+        AppState.StartupStatus = "起動未完了"
 
         '基本条件設定
         MainTabControl.SelectedIndex = 0
@@ -453,7 +453,7 @@ Partial Public Class MainForm
         LoadSettings()
         ShowCopyrightText()
 
-        AppState.LoadState = "未読込み"
+        AppState.LoadStatus = "未読込み"
         AppState.FirstColumnIndex = 0
         ConfigureGrids()
 
@@ -463,10 +463,10 @@ Partial Public Class MainForm
         Next
         ModeComboBox.Text = AppState.HeaderRowCount
 
-        AppState.StartupState = "起動完了"
+        AppState.StartupStatus = "起動完了"
 
         ' StartupOption 1–5 selects a radio button. Any other value halts at Stop.
-        Select Case AppState.StartupOption
+        Select Case AppState.SelectedOption
             Case 1 : NinthRadioButton.Checked = True
             Case 2 : EighthRadioButton.Checked = True
             Case 3 : SeventhRadioButton.Checked = True
@@ -585,7 +585,7 @@ Partial Public Class MainForm
                     Case 5
                         AppState.HeaderRowCount = 作業文字列
                     Case 6
-                        AppState.StartupOption = 作業文字列
+                        AppState.SelectedOption = 作業文字列
                     Case 7
                         AppState.FrameLineSetting = 作業文字列 '枠線 必要,不要
                     Case 8
@@ -671,9 +671,9 @@ Partial Public Class MainForm
         AppState.FirstAlignmentSetting = "左寄せ"
         AppState.SecondAlignmentSetting = "右寄せ"
         AppState.FrameLineSetting = "必要"
-        AppState.StartupOption = 3
+        AppState.SelectedOption = 3
         AppState.TextSizeOption = 9
-        SaveSettings()
+        WriteConditionsFile()
 
     End Sub
 

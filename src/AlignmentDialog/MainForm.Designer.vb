@@ -1,4 +1,5 @@
 Namespace AlignmentDialog
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
@@ -187,6 +188,7 @@ Partial Class MainForm
         '
         'SecondGrid
         '
+        Me.SecondGrid.AllowUserToAddRows = False
         Me.SecondGrid.AllowUserToResizeColumns = False
         Me.SecondGrid.AllowUserToResizeRows = False
         Me.SecondGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -230,6 +232,7 @@ Partial Class MainForm
         '
         'RecordsGrid
         '
+        Me.RecordsGrid.AllowUserToAddRows = False
         Me.RecordsGrid.AllowUserToResizeColumns = False
         Me.RecordsGrid.AllowUserToResizeRows = False
         Me.RecordsGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

@@ -54,7 +54,7 @@ Partial Public Class MainForm
             If ThirdRadioButton.Checked Then
                 ' RefreshGridAlignment matches the short code, not the display text, so the short
                 ' code must stay one of 左寄, 中央 or 右寄.
-                AppState.FirstAlignmentText = "左寄せ" : AppState.FirstAlignment = "左寄"
+                AppState.FirstAlignmentSetting = "左寄せ" : AppState.FirstAlignment = "左寄"
                 ' Before data is loaded only the choice is stored, and the grids are left
                 ' untouched.
                 If AppState.LoadStatus = "読込み済み" Then Call ApplyFirstGroupAlignment()
@@ -66,7 +66,7 @@ Partial Public Class MainForm
 
         If AppState.StartupStatus = "起動完了" Then
             If SecondRadioButton.Checked Then
-                AppState.FirstAlignmentText = "中央寄" : AppState.FirstAlignment = "中央"
+                AppState.FirstAlignmentSetting = "中央寄" : AppState.FirstAlignment = "中央"
                 If AppState.LoadStatus = "読込み済み" Then Call ApplyFirstGroupAlignment()
             End If
         End If
@@ -76,7 +76,7 @@ Partial Public Class MainForm
 
         If AppState.StartupStatus = "起動完了" Then
             If FirstRadioButton.Checked Then
-                AppState.FirstAlignmentText = "右寄せ" : AppState.FirstAlignment = "右寄"
+                AppState.FirstAlignmentSetting = "右寄せ" : AppState.FirstAlignment = "右寄"
                 If AppState.LoadStatus = "読込み済み" Then Call ApplyFirstGroupAlignment()
             End If
         End If
@@ -99,7 +99,7 @@ Partial Public Class MainForm
 
         If AppState.StartupStatus = "起動完了" Then
             If SecondLeftRadio.Checked Then
-                AppState.SecondAlignmentText = "左寄せ" : AppState.SecondAlignment = "左寄"
+                AppState.SecondAlignmentSetting = "左寄せ" : AppState.SecondAlignment = "左寄"
                 If AppState.LoadStatus = "読込み済み" Then Call ApplySecondGroupAlignment()
             End If
         End If
@@ -109,7 +109,7 @@ Partial Public Class MainForm
 
         If AppState.StartupStatus = "起動完了" Then
             If SecondCenterRadio.Checked Then
-                AppState.SecondAlignmentText = "中央寄" : AppState.SecondAlignment = "中央"
+                AppState.SecondAlignmentSetting = "中央寄" : AppState.SecondAlignment = "中央"
                 If AppState.LoadStatus = "読込み済み" Then Call ApplySecondGroupAlignment()
             End If
         End If
@@ -119,7 +119,7 @@ Partial Public Class MainForm
 
         If AppState.StartupStatus = "起動完了" Then
             If SecondRightRadio.Checked Then
-                AppState.SecondAlignmentText = "右寄せ" : AppState.SecondAlignment = "右寄"
+                AppState.SecondAlignmentSetting = "右寄せ" : AppState.SecondAlignment = "右寄"
                 If AppState.LoadStatus = "読込み済み" Then Call ApplySecondGroupAlignment()
             End If
         End If
@@ -195,10 +195,10 @@ Partial Public Class MainForm
                 End Select
                 ' With no data rows nothing is overridden. Otherwise SecondGrid must hold at least
                 ' DataRowCount rows.
-                Select Case AppState.DataRowCount
+                Select Case AppState.HeaderRowCount
                     Case 0
                     Case Is >= 1
-                        For rowIndex = 0 To AppState.DataRowCount - 1
+                        For rowIndex = 0 To AppState.HeaderRowCount - 1
                             SecondGrid.Rows(rowIndex).Cells(f - 1).Style.Alignment = CType(rowAlignment, System.Windows.Forms.DataGridViewContentAlignment)
                         Next
                 End Select
@@ -211,12 +211,17 @@ Partial Public Class MainForm
     End Sub
     Private Sub OnRequiredChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthRadioButton.CheckedChanged
 
-        If AppState.StartupStatus = "起動完了" Then AppState.RequirementSetting = "必要"
+        If AppState.StartupStatus = "起動完了" Then AppState.FrameLineSetting = "必要"
 
     End Sub
     Private Sub OnNotRequiredChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthRadioButton.CheckedChanged
 
-        If AppState.StartupStatus = "起動完了" Then AppState.RequirementSetting = "不要"
+        If AppState.StartupStatus = "起動完了" Then AppState.FrameLineSetting = "不要"
+
+    End Sub
+    Private Sub OnHeaderRowCountSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeComboBox.SelectedIndexChanged
+
+        If AppState.StartupStatus = "起動完了" Then AppState.HeaderRowCount = ModeComboBox.SelectedItem
 
     End Sub
     Private Sub OnOption1Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NinthRadioButton.CheckedChanged
