@@ -1,0 +1,102 @@
+Imports System.IO
+Imports AlignmentDialog
+
+''' <summary>The settings (jobs 7-12): each one's effect on the grids or the drawing, and their saving.</summary>
+Public Class SettingTests
+
+    Private Shared Function Pasted(ByVal work As Work) As MainForm
+        Dim form As MainForm = work.Start()
+        work.Paste(JobTests.Table)
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub TitleRowAlignment_RecodesTheColumnsAndTheDrawing()
+        Using work As New Work()
+            Dim form As MainForm = Pasted(work)
+            form.FirstRadioButton.Checked = True                                          ' 右寄せ
+            Assert.Equal("右寄せ", AppState.FirstAlignmentSetting)
+            Assert.Equal("右寄", form.RecordsGrid(2, 0).Value)
+            Assert.Equal(DataGridViewContentAlignment.MiddleRight, form.SecondGrid(1, 0).Style.Alignment)
+            Assert.Contains("ch  600 -425 0 0 ""品名", work.Draw())                      ' 1400 - 650 - 150
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DetailRowAlignment_RecodesTheColumnsAndTheDrawing()
+        Using work As New Work()
+            Dim form As MainForm = Pasted(work)
+            form.SecondLeftRadio.Checked = True
+            Assert.Equal("左寄せ", AppState.SecondAlignmentSetting)
+            Assert.Equal("左寄", form.RecordsGrid(2, 1).Value)
+            Assert.Equal(DataGridViewContentAlignment.MiddleLeft, form.SecondGrid(2, 1).InheritedStyle.Alignment)
+            Assert.Contains("ch  1550 -875 0 0 ""3", work.Draw())                        ' 1400 + 150
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FrameLines_AreDrawnOnlyWhenRequired()
+        Using work As New Work()
+            Dim form As MainForm = Pasted(work)
+            Dim frameLines = Function(drawn As String()) drawn.Count(Function(line) line.StartsWith(" "))
+            Assert.Equal(5 + 4, frameLines(work.Draw()))                                 ' rows + 1, columns + 1
+            form.FourthRadioButton.Checked = True                                         ' 不要
+            Assert.Equal(0, frameLines(work.Draw()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GridFont_SetsTheFontRowHeightAndSharedWidths()
+        Using work As New Work()
+            Dim form As MainForm = Pasted(work)
+            form.FirstLeftRadio.Checked = True                                            ' 8 ﾎﾟｲﾝﾄ
+            Assert.Equal(8.0!, form.SecondGrid.Font.Size)
+            Assert.Equal(8.0!, form.RecordsGrid.Font.Size)
+            Assert.All(form.SecondGrid.Rows.Cast(Of DataGridViewRow), Sub(row) Assert.Equal(16, row.Height))
+            For column As Integer = 0 To AppState.LastColumnIndex
+                Assert.Equal(form.RecordsGrid.Columns(column).Width, form.SecondGrid.Columns(column).Width)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConditionGroup_SetsTheDrawnTextAndMargins()
+        Using work As New Work()
+            Dim form As MainForm = Pasted(work)
+            form.EighthRadioButton.Checked = True                                         ' 文字条件【2】
+            Dim drawn As String() = work.Draw()
+            Assert.Contains("cn0 2.5 2.5 0 1", drawn)
+            ' pitch 250, margins 100 and 50: りんご is 750 wide, column 1 is 100-1050, 品名 centred on 575, row 1 is -50 to -400.
+            Assert.Contains("ch  325 -350 0 0 ""品名", drawn)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TitleRows_ChoiceBecomesHeaderRowCount()
+        Using work As New Work()
+            Dim form As MainForm = Pasted(work)
+            form.ModeComboBox.SelectedIndex = 2
+            Assert.Equal(2, AppState.HeaderRowCount)
+            Assert.Contains("ch  1800 -875 0 0 ""3", work.Draw())                        ' second row centred on 1875
+            work.Invoke("WriteConditionsFile")
+            Assert.Contains("""5 ﾀｲﾄﾙ行数=2""", work.Lines("諸条件.dat"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Settings_AreSavedAndTheNextStartShowsThem()
+        Using work As New Work()
+            Dim form As MainForm = work.Start()
+            form.ThirdRadioButton.Checked = True : form.SecondCenterRadio.Checked = True : form.FourthRadioButton.Checked = True
+            form.FirstLeftRadio.Checked = True : form.StartupRadio.Checked = True : form.ModeComboBox.SelectedIndex = 3
+            form.EighthTextBox2.Text = "9"
+            work.Invoke("WriteCharacterTypeFile") : work.Invoke("WriteConditionsFile")     ' 終了's steps before End
+            form = work.Start()
+            Assert.True(form.ThirdRadioButton.Checked And form.SecondCenterRadio.Checked And form.FourthRadioButton.Checked)
+            Assert.True(form.FirstLeftRadio.Checked And form.StartupRadio.Checked)
+            Assert.Equal("3", form.ModeComboBox.Text)
+            Assert.Equal(9.0!, AppState.LineGap)
+        End Using
+    End Sub
+
+End Class
