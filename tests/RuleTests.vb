@@ -63,11 +63,13 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub RefreshGridAlignment_GivesTitleRowsTheTitleAlignment()
+    Public Sub TitleRows_AreShadedAndTakeTheTitleAlignment()
         Using work As New Work()
             Dim form As MainForm = work.Start()
             form.ModeComboBox.SelectedIndex = 2
             work.Paste(JobTests.Table)
+            Assert.Equal(Drawing.Color.MistyRose, form.SecondGrid(2, 1).Style.BackColor)
+            Assert.Equal(Drawing.Color.Empty, form.SecondGrid(2, 2).Style.BackColor)
             For column As Integer = 0 To 3
                 Assert.Equal(DataGridViewContentAlignment.MiddleCenter, form.SecondGrid(column, 0).InheritedStyle.Alignment)
                 Assert.Equal(DataGridViewContentAlignment.MiddleCenter, form.SecondGrid(column, 1).InheritedStyle.Alignment)
