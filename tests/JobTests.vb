@@ -43,10 +43,15 @@ Public Class JobTests
             Assert.Equal(Color.Empty, form.SecondGrid(2, 1).Style.BackColor)
             Assert.Equal("中央", form.RecordsGrid(0, 0).Value)
             Assert.Equal("右寄", form.RecordsGrid(0, 1).Value)
+            AssertSharedWidths(form)
+        End Using
+    End Sub
+
+    ''' <summary>Both grids' columns have one width each.</summary>
+    Friend Shared Sub AssertSharedWidths(ByVal form As MainForm)
             For column As Integer = 0 To AppState.LastColumnIndex
                 Assert.Equal(form.RecordsGrid.Columns(column).Width, form.SecondGrid.Columns(column).Width)
             Next
-        End Using
     End Sub
 
     <Fact>

@@ -53,9 +53,7 @@ Public Class SettingTests
             Assert.Equal(8.0!, form.SecondGrid.Font.Size)
             Assert.Equal(8.0!, form.RecordsGrid.Font.Size)
             Assert.All(form.SecondGrid.Rows.Cast(Of DataGridViewRow), Sub(row) Assert.Equal(16, row.Height))
-            For column As Integer = 0 To AppState.LastColumnIndex
-                Assert.Equal(form.RecordsGrid.Columns(column).Width, form.SecondGrid.Columns(column).Width)
-            Next
+            JobTests.AssertSharedWidths(form)
         End Using
     End Sub
 
