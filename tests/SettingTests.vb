@@ -1,4 +1,3 @@
-Imports System.IO
 Imports AlignmentDialog
 
 ''' <summary>The settings (jobs 7-12): each one's effect on the grids or the drawing, and their saving.</summary>
