@@ -78,9 +78,8 @@ Friend Class Work
         Dim info As New ProcessStartInfo("mono", """" & GetType(Work).Assembly.Location & """ " & String.Join(" ", controls))
         info.WorkingDirectory = Folder : info.UseShellExecute = False : info.RedirectStandardOutput = True
         Dim child As Process = Process.Start(info)
-        Dim output As String = child.StandardOutput.ReadToEnd()
         If Not child.WaitForExit(60000) Then child.Kill()
-        Return output
+        Return child.StandardOutput.ReadToEnd()
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
