@@ -14,7 +14,7 @@ Friend Class Work
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "jww-" & Guid.NewGuid().ToString("N"))
     Public Form As MainForm
 
-    Public Sub New(Optional ByVal keepSettings As Boolean = True)
+    Public Sub New()
         Dim here As String = Path.GetDirectoryName(GetType(Work).Assembly.Location)
         Directory.CreateDirectory(Folder)
         For Each name As String In New String() {"文字種.dat", "諸条件.dat", "著作権など.dat"}
@@ -22,8 +22,8 @@ Friend Class Work
         Next
         File.Copy(Path.Combine(here, "JWC_TEMP.txt"), FilePath("JWC_TEMP.txt"))
         File.Copy(Path.Combine(here, "JWC_TEMP.txt"), FilePath("JWC_TEMP_Copy.txt"))
-        ' Entry 9 naming this folder keeps the file's settings; otherwise the start resets them.
-        If keepSettings Then SetCondition(9, Folder)
+        ' Entry 9 naming this folder keeps the file's settings; another folder resets them.
+        SetCondition(9, Folder)
     End Sub
 
     Public Function FilePath(ByVal name As String) As String
@@ -70,7 +70,7 @@ Friend Class Work
     End Function
 
     ''' <summary>
-    ''' The process runs the program itself, so its jobs that end in End run in a child: AppTests.exe
+    ''' The jobs that end in End would end the test run, so they run in a child: AppTests.exe
     ''' in this folder, pressing the named controls. Returns what the child printed.
     ''' </summary>
     Public Function RunChild(ByVal clipboardText As String, ParamArray controls() As String) As String

@@ -98,7 +98,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub LoadSettings_ResetsToDefaultsWhenEntry9NamesAnotherFolder()
-        Using work As New Work(keepSettings:=False)
+        Using work As New Work()
             work.SetCondition(9, "/another/folder")
             Dim form As MainForm = work.Start()
             Assert.True(form.ThirdRadioButton.Checked And form.SecondRightRadio.Checked And form.FifthRadioButton.Checked)
