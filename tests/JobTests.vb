@@ -69,6 +69,8 @@ Public Class JobTests
     <Fact>
     Public Sub Draw_WritesTheTableIntoJwcTempAndEnds()
         Using work As New Work()
+            ' A drawing selection longer than the 500-line buffer is copied whole.
+            File.AppendAllLines(work.FilePath("JWC_TEMP_Copy.txt"), Enumerable.Range(1, 600).Select(Function(x) " " & x & " -50 " & x & " -100"))
             work.RunChild(Table, "Button2", "Button3")
             Dim drawn As String() = work.Lines("JWC_TEMP.txt")
             Dim copy As String() = work.Lines("JWC_TEMP_Copy.txt").Where(Function(line) Not line.StartsWith("hq")).ToArray()
@@ -117,10 +119,13 @@ Public Class JobTests
         Using work As New Work()
             ' Group 2's line loses its quotes; the saved file has them again.
             File.WriteAllText(work.FilePath("文字種.dat"), File.ReadAllText(work.FilePath("文字種.dat")).Replace("""2.5""", "2.5"))
+            ' A settings file longer than 51 lines (more comment lines) is saved whole.
+            File.WriteAllLines(work.FilePath("諸条件.dat"), Enumerable.Repeat(""";  メモ""", 50).Concat(work.Lines("諸条件.dat")))
             Dim output As String = work.RunChild(Nothing, "RadioButton7", "Button1")      ' 枠線 不要, 終了
             Assert.DoesNotContain("focus", output)
             Assert.Contains("""7 枠線=不要""", work.Lines("諸条件.dat"))
             Assert.Contains("""1 フォームの上端位置=100""", work.Lines("諸条件.dat"))
+            Assert.Equal(61, work.Lines("諸条件.dat").Length)
             Assert.Equal("""2.5"",""2.5"",""0"",""1"",""2"",""1""", work.Lines("文字種.dat")(1))
             Assert.Equal("著作権者　→　山田太郎　2013.1.17", work.Lines("繰り返し確認.txt")(2))
             Assert.True(work.Start().FourthRadioButton.Checked)

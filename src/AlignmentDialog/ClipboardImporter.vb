@@ -112,7 +112,7 @@ Module ClipboardImporter
         Dim KOMOKUMEI_, SrcName, MOJI As String
         Dim STR2 As String = ""
         Dim Tst() As String
-        ' This holds at most 51 lines of the settings file.
+        ' This holds 51 lines of the settings file at first and grows with a longer file.
         ReDim Tst(50)
         KENSU = FreeFile()
         Dim Ks1 As String
@@ -124,6 +124,7 @@ Module ClipboardImporter
             MOJI = LineInput(KENSU)
             ' Quotes are stripped here, and every line is written back wrapped in quotes.
             STR2 = MOJI.Replace(Chr(34), "")
+            If GY > UBound(Tst) Then ReDim Preserve Tst(GY * 2)
             Tst(GY) = STR2
             GY += 1
         Loop

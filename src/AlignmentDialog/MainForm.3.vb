@@ -10,8 +10,8 @@ Partial Public Class MainForm
         '--------------------------------------------------------------------------------
 
         Dim 作業行数 As Integer
-        ' Slot 0 stays empty because lines are stored from index 1, so at most 500 lines fit in
-        ' this buffer.
+        ' Slot 0 stays empty because lines are stored from index 1; the buffer starts at 500 lines
+        ' and grows with a longer file.
         AppState.FileLines = New String(500) {}
         AppState.FilePath = AppState.WorkFolder & "\JWC_TEMP_Copy.txt"
         Dim ファイル番号 As Integer
@@ -22,6 +22,7 @@ Partial Public Class MainForm
         Do Until EOF(ファイル番号)
             作業文字列 = LineInput(ファイル番号)
             作業行数 = 作業行数 + 1
+            If 作業行数 > UBound(AppState.FileLines) Then ReDim Preserve AppState.FileLines(作業行数 * 2)
             AppState.FileLines(作業行数) = 作業文字列
         Loop
         FileClose(ファイル番号)
