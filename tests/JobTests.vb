@@ -49,9 +49,9 @@ Public Class JobTests
 
     ''' <summary>Both grids' columns have one width each.</summary>
     Friend Shared Sub AssertSharedWidths(ByVal form As MainForm)
-            For column As Integer = 0 To AppState.LastColumnIndex
-                Assert.Equal(form.RecordsGrid.Columns(column).Width, form.SecondGrid.Columns(column).Width)
-            Next
+        For column As Integer = 0 To AppState.LastColumnIndex
+            Assert.Equal(form.RecordsGrid.Columns(column).Width, form.SecondGrid.Columns(column).Width)
+        Next
     End Sub
 
     <Fact>
