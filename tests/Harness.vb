@@ -55,7 +55,7 @@ Friend Class Work
     ''' <summary>Pastes text through 表に貼付け and returns the titles of the messages it showed.</summary>
     Public Function Paste(ByVal text As String) As List(Of String)
         Clipboard.SetText(text)
-        Return Messages(Sub() Form.SecondButton.PerformClick())
+        Return Messages(Sub() Form.PasteButton.PerformClick())
     End Function
 
     ''' <summary>jwwに作表's steps before End; returns JWC_TEMP.txt.</summary>

@@ -14,15 +14,15 @@ Public Class JobTests
     Public Sub Start_FillsTheTabsFromTheDatFiles()
         Using work As New Work()
             Dim form As MainForm = work.Start()
-            Assert.Equal({"2", "2.5", "1.5", "2", "2"}, {form.ThirdTextBox.Text, form.FourteenthTextBox.Text, form.TwelfthTextBox.Text, form.PrimaryTextBox.Text, form.EighthTextBox2.Text})
-            Assert.True(form.SecondRadioButton.Checked And form.SecondRightRadio.Checked And form.FifthRadioButton.Checked And form.FirstCenterRadio.Checked)
-            Assert.Equal("1", form.ModeComboBox.Text)
+            Assert.Equal({"2", "2.5", "1.5", "2", "2"}, {form.Width1TextBox.Text, form.Height2TextBox.Text, form.LineGap3TextBox.Text, form.LineGap4TextBox.Text, form.LineGap5TextBox.Text})
+            Assert.True(form.FirstCenterRadio.Checked And form.SecondRightRadio.Checked And form.FrameRequiredRadio.Checked And form.Size9Radio.Checked)
+            Assert.Equal("1", form.HeaderRowCountComboBox.Text)
             Assert.Equal(New Point(100, 100), form.Location)
-            Assert.StartsWith("jww作表", form.SecondaryTextBox.Text)
-            Assert.Equal(20, form.RecordsGrid(19, 0).Value)
-            Assert.Equal(20, form.SecondGrid(19, 0).Value)
+            Assert.StartsWith("jww作表", form.CopyrightTextBox.Text)
+            Assert.Equal(20, form.AlignmentGrid(19, 0).Value)
+            Assert.Equal(20, form.TableGrid(19, 0).Value)
             ' The saved group's radio is checked, and its boxes are what the drawing uses.
-            Assert.True(form.SeventhRadioButton.Checked)
+            Assert.True(form.Option3Radio.Checked)
             Assert.Equal("3", AppState.CharWidthText)
             Assert.Equal(1.5!, AppState.LineGap)
         End Using
@@ -33,16 +33,16 @@ Public Class JobTests
         Using work As New Work()
             Dim form As MainForm = work.Start()
             Assert.Empty(work.Paste(Table))
-            Assert.Equal(4, form.SecondGrid.RowCount)
+            Assert.Equal(4, form.TableGrid.RowCount)
             For row As Integer = 0 To 3
-                Assert.Equal(row + 1, form.SecondGrid(0, row).Value)
+                Assert.Equal(row + 1, form.TableGrid(0, row).Value)
             Next
-            Assert.Equal("りんご", form.SecondGrid(1, 1).Value)
-            Assert.Equal("210", form.SecondGrid(3, 3).Value)
-            Assert.Equal(Color.MistyRose, form.SecondGrid(2, 0).Style.BackColor)
-            Assert.Equal(Color.Empty, form.SecondGrid(2, 1).Style.BackColor)
-            Assert.Equal("中央", form.RecordsGrid(0, 0).Value)
-            Assert.Equal("右寄", form.RecordsGrid(0, 1).Value)
+            Assert.Equal("りんご", form.TableGrid(1, 1).Value)
+            Assert.Equal("210", form.TableGrid(3, 3).Value)
+            Assert.Equal(Color.MistyRose, form.TableGrid(2, 0).Style.BackColor)
+            Assert.Equal(Color.Empty, form.TableGrid(2, 1).Style.BackColor)
+            Assert.Equal("中央", form.AlignmentGrid(0, 0).Value)
+            Assert.Equal("右寄", form.AlignmentGrid(0, 1).Value)
             AssertSharedWidths(form)
         End Using
     End Sub
@@ -50,7 +50,7 @@ Public Class JobTests
     ''' <summary>Both grids' columns have one width each.</summary>
     Friend Shared Sub AssertSharedWidths(ByVal form As MainForm)
         For column As Integer = 0 To AppState.LastColumnIndex
-            Assert.Equal(form.RecordsGrid.Columns(column).Width, form.SecondGrid.Columns(column).Width)
+            Assert.Equal(form.AlignmentGrid.Columns(column).Width, form.TableGrid.Columns(column).Width)
         Next
     End Sub
 
@@ -61,8 +61,8 @@ Public Class JobTests
             Dim titles As List(Of String) = work.Paste("品名" & vbTab & "数量")
             Assert.StartsWith("4152_", Assert.Single(titles))
             Assert.Equal("未読込み", AppState.LoadStatus)
-            Assert.Equal(10, form.SecondGrid.RowCount)
-            Assert.Equal(2, form.SecondGrid(1, 0).Value)
+            Assert.Equal(10, form.TableGrid.RowCount)
+            Assert.Equal(2, form.TableGrid(1, 0).Value)
         End Using
     End Sub
 
@@ -128,7 +128,7 @@ Public Class JobTests
             Assert.Equal(61, work.Lines("諸条件.dat").Length)
             Assert.Equal("""2.5"",""2.5"",""0"",""1"",""2"",""1""", work.Lines("文字種.dat")(1))
             Assert.Equal("著作権者　→　山田太郎　2013.1.17", work.Lines("繰り返し確認.txt")(2))
-            Assert.True(work.Start().FourthRadioButton.Checked)
+            Assert.True(work.Start().FrameNotRequiredRadio.Checked)
         End Using
     End Sub
 
@@ -147,7 +147,7 @@ Public Class JobTests
     Public Sub CopyrightTab_ShowsTheDatFile()
         Using work As New Work()
             File.WriteAllText(work.FilePath("著作権など.dat"), "著作権者　山田太郎" & vbLf & "2013")
-            Assert.Equal("著作権者　山田太郎" & vbLf & "2013", work.Start().SecondaryTextBox.Text)
+            Assert.Equal("著作権者　山田太郎" & vbLf & "2013", work.Start().CopyrightTextBox.Text)
         End Using
     End Sub
 

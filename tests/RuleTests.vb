@@ -66,16 +66,16 @@ Public Class RuleTests
     Public Sub TitleRows_AreShadedAndTakeTheTitleAlignment()
         Using work As New Work()
             Dim form As MainForm = work.Start()
-            form.ModeComboBox.SelectedIndex = 2
+            form.HeaderRowCountComboBox.SelectedIndex = 2
             work.Paste(JobTests.Table)
-            Assert.Equal(Drawing.Color.MistyRose, form.SecondGrid(2, 1).Style.BackColor)
-            Assert.Equal(Drawing.Color.Empty, form.SecondGrid(2, 2).Style.BackColor)
+            Assert.Equal(Drawing.Color.MistyRose, form.TableGrid(2, 1).Style.BackColor)
+            Assert.Equal(Drawing.Color.Empty, form.TableGrid(2, 2).Style.BackColor)
             For column As Integer = 0 To 3
-                Assert.Equal(DataGridViewContentAlignment.MiddleCenter, form.SecondGrid(column, 0).InheritedStyle.Alignment)
-                Assert.Equal(DataGridViewContentAlignment.MiddleCenter, form.SecondGrid(column, 1).InheritedStyle.Alignment)
-                Assert.Equal(DataGridViewContentAlignment.MiddleRight, form.SecondGrid(column, 2).InheritedStyle.Alignment)
-                Assert.Equal(DataGridViewContentAlignment.MiddleCenter, form.RecordsGrid(column, 0).InheritedStyle.Alignment)
-                Assert.Equal(DataGridViewContentAlignment.MiddleRight, form.RecordsGrid(column, 1).InheritedStyle.Alignment)
+                Assert.Equal(DataGridViewContentAlignment.MiddleCenter, form.TableGrid(column, 0).InheritedStyle.Alignment)
+                Assert.Equal(DataGridViewContentAlignment.MiddleCenter, form.TableGrid(column, 1).InheritedStyle.Alignment)
+                Assert.Equal(DataGridViewContentAlignment.MiddleRight, form.TableGrid(column, 2).InheritedStyle.Alignment)
+                Assert.Equal(DataGridViewContentAlignment.MiddleCenter, form.AlignmentGrid(column, 0).InheritedStyle.Alignment)
+                Assert.Equal(DataGridViewContentAlignment.MiddleRight, form.AlignmentGrid(column, 1).InheritedStyle.Alignment)
             Next
         End Using
     End Sub
@@ -84,12 +84,12 @@ Public Class RuleTests
     Public Sub LoadInputValues_TakesTheChosenGroupsBoxes()
         Using work As New Work()
             Dim form As MainForm = work.Start()
-            form.TwentiethTextBox.Text = "4.2"
-            form.SixthRadioButton.Checked = True                                          ' 文字条件【4】
+            form.Height4TextBox.Text = "4.2"
+            form.Option4Radio.Checked = True                                          ' 文字条件【4】
             Assert.Equal({"3.5", "4.2", "0.5", "2"}, {AppState.CharWidthText, AppState.CharHeightText, AppState.CharGapText, AppState.LineGapText})
             Assert.Equal({3.5!, 4.2!, 0.5!, 3.0!, 2.0!}, {AppState.CharWidth, AppState.CharHeight, AppState.CharGap, AppState.ColumnMargin, AppState.LineGap})
             ' A group outside 1-5 leaves every value as it was.
-            form.TwentiethTextBox.Text = "7"
+            form.Height4TextBox.Text = "7"
             AppState.SelectedOption = 6
             work.Invoke("LoadInputValues")
             Assert.Equal(4.2!, AppState.CharHeight)
@@ -101,9 +101,9 @@ Public Class RuleTests
         Using work As New Work()
             work.SetCondition(9, "/another/folder")
             Dim form As MainForm = work.Start()
-            Assert.True(form.ThirdRadioButton.Checked And form.SecondRightRadio.Checked And form.FifthRadioButton.Checked)
-            Assert.True(form.SeventhRadioButton.Checked And form.FirstCenterRadio.Checked)
-            Assert.Equal("0", form.ModeComboBox.Text)
+            Assert.True(form.FirstLeftRadio.Checked And form.SecondRightRadio.Checked And form.FrameRequiredRadio.Checked)
+            Assert.True(form.Option3Radio.Checked And form.Size9Radio.Checked)
+            Assert.Equal("0", form.HeaderRowCountComboBox.Text)
             Dim saved As String() = work.Lines("諸条件.dat")
             Assert.Contains("""3 ﾀｲﾄﾙ行文字位置=左寄せ""", saved)
             Assert.Contains("""9 作業フォルダ=" & work.Folder & """", saved)

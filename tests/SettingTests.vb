@@ -13,10 +13,10 @@ Public Class SettingTests
     Public Sub TitleRowAlignment_RecodesTheColumnsAndTheDrawing()
         Using work As New Work()
             Dim form As MainForm = Pasted(work)
-            form.FirstRadioButton.Checked = True                                          ' 右寄せ
+            form.FirstRightRadio.Checked = True                                          ' 右寄せ
             Assert.Equal("右寄せ", AppState.FirstAlignmentSetting)
-            Assert.Equal("右寄", form.RecordsGrid(2, 0).Value)
-            Assert.Equal(DataGridViewContentAlignment.MiddleRight, form.SecondGrid(1, 0).Style.Alignment)
+            Assert.Equal("右寄", form.AlignmentGrid(2, 0).Value)
+            Assert.Equal(DataGridViewContentAlignment.MiddleRight, form.TableGrid(1, 0).Style.Alignment)
             Assert.Contains("ch  600 -425 0 0 ""品名", work.Draw())                      ' 1400 - 650 - 150
         End Using
     End Sub
@@ -27,8 +27,8 @@ Public Class SettingTests
             Dim form As MainForm = Pasted(work)
             form.SecondLeftRadio.Checked = True
             Assert.Equal("左寄せ", AppState.SecondAlignmentSetting)
-            Assert.Equal("左寄", form.RecordsGrid(2, 1).Value)
-            Assert.Equal(DataGridViewContentAlignment.MiddleLeft, form.SecondGrid(2, 1).InheritedStyle.Alignment)
+            Assert.Equal("左寄", form.AlignmentGrid(2, 1).Value)
+            Assert.Equal(DataGridViewContentAlignment.MiddleLeft, form.TableGrid(2, 1).InheritedStyle.Alignment)
             Assert.Contains("ch  1550 -875 0 0 ""3", work.Draw())                        ' 1400 + 150
         End Using
     End Sub
@@ -39,7 +39,7 @@ Public Class SettingTests
             Dim form As MainForm = Pasted(work)
             Dim frameLines = Function(drawn As String()) drawn.Count(Function(line) line.StartsWith(" "))
             Assert.Equal(5 + 4, frameLines(work.Draw()))                                 ' rows + 1, columns + 1
-            form.FourthRadioButton.Checked = True                                         ' 不要
+            form.FrameNotRequiredRadio.Checked = True                                         ' 不要
             Assert.Equal(0, frameLines(work.Draw()))
         End Using
     End Sub
@@ -48,10 +48,10 @@ Public Class SettingTests
     Public Sub GridFont_SetsTheFontRowHeightAndSharedWidths()
         Using work As New Work()
             Dim form As MainForm = Pasted(work)
-            form.FirstLeftRadio.Checked = True                                            ' 8 ﾎﾟｲﾝﾄ
-            Assert.Equal(8.0!, form.SecondGrid.Font.Size)
-            Assert.Equal(8.0!, form.RecordsGrid.Font.Size)
-            Assert.All(form.SecondGrid.Rows.Cast(Of DataGridViewRow), Sub(row) Assert.Equal(16, row.Height))
+            form.Size8Radio.Checked = True                                            ' 8 ﾎﾟｲﾝﾄ
+            Assert.Equal(8.0!, form.TableGrid.Font.Size)
+            Assert.Equal(8.0!, form.AlignmentGrid.Font.Size)
+            Assert.All(form.TableGrid.Rows.Cast(Of DataGridViewRow), Sub(row) Assert.Equal(16, row.Height))
             JobTests.AssertSharedWidths(form)
         End Using
     End Sub
@@ -60,7 +60,7 @@ Public Class SettingTests
     Public Sub ConditionGroup_SetsTheDrawnTextAndMargins()
         Using work As New Work()
             Dim form As MainForm = Pasted(work)
-            form.EighthRadioButton.Checked = True                                         ' 文字条件【2】
+            form.Option2Radio.Checked = True                                         ' 文字条件【2】
             Dim drawn As String() = work.Draw()
             Assert.Contains("cn0 2.5 2.5 0 1", drawn)
             ' pitch 250, margins 100 and 50: りんご is 750 wide, column 1 is 100-1050, 品名 centred on 575, row 1 is -50 to -400.
@@ -72,7 +72,7 @@ Public Class SettingTests
     Public Sub TitleRows_ChoiceBecomesHeaderRowCount()
         Using work As New Work()
             Dim form As MainForm = Pasted(work)
-            form.ModeComboBox.SelectedIndex = 2
+            form.HeaderRowCountComboBox.SelectedIndex = 2
             Assert.Equal(2, AppState.HeaderRowCount)
             Assert.Contains("ch  1800 -875 0 0 ""3", work.Draw())                        ' second row centred on 1875
             work.Invoke("WriteConditionsFile")
@@ -84,14 +84,14 @@ Public Class SettingTests
     Public Sub Settings_AreSavedAndTheNextStartShowsThem()
         Using work As New Work()
             Dim form As MainForm = work.Start()
-            form.ThirdRadioButton.Checked = True : form.SecondCenterRadio.Checked = True : form.FourthRadioButton.Checked = True
-            form.FirstLeftRadio.Checked = True : form.StartupRadio.Checked = True : form.ModeComboBox.SelectedIndex = 3
-            form.EighthTextBox2.Text = "9"
+            form.FirstLeftRadio.Checked = True : form.SecondCenterRadio.Checked = True : form.FrameNotRequiredRadio.Checked = True
+            form.Size8Radio.Checked = True : form.Option5Radio.Checked = True : form.HeaderRowCountComboBox.SelectedIndex = 3
+            form.LineGap5TextBox.Text = "9"
             work.Invoke("WriteCharacterTypeFile") : work.Invoke("WriteConditionsFile")     ' 終了's steps before End
             form = work.Start()
-            Assert.True(form.ThirdRadioButton.Checked And form.SecondCenterRadio.Checked And form.FourthRadioButton.Checked)
-            Assert.True(form.FirstLeftRadio.Checked And form.StartupRadio.Checked)
-            Assert.Equal("3", form.ModeComboBox.Text)
+            Assert.True(form.FirstLeftRadio.Checked And form.SecondCenterRadio.Checked And form.FrameNotRequiredRadio.Checked)
+            Assert.True(form.Size8Radio.Checked And form.Option5Radio.Checked)
+            Assert.Equal("3", form.HeaderRowCountComboBox.Text)
             Assert.Equal(9.0!, AppState.LineGap)
         End Using
     End Sub

@@ -1,7 +1,7 @@
 Namespace AlignmentDialog
 Module ClipboardImporter
     Public Sub ImportClipboard()
-        MainForm.SecondButton.TabIndex = 0
+        MainForm.PasteButton.TabIndex = 0
         Dim Gyou As Integer
         Dim IchiRanSTR, STR_ As String
         Dim MS As String = ""

@@ -15,32 +15,32 @@ Partial Public Class MainForm
         ' matches WriteCharacterTypeFile, so change both together.
         Select Case AppState.SelectedOption
             Case 1
-                AppState.CharWidthText = ThirdTextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = SecondTextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = FirstTextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = SixthTextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = FifthTextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = FourthTextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharWidthText = Width1TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height1TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = Gap1TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber1TextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = ColumnMargin1TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap1TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 2
-                AppState.CharWidthText = ThirteenthTextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = FourteenthTextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = FifteenthTextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = SixteenthTextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = SeventeenthTextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = EighteenthTextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharWidthText = Width2TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height2TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = Gap2TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber2TextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = ColumnMargin2TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap2TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 3
-                AppState.CharWidthText = SeventhTextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = EighthTextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = NinthTextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = TenthTextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = EleventhTextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = TwelfthTextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharWidthText = Width3TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height3TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = Gap3TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber3TextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = ColumnMargin3TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap3TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 4
-                AppState.CharWidthText = NineteenthTextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = TwentiethTextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = TwentyFirstTextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = TwentySecondTextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = TwentyThirdTextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = PrimaryTextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharWidthText = Width4TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height4TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = Gap4TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber4TextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = ColumnMargin4TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap4TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 5
-                AppState.CharWidthText = ThirdTextBox2.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = FourthTextBox2.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = FifthTextBox2.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = SixthTextBox2.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = SeventhTextBox2.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = EighthTextBox2.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharWidthText = Width5TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height5TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
+                AppState.CharGapText = Gap5TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber5TextBox.Text : AppState.op = CSng(AppState.oi)
+                AppState.oj = ColumnMargin5TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap5TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
         End Select
 
         AppState.nz = AppState.nz
-        SecondButton.Focus()
+        PasteButton.Focus()
     End Sub
 
-    Private Sub SelectSize8Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstLeftRadio.CheckedChanged
+    Private Sub SelectSize8Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Size8Radio.CheckedChanged
         Dim state As String
 
         ' Only acts after startup has finished, so setting the radio buttons during load does not
@@ -54,14 +54,14 @@ Partial Public Class MainForm
                 Case "読込み済み"
                     ' CheckedChanged also fires on the radio being cleared, so this check keeps
                     ' the work to the newly chosen size.
-                    If FirstLeftRadio.Checked = True Then
-                        RecordsGrid.Font = AppState.oy : SecondGrid.Font = AppState.oy : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                    If Size8Radio.Checked = True Then
+                        AlignmentGrid.Font = AppState.oy : TableGrid.Font = AppState.oy : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
                     End If
             End Select
         End If
     End Sub
 
-    Private Sub SelectSize9Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstCenterRadio.CheckedChanged
+    Private Sub SelectSize9Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Size9Radio.CheckedChanged
         Dim state As String
 
         If AppState.StartupStatus = "起動完了" Then
@@ -70,14 +70,14 @@ Partial Public Class MainForm
             Select Case state
                 Case "未読込み"
                 Case "読込み済み"
-                    If FirstCenterRadio.Checked = True Then
-                        RecordsGrid.Font = AppState.ox : SecondGrid.Font = AppState.ox : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                    If Size9Radio.Checked = True Then
+                        AlignmentGrid.Font = AppState.ox : TableGrid.Font = AppState.ox : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
                     End If
             End Select
         End If
     End Sub
 
-    Private Sub SelectSize10Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstRightRadio.CheckedChanged
+    Private Sub SelectSize10Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Size10Radio.CheckedChanged
         Dim state As String
 
         If AppState.StartupStatus = "起動完了" Then
@@ -86,8 +86,8 @@ Partial Public Class MainForm
             Select Case state
                 Case "未読込み"
                 Case "読込み済み"
-                    If FirstRightRadio.Checked = True Then
-                        RecordsGrid.Font = AppState.ow : SecondGrid.Font = AppState.ow : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                    If Size10Radio.Checked = True Then
+                        AlignmentGrid.Font = AppState.ow : TableGrid.Font = AppState.ow : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
                     End If
             End Select
         End If
@@ -100,15 +100,15 @@ Partial Public Class MainForm
             Case 8 : rowHeight = 16 : Case 9 : rowHeight = 18 : Case 10 : rowHeight = 20
         End Select
 
-        Dim row1 As System.Windows.Forms.DataGridViewRow : For Each row1 In RecordsGrid.Rows : row1.Height = rowHeight : Next
-        Dim row2 As System.Windows.Forms.DataGridViewRow : For Each row2 In SecondGrid.Rows : row2.Height = rowHeight : Next
+        Dim row1 As System.Windows.Forms.DataGridViewRow : For Each row1 In AlignmentGrid.Rows : row1.Height = rowHeight : Next
+        Dim row2 As System.Windows.Forms.DataGridViewRow : For Each row2 In TableGrid.Rows : row2.Height = rowHeight : Next
         ' AllCells sizing is switched on only to measure the content width of each column.
-        AppState.nz = AppState.nz : RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells : SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        AppState.nz = AppState.nz : AlignmentGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells : TableGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
         ' Both grids must have at least pr + 1 columns.
         Dim widths() As Integer : ReDim widths(AppState.LastColumnIndex) : Dim colNo As Integer : For colNo = 1 To AppState.LastColumnIndex + 1
             Dim colIndex As Integer = colNo - 1
-            Dim leftWidth As Single = RecordsGrid.Columns(colIndex).Width : Dim rightWidth As Single = SecondGrid.Columns(colIndex).Width
+            Dim leftWidth As Single = AlignmentGrid.Columns(colIndex).Width : Dim rightWidth As Single = TableGrid.Columns(colIndex).Width
 
             Dim maxWidth As Single : maxWidth = leftWidth : If maxWidth < rightWidth Then
                 maxWidth = rightWidth : End If
@@ -119,11 +119,11 @@ Partial Public Class MainForm
             widths(colIndex) = maxWidth : AppState.nz = AppState.nz : Next
         ' Sizing is turned off before the widths are set, or the grid would size the columns
         ' again.
-        RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None : SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+        AlignmentGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None : TableGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
 
         Dim colNo2 As Integer : For colNo2 = 1 To AppState.LastColumnIndex + 1
             Dim colIndex As Integer = colNo2 - 1
-            Dim maxWidth As Single = widths(colIndex) : RecordsGrid.Columns(colIndex).Width = maxWidth : SecondGrid.Columns(colIndex).Width = maxWidth : AppState.nz = AppState.nz
+            Dim maxWidth As Single = widths(colIndex) : AlignmentGrid.Columns(colIndex).Width = maxWidth : TableGrid.Columns(colIndex).Width = maxWidth : AppState.nz = AppState.nz
         Next
     End Sub
 
@@ -134,12 +134,12 @@ Partial Public Class MainForm
 
         ' The file is read with the system default ANSI encoding. A read error is shown in a
         ' message box rather than thrown.
-        Try : SecondaryTextBox.Text = My.Computer.FileSystem.ReadAllText(filePath, System.Text.Encoding.Default)
+        Try : CopyrightTextBox.Text = My.Computer.FileSystem.ReadAllText(filePath, System.Text.Encoding.Default)
         Catch ex As Exception : MessageBox.Show(ex.Message, "エラー") : End Try
 
     End Sub
 
-    Private Sub WriteConfirmationLogAndExit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstButton.Click
+    Private Sub WriteConfirmationLogAndExit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
 
         ' The settings files are written before the log, because End below stops the process at
         ' once.
@@ -183,20 +183,20 @@ Partial Public Class MainForm
 
             Select Case ie
                 Case 1
-                    ex = ThirdTextBox.Text : b1 = SecondTextBox.Text : b2 = FirstTextBox.Text
-                    b3 = SixthTextBox.Text : b4 = FifthTextBox.Text : b5 = FourthTextBox.Text
+                    ex = Width1TextBox.Text : b1 = Height1TextBox.Text : b2 = Gap1TextBox.Text
+                    b3 = PenNumber1TextBox.Text : b4 = ColumnMargin1TextBox.Text : b5 = LineGap1TextBox.Text
                 Case 2
-                    ex = ThirteenthTextBox.Text : b1 = FourteenthTextBox.Text : b2 = FifteenthTextBox.Text
-                    b3 = SixteenthTextBox.Text : b4 = SeventeenthTextBox.Text : b5 = EighteenthTextBox.Text
+                    ex = Width2TextBox.Text : b1 = Height2TextBox.Text : b2 = Gap2TextBox.Text
+                    b3 = PenNumber2TextBox.Text : b4 = ColumnMargin2TextBox.Text : b5 = LineGap2TextBox.Text
                 Case 3
-                    ex = SeventhTextBox.Text : b1 = EighthTextBox.Text : b2 = NinthTextBox.Text
-                    b3 = TenthTextBox.Text : b4 = EleventhTextBox.Text : b5 = TwelfthTextBox.Text
+                    ex = Width3TextBox.Text : b1 = Height3TextBox.Text : b2 = Gap3TextBox.Text
+                    b3 = PenNumber3TextBox.Text : b4 = ColumnMargin3TextBox.Text : b5 = LineGap3TextBox.Text
                 Case 4
-                    ex = NineteenthTextBox.Text : b1 = TwentiethTextBox.Text : b2 = TwentyFirstTextBox.Text
-                    b3 = TwentySecondTextBox.Text : b4 = TwentyThirdTextBox.Text : b5 = PrimaryTextBox.Text
+                    ex = Width4TextBox.Text : b1 = Height4TextBox.Text : b2 = Gap4TextBox.Text
+                    b3 = PenNumber4TextBox.Text : b4 = ColumnMargin4TextBox.Text : b5 = LineGap4TextBox.Text
                 Case 5
-                    ex = ThirdTextBox2.Text : b1 = FourthTextBox2.Text : b2 = FifthTextBox2.Text
-                    b3 = SixthTextBox2.Text : b4 = SeventhTextBox2.Text : b5 = EighthTextBox2.Text
+                    ex = Width5TextBox.Text : b1 = Height5TextBox.Text : b2 = Gap5TextBox.Text
+                    b3 = PenNumber5TextBox.Text : b4 = ColumnMargin5TextBox.Text : b5 = LineGap5TextBox.Text
             End Select
 
             AppState.nx = ""
@@ -229,7 +229,7 @@ Partial Public Class MainForm
 
 #Region "表関連"
 
-    Private Sub OnLoadClipboardClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondButton.Click
+    Private Sub OnLoadClipboardClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteButton.Click
         LoadClipboardData() : End Sub
 
     Private Sub LoadClipboardData()
@@ -257,17 +257,17 @@ Partial Public Class MainForm
 
                 ' Marked as loaded before the grids are built, so the font radios act from now on.
                 AppState.LoadStatus = "読込み済み"
-                RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
-                SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
-                RecordsGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
-                SecondGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+                AlignmentGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                TableGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                AlignmentGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+                TableGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
                 ' The grids are built first, then row heights and shared column widths are
                 ' applied, because those need the filled cells.
                 InitializeLeftGrid() : InitializeRightGrid() : RefreshGridAlignment() : ApplyRowHeightsAndColumnWidths()
-                RecordsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
-                SecondGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
-                RecordsGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
-                SecondGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+                AlignmentGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                TableGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+                AlignmentGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
+                TableGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
                 MainTabControl.SelectedIndex = 0
         End Select
         AppState.nz = AppState.nz
@@ -276,63 +276,63 @@ Partial Public Class MainForm
     Private Sub InitializeLeftGrid()
 
         ' The top grid always has two rows; only the first row is shaded.
-        RecordsGrid.ColumnCount = AppState.LastColumnIndex + 1 : Dim ir, ic, ia As Integer : RecordsGrid.RowCount = 2
-        RecordsGrid.ColumnHeadersVisible = False : RecordsGrid.RowHeadersVisible = False
+        AlignmentGrid.ColumnCount = AppState.LastColumnIndex + 1 : Dim ir, ic, ia As Integer : AlignmentGrid.RowCount = 2
+        AlignmentGrid.ColumnHeadersVisible = False : AlignmentGrid.RowHeadersVisible = False
 
         Select Case AppState.TextSizeOption
             Case 8
-                RecordsGrid.Font = AppState.oy
+                AlignmentGrid.Font = AppState.oy
             Case 9
-                RecordsGrid.Font = AppState.ox
+                AlignmentGrid.Font = AppState.ox
             Case 10
-                RecordsGrid.Font = AppState.ow
+                AlignmentGrid.Font = AppState.ow
         End Select
 
         ir = 0 : ic = 0
         ' The first column is 30 wide and the next ones 60; the last column (index pr) keeps its
         ' default width until the widths are applied.
         Dim ix As Integer : For ix = 1 To AppState.LastColumnIndex
-            ir = ix - 1 : If ix = 1 Then : ic = 30 : Else : ic = 60 : End If : RecordsGrid.Columns(ir).Width = ic
+            ir = ix - 1 : If ix = 1 Then : ic = 30 : Else : ic = 60 : End If : AlignmentGrid.Columns(ir).Width = ic
         Next
 
         ia = 0 : Dim el As Integer : el = 17
         Dim iy As Integer : For iy = 1 To 2
-            ia = iy - 1 : RecordsGrid.Rows(ia).Height = el
+            ia = iy - 1 : AlignmentGrid.Rows(ia).Height = el
         Next
 
         Dim iz As Integer : For iz = 1 To AppState.LastColumnIndex + 1
-            ir = iz - 1 : RecordsGrid(ir, 0).Style.BackColor = System.Drawing.Color.MistyRose
+            ir = iz - 1 : AlignmentGrid(ir, 0).Style.BackColor = System.Drawing.Color.MistyRose
         Next
 
     End Sub
 
     Private Sub InitializeRightGrid()
 
-        SecondGrid.ColumnCount = AppState.LastColumnIndex + 1
+        TableGrid.ColumnCount = AppState.LastColumnIndex + 1
         ' One row per record, from index 0 to pq.
-        SecondGrid.RowCount = AppState.LastRowIndex + 1
+        TableGrid.RowCount = AppState.LastRowIndex + 1
 
-        SecondGrid.ColumnHeadersVisible = False
-        SecondGrid.RowHeadersVisible = False
+        TableGrid.ColumnHeadersVisible = False
+        TableGrid.RowHeadersVisible = False
 
         Select Case AppState.TextSizeOption
             Case 8
-                SecondGrid.Font = AppState.oy
+                TableGrid.Font = AppState.oy
             Case 9
-                SecondGrid.Font = AppState.ox
+                TableGrid.Font = AppState.ox
             Case 10
-                SecondGrid.Font = AppState.ow
+                TableGrid.Font = AppState.ow
         End Select
 
         Dim ir, ic As Integer : ir = 0 : ic = 0
         Dim it As Integer : For it = 1 To AppState.LastColumnIndex
             ir = it - 1 : If it = 1 Then : ic = 30 : Else : ic = 60 : End If
-            SecondGrid.Columns(ir).Width = ic
+            TableGrid.Columns(ir).Width = ic
         Next
 
         Dim ir2, el2 As Integer : ir2 = 0 : el2 = 17
         Dim iu As Integer : For iu = 1 To AppState.LastRowIndex + 1
-            ir2 = iu - 1 : SecondGrid.Rows(ir2).Height = el2
+            ir2 = iu - 1 : TableGrid.Rows(ir2).Height = el2
         Next
 
         Dim sdt As String : sdt = ""
@@ -344,10 +344,10 @@ Partial Public Class MainForm
 
             ' Column 0 holds a row number counting from 1; the data fill columns 1 to ps + 1, so
             ' ps must be less than pr.
-            bg = bg + 1 : ib = ic2 : SecondGrid.Item(0, ib).Value = bg
+            bg = bg + 1 : ib = ic2 : TableGrid.Item(0, ib).Value = bg
 
             Dim id As Integer : For id = 0 To AppState.i_
-                st = AppState.CellTexts(id, ic2) : SecondGrid.Item(id + 1, ib).Value = st : AppState.nz = AppState.nz
+                st = AppState.CellTexts(id, ic2) : TableGrid.Item(id + 1, ib).Value = st : AppState.nz = AppState.nz
             Next
 
             If ic2 >= 500 Then : AppState.nz = AppState.nz : End If
@@ -360,7 +360,7 @@ Partial Public Class MainForm
                 Case 0
                 Case Is >= 1
                     if1 = 0 : Dim it1 As Integer : For it1 = 1 To AppState.HeaderRowCount
-                        if1 = it1 - 1 : SecondGrid.Item(ir, if1).Style.BackColor = System.Drawing.Color.MistyRose
+                        if1 = it1 - 1 : TableGrid.Item(ir, if1).Style.BackColor = System.Drawing.Color.MistyRose
                     Next
             End Select
         Next
@@ -422,7 +422,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnPlotClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdButton.Click
+    Private Sub OnPlotClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrawButton.Click
         PlotDrawing() : End Sub
 
     Private Sub PlotDrawing()

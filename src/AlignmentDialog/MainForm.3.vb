@@ -345,15 +345,15 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' PlotDrawing runs only on "成功". On "失敗", focus moves to SecondButton, and any other result
+    ''' PlotDrawing runs only on "成功". On "失敗", focus moves to PasteButton, and any other result
     ''' does nothing.
     ''' </summary>
-    Private Sub HandleCompletion(ByVal sender As Object, ByVal e As System.EventArgs) Handles FourthButton.Click
+    Private Sub HandleCompletion(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteAndDrawButton.Click
 
         LoadClipboardData()
         Select Case AppState.LoadResult
             Case "失敗"
-                SecondButton.Focus()
+                PasteButton.Focus()
             Case "成功"
                 PlotDrawing()
         End Select
@@ -460,19 +460,19 @@ Partial Public Class MainForm
 
         ' The header-row choices are 0–9.
         For 番号 As Integer = 0 To 9
-            ModeComboBox.Items.Add(番号)
+            HeaderRowCountComboBox.Items.Add(番号)
         Next
-        ModeComboBox.Text = AppState.HeaderRowCount
+        HeaderRowCountComboBox.Text = AppState.HeaderRowCount
 
         AppState.StartupStatus = "起動完了"
 
         ' StartupOption 1–5 selects a radio button. Any other value halts at Stop.
         Select Case AppState.SelectedOption
-            Case 1 : NinthRadioButton.Checked = True
-            Case 2 : EighthRadioButton.Checked = True
-            Case 3 : SeventhRadioButton.Checked = True
-            Case 4 : SixthRadioButton.Checked = True
-            Case 5 : StartupRadio.Checked = True
+            Case 1 : Option1Radio.Checked = True
+            Case 2 : Option2Radio.Checked = True
+            Case 3 : Option3Radio.Checked = True
+            Case 4 : Option4Radio.Checked = True
+            Case 5 : Option5Radio.Checked = True
             Case Else : Stop
 
         End Select
@@ -487,30 +487,30 @@ Partial Public Class MainForm
         Const D行数 As Integer = 2
         Const D文字数 As Integer = 10
 
-        ' The grids always have 20 columns. RecordsGrid has 2 rows and SecondGrid has 10, and the
+        ' The grids always have 20 columns. AlignmentGrid has 2 rows and TableGrid has 10, and the
         ' first row of each shows the column numbers 1–20.
         AppState.ColumnCount = 20
         Dim WC, WL, WR As Integer
 
         WC = AppState.ColumnCount
-        RecordsGrid.ColumnCount = WC
-        SecondGrid.ColumnCount = WC
+        AlignmentGrid.ColumnCount = WC
+        TableGrid.ColumnCount = WC
 
         WL = D行数
-        RecordsGrid.RowCount = WL
+        AlignmentGrid.RowCount = WL
 
         WR = D文字数
-        SecondGrid.RowCount = WR
+        TableGrid.RowCount = WR
 
-        RecordsGrid.ColumnHeadersVisible = False
-        RecordsGrid.RowHeadersVisible = False
+        AlignmentGrid.ColumnHeadersVisible = False
+        AlignmentGrid.RowHeadersVisible = False
 
 
-        SecondGrid.ColumnHeadersVisible = False
-        SecondGrid.RowHeadersVisible = False
+        TableGrid.ColumnHeadersVisible = False
+        TableGrid.RowHeadersVisible = False
 
-        RecordsGrid.Font = AppState.GridFont
-        SecondGrid.Font = AppState.GridFont
+        AlignmentGrid.Font = AppState.GridFont
+        TableGrid.Font = AppState.GridFont
 
         Dim 列数, Y々, 行数, X々 As Integer
         Dim 列幅, 行高さ As Integer
@@ -519,30 +519,30 @@ Partial Public Class MainForm
         For Y々 = 1 To WC
             列数 = Y々 - 1
             列幅 = 60
-            RecordsGrid.Columns(列数).Width = 列幅
-            RecordsGrid(Y々 - 1, 0).Value = Y々
-            RecordsGrid(列数, 0).Style.BackColor = Color.MistyRose
-            SecondGrid.Columns(列数).Width = 列幅
-            SecondGrid(Y々 - 1, 0).Value = Y々
-            SecondGrid(列数, 0).Style.BackColor = Color.MistyRose
+            AlignmentGrid.Columns(列数).Width = 列幅
+            AlignmentGrid(Y々 - 1, 0).Value = Y々
+            AlignmentGrid(列数, 0).Style.BackColor = Color.MistyRose
+            TableGrid.Columns(列数).Width = 列幅
+            TableGrid(Y々 - 1, 0).Value = Y々
+            TableGrid(列数, 0).Style.BackColor = Color.MistyRose
         Next
         行数 = 0
         行高さ = 20
         For X々 = 1 To WL
             行数 = X々 - 1
-            RecordsGrid.Rows(行数).Height = 行高さ
+            AlignmentGrid.Rows(行数).Height = 行高さ
         Next
         For X々 = 1 To WR
             行数 = X々 - 1
-            SecondGrid.Rows(行数).Height = 行高さ
+            TableGrid.Rows(行数).Height = 行高さ
         Next
         ' This scrolls to the last column only to record the index it allows, then scrolls back to
         ' FirstColumnIndex.
-        RecordsGrid.FirstDisplayedScrollingColumnIndex = AppState.ColumnCount - 1
-        AppState.LastColumnIndex = RecordsGrid.FirstDisplayedScrollingColumnIndex
+        AlignmentGrid.FirstDisplayedScrollingColumnIndex = AppState.ColumnCount - 1
+        AppState.LastColumnIndex = AlignmentGrid.FirstDisplayedScrollingColumnIndex
         AppState.ScrollState = "移動可能"
-        RecordsGrid.FirstDisplayedScrollingColumnIndex = AppState.FirstColumnIndex
-        SecondGrid.FirstDisplayedScrollingColumnIndex = AppState.FirstColumnIndex
+        AlignmentGrid.FirstDisplayedScrollingColumnIndex = AppState.FirstColumnIndex
+        TableGrid.FirstDisplayedScrollingColumnIndex = AppState.FirstColumnIndex
 
     End Sub
 
@@ -608,16 +608,16 @@ Partial Public Class MainForm
 
         Location = New System.Drawing.Point(AppState.WindowLeft, AppState.WindowTop)
 
-        ModeComboBox.Text = AppState.HeaderRowCount
+        HeaderRowCountComboBox.Text = AppState.HeaderRowCount
         Select Case AppState.FirstAlignmentSetting
             Case "左寄せ"
-                ThirdRadioButton.Checked = True
+                FirstLeftRadio.Checked = True
                 AppState.FirstAlignment = "左寄"
             Case "中央寄"
-                SecondRadioButton.Checked = True
+                FirstCenterRadio.Checked = True
                 AppState.FirstAlignment = "中央"
             Case "右寄せ"
-                FirstRadioButton.Checked = True
+                FirstRightRadio.Checked = True
                 AppState.FirstAlignment = "右寄"
             Case Else
                 Stop
@@ -639,9 +639,9 @@ Partial Public Class MainForm
 
         Select Case AppState.FrameLineSetting
             Case "必要"
-                FifthRadioButton.Checked = True
+                FrameRequiredRadio.Checked = True
             Case "不要"
-                FourthRadioButton.Checked = True
+                FrameNotRequiredRadio.Checked = True
             Case Else
                 Stop
         End Select
@@ -649,11 +649,11 @@ Partial Public Class MainForm
         ' Only 8, 9 and 10 are accepted. Any other value halts at Stop.
         Select Case AppState.TextSizeOption
             Case 8
-                FirstLeftRadio.Checked = True
+                Size8Radio.Checked = True
             Case 9
-                FirstCenterRadio.Checked = True
+                Size9Radio.Checked = True
             Case 10
-                FirstRightRadio.Checked = True
+                Size10Radio.Checked = True
             Case Else
                 Stop
         End Select
@@ -719,40 +719,40 @@ Partial Public Class MainForm
             読込記録 = 読込記録 + 1
             Select Case 読込記録
                 Case 1
-                    ThirdTextBox.Text = 文字列1
-                    SecondTextBox.Text = 文字列2
-                    FirstTextBox.Text = 文字列3
-                    SixthTextBox.Text = 文字列4
-                    FifthTextBox.Text = 文字列5
-                    FourthTextBox.Text = 文字列6
+                    Width1TextBox.Text = 文字列1
+                    Height1TextBox.Text = 文字列2
+                    Gap1TextBox.Text = 文字列3
+                    PenNumber1TextBox.Text = 文字列4
+                    ColumnMargin1TextBox.Text = 文字列5
+                    LineGap1TextBox.Text = 文字列6
                 Case 2
-                    ThirteenthTextBox.Text = 文字列1
-                    FourteenthTextBox.Text = 文字列2
-                    FifteenthTextBox.Text = 文字列3
-                    SixteenthTextBox.Text = 文字列4
-                    SeventeenthTextBox.Text = 文字列5
-                    EighteenthTextBox.Text = 文字列6
+                    Width2TextBox.Text = 文字列1
+                    Height2TextBox.Text = 文字列2
+                    Gap2TextBox.Text = 文字列3
+                    PenNumber2TextBox.Text = 文字列4
+                    ColumnMargin2TextBox.Text = 文字列5
+                    LineGap2TextBox.Text = 文字列6
                 Case 3
-                    SeventhTextBox.Text = 文字列1
-                    EighthTextBox.Text = 文字列2
-                    NinthTextBox.Text = 文字列3
-                    TenthTextBox.Text = 文字列4
-                    EleventhTextBox.Text = 文字列5
-                    TwelfthTextBox.Text = 文字列6
+                    Width3TextBox.Text = 文字列1
+                    Height3TextBox.Text = 文字列2
+                    Gap3TextBox.Text = 文字列3
+                    PenNumber3TextBox.Text = 文字列4
+                    ColumnMargin3TextBox.Text = 文字列5
+                    LineGap3TextBox.Text = 文字列6
                 Case 4
-                    NineteenthTextBox.Text = 文字列1
-                    TwentiethTextBox.Text = 文字列2
-                    TwentyFirstTextBox.Text = 文字列3
-                    TwentySecondTextBox.Text = 文字列4
-                    TwentyThirdTextBox.Text = 文字列5
-                    PrimaryTextBox.Text = 文字列6
+                    Width4TextBox.Text = 文字列1
+                    Height4TextBox.Text = 文字列2
+                    Gap4TextBox.Text = 文字列3
+                    PenNumber4TextBox.Text = 文字列4
+                    ColumnMargin4TextBox.Text = 文字列5
+                    LineGap4TextBox.Text = 文字列6
                 Case 5
-                    ThirdTextBox2.Text = 文字列1
-                    FourthTextBox2.Text = 文字列2
-                    FifthTextBox2.Text = 文字列3
-                    SixthTextBox2.Text = 文字列4
-                    SeventhTextBox2.Text = 文字列5
-                    EighthTextBox2.Text = 文字列6
+                    Width5TextBox.Text = 文字列1
+                    Height5TextBox.Text = 文字列2
+                    Gap5TextBox.Text = 文字列3
+                    PenNumber5TextBox.Text = 文字列4
+                    ColumnMargin5TextBox.Text = 文字列5
+                    LineGap5TextBox.Text = 文字列6
                 Case Else
             End Select
         Loop

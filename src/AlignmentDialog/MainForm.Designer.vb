@@ -10,292 +10,292 @@ Partial Class MainForm
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.MainTabControl = New System.Windows.Forms.TabControl
-        Me.FirstTabPage = New System.Windows.Forms.TabPage
-        Me.CloseButton = New System.Windows.Forms.Button
-        Me.ClearButton = New System.Windows.Forms.Button
-        Me.ReloadButton = New System.Windows.Forms.Button
-        Me.FirstApplyButton = New System.Windows.Forms.Button
-        Me.FirstResetButton = New System.Windows.Forms.Button
-        Me.SecondGrid = New System.Windows.Forms.DataGridView
-        Me.FifthGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.SixthGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.SeventhGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.EighthGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.RecordsGrid = New System.Windows.Forms.DataGridView
-        Me.FirstGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.SecondGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.ThirdGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.FourthGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.SecondTabPage = New System.Windows.Forms.TabPage
-        Me.RunButton = New System.Windows.Forms.Button
+        Me.TableTabPage = New System.Windows.Forms.TabPage
+        Me.ImageButton3 = New System.Windows.Forms.Button
+        Me.ImageButton4 = New System.Windows.Forms.Button
+        Me.ImageButton2 = New System.Windows.Forms.Button
+        Me.ImageButton5 = New System.Windows.Forms.Button
+        Me.ImageButton1 = New System.Windows.Forms.Button
+        Me.TableGrid = New System.Windows.Forms.DataGridView
+        Me.TableColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TableColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TableColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TableColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AlignmentGrid = New System.Windows.Forms.DataGridView
+        Me.AlignmentColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AlignmentColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AlignmentColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AlignmentColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ConditionsTabPage = New System.Windows.Forms.TabPage
+        Me.ResetConditionsButton = New System.Windows.Forms.Button
         Me.SecondAlignGroup = New System.Windows.Forms.GroupBox
         Me.SecondLeftRadio = New System.Windows.Forms.RadioButton
         Me.SecondCenterRadio = New System.Windows.Forms.RadioButton
         Me.SecondRightRadio = New System.Windows.Forms.RadioButton
-        Me.ModeComboBox = New System.Windows.Forms.ComboBox
-        Me.FirstGroupLabel = New System.Windows.Forms.Label
-        Me.SettingLabel = New System.Windows.Forms.Label
+        Me.HeaderRowCountComboBox = New System.Windows.Forms.ComboBox
+        Me.HeaderRowUnitLabel = New System.Windows.Forms.Label
+        Me.HeaderRowCountLabel = New System.Windows.Forms.Label
+        Me.FontSizeGroup = New System.Windows.Forms.GroupBox
+        Me.Size10Radio = New System.Windows.Forms.RadioButton
+        Me.Size9Radio = New System.Windows.Forms.RadioButton
+        Me.Size8Radio = New System.Windows.Forms.RadioButton
+        Me.FrameLineGroup = New System.Windows.Forms.GroupBox
+        Me.FrameNotRequiredRadio = New System.Windows.Forms.RadioButton
+        Me.FrameRequiredRadio = New System.Windows.Forms.RadioButton
         Me.FirstAlignGroup = New System.Windows.Forms.GroupBox
         Me.FirstRightRadio = New System.Windows.Forms.RadioButton
         Me.FirstCenterRadio = New System.Windows.Forms.RadioButton
         Me.FirstLeftRadio = New System.Windows.Forms.RadioButton
-        Me.FirstGroupBox = New System.Windows.Forms.GroupBox
-        Me.FourthRadioButton = New System.Windows.Forms.RadioButton
-        Me.FifthRadioButton = New System.Windows.Forms.RadioButton
-        Me.SecondGroupBox = New System.Windows.Forms.GroupBox
-        Me.FirstRadioButton = New System.Windows.Forms.RadioButton
-        Me.SecondRadioButton = New System.Windows.Forms.RadioButton
-        Me.ThirdRadioButton = New System.Windows.Forms.RadioButton
-        Me.ThirdTabPage = New System.Windows.Forms.TabPage
-        Me.ThirdGroupBox = New System.Windows.Forms.GroupBox
-        Me.ValueLabel = New System.Windows.Forms.Label
-        Me.ThirdTextBox2 = New System.Windows.Forms.TextBox
-        Me.FourthTextBox2 = New System.Windows.Forms.TextBox
-        Me.FifthTextBox2 = New System.Windows.Forms.TextBox
-        Me.SixthTextBox2 = New System.Windows.Forms.TextBox
-        Me.SeventhTextBox2 = New System.Windows.Forms.TextBox
-        Me.EighthTextBox2 = New System.Windows.Forms.TextBox
-        Me.StartupRadio = New System.Windows.Forms.RadioButton
-        Me.NineteenthTextBox = New System.Windows.Forms.TextBox
-        Me.TwentiethTextBox = New System.Windows.Forms.TextBox
-        Me.TwentyFirstTextBox = New System.Windows.Forms.TextBox
-        Me.TwentySecondTextBox = New System.Windows.Forms.TextBox
-        Me.TwentyThirdTextBox = New System.Windows.Forms.TextBox
-        Me.PrimaryTextBox = New System.Windows.Forms.TextBox
-        Me.SeventhTextBox = New System.Windows.Forms.TextBox
-        Me.EighthTextBox = New System.Windows.Forms.TextBox
-        Me.NinthTextBox = New System.Windows.Forms.TextBox
-        Me.TenthTextBox = New System.Windows.Forms.TextBox
-        Me.EleventhTextBox = New System.Windows.Forms.TextBox
-        Me.TwelfthTextBox = New System.Windows.Forms.TextBox
-        Me.ThirteenthTextBox = New System.Windows.Forms.TextBox
-        Me.FourteenthTextBox = New System.Windows.Forms.TextBox
-        Me.FifteenthTextBox = New System.Windows.Forms.TextBox
-        Me.SixteenthTextBox = New System.Windows.Forms.TextBox
-        Me.SeventeenthTextBox = New System.Windows.Forms.TextBox
-        Me.EighteenthTextBox = New System.Windows.Forms.TextBox
-        Me.FifthLabel = New System.Windows.Forms.Label
-        Me.SixthLabel = New System.Windows.Forms.Label
-        Me.FirstLabel = New System.Windows.Forms.Label
-        Me.SecondLabel = New System.Windows.Forms.Label
-        Me.ThirdLabel = New System.Windows.Forms.Label
-        Me.FourthLabel = New System.Windows.Forms.Label
-        Me.FourthTextBox = New System.Windows.Forms.TextBox
-        Me.FifthTextBox = New System.Windows.Forms.TextBox
-        Me.SixthTextBox = New System.Windows.Forms.TextBox
-        Me.FirstTextBox = New System.Windows.Forms.TextBox
-        Me.SecondTextBox = New System.Windows.Forms.TextBox
-        Me.ThirdTextBox = New System.Windows.Forms.TextBox
-        Me.SixthRadioButton = New System.Windows.Forms.RadioButton
-        Me.SeventhRadioButton = New System.Windows.Forms.RadioButton
-        Me.EighthRadioButton = New System.Windows.Forms.RadioButton
-        Me.NinthRadioButton = New System.Windows.Forms.RadioButton
-        Me.FourthTabPage = New System.Windows.Forms.TabPage
-        Me.SecondaryTextBox = New System.Windows.Forms.TextBox
-        Me.FirstButton = New System.Windows.Forms.Button
-        Me.SecondButton = New System.Windows.Forms.Button
-        Me.ThirdButton = New System.Windows.Forms.Button
-        Me.FourthButton = New System.Windows.Forms.Button
+        Me.DrawingConditionsTabPage = New System.Windows.Forms.TabPage
+        Me.CharacterTypeGroup = New System.Windows.Forms.GroupBox
+        Me.GuideLabel = New System.Windows.Forms.Label
+        Me.Width5TextBox = New System.Windows.Forms.TextBox
+        Me.Height5TextBox = New System.Windows.Forms.TextBox
+        Me.Gap5TextBox = New System.Windows.Forms.TextBox
+        Me.PenNumber5TextBox = New System.Windows.Forms.TextBox
+        Me.ColumnMargin5TextBox = New System.Windows.Forms.TextBox
+        Me.LineGap5TextBox = New System.Windows.Forms.TextBox
+        Me.Option5Radio = New System.Windows.Forms.RadioButton
+        Me.Width4TextBox = New System.Windows.Forms.TextBox
+        Me.Height4TextBox = New System.Windows.Forms.TextBox
+        Me.Gap4TextBox = New System.Windows.Forms.TextBox
+        Me.PenNumber4TextBox = New System.Windows.Forms.TextBox
+        Me.ColumnMargin4TextBox = New System.Windows.Forms.TextBox
+        Me.LineGap4TextBox = New System.Windows.Forms.TextBox
+        Me.Width3TextBox = New System.Windows.Forms.TextBox
+        Me.Height3TextBox = New System.Windows.Forms.TextBox
+        Me.Gap3TextBox = New System.Windows.Forms.TextBox
+        Me.PenNumber3TextBox = New System.Windows.Forms.TextBox
+        Me.ColumnMargin3TextBox = New System.Windows.Forms.TextBox
+        Me.LineGap3TextBox = New System.Windows.Forms.TextBox
+        Me.Width2TextBox = New System.Windows.Forms.TextBox
+        Me.Height2TextBox = New System.Windows.Forms.TextBox
+        Me.Gap2TextBox = New System.Windows.Forms.TextBox
+        Me.PenNumber2TextBox = New System.Windows.Forms.TextBox
+        Me.ColumnMargin2TextBox = New System.Windows.Forms.TextBox
+        Me.LineGap2TextBox = New System.Windows.Forms.TextBox
+        Me.LineGapLabel = New System.Windows.Forms.Label
+        Me.ColumnMarginLabel = New System.Windows.Forms.Label
+        Me.PenNumberLabel = New System.Windows.Forms.Label
+        Me.GapLabel = New System.Windows.Forms.Label
+        Me.HeightLabel = New System.Windows.Forms.Label
+        Me.WidthLabel = New System.Windows.Forms.Label
+        Me.LineGap1TextBox = New System.Windows.Forms.TextBox
+        Me.ColumnMargin1TextBox = New System.Windows.Forms.TextBox
+        Me.PenNumber1TextBox = New System.Windows.Forms.TextBox
+        Me.Gap1TextBox = New System.Windows.Forms.TextBox
+        Me.Height1TextBox = New System.Windows.Forms.TextBox
+        Me.Width1TextBox = New System.Windows.Forms.TextBox
+        Me.Option4Radio = New System.Windows.Forms.RadioButton
+        Me.Option3Radio = New System.Windows.Forms.RadioButton
+        Me.Option2Radio = New System.Windows.Forms.RadioButton
+        Me.Option1Radio = New System.Windows.Forms.RadioButton
+        Me.CopyrightTabPage = New System.Windows.Forms.TabPage
+        Me.CopyrightTextBox = New System.Windows.Forms.TextBox
+        Me.ExitButton = New System.Windows.Forms.Button
+        Me.PasteButton = New System.Windows.Forms.Button
+        Me.DrawButton = New System.Windows.Forms.Button
+        Me.PasteAndDrawButton = New System.Windows.Forms.Button
         Me.MainTabControl.SuspendLayout()
-        Me.FirstTabPage.SuspendLayout()
-        CType(Me.SecondGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.RecordsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SecondTabPage.SuspendLayout()
+        Me.TableTabPage.SuspendLayout()
+        CType(Me.TableGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AlignmentGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ConditionsTabPage.SuspendLayout()
         Me.SecondAlignGroup.SuspendLayout()
+        Me.FontSizeGroup.SuspendLayout()
+        Me.FrameLineGroup.SuspendLayout()
         Me.FirstAlignGroup.SuspendLayout()
-        Me.FirstGroupBox.SuspendLayout()
-        Me.SecondGroupBox.SuspendLayout()
-        Me.ThirdTabPage.SuspendLayout()
-        Me.ThirdGroupBox.SuspendLayout()
-        Me.FourthTabPage.SuspendLayout()
+        Me.DrawingConditionsTabPage.SuspendLayout()
+        Me.CharacterTypeGroup.SuspendLayout()
+        Me.CopyrightTabPage.SuspendLayout()
         Me.SuspendLayout()
         '
         'MainTabControl
         '
-        Me.MainTabControl.Controls.Add(Me.FirstTabPage)
-        Me.MainTabControl.Controls.Add(Me.SecondTabPage)
-        Me.MainTabControl.Controls.Add(Me.ThirdTabPage)
-        Me.MainTabControl.Controls.Add(Me.FourthTabPage)
+        Me.MainTabControl.Controls.Add(Me.TableTabPage)
+        Me.MainTabControl.Controls.Add(Me.ConditionsTabPage)
+        Me.MainTabControl.Controls.Add(Me.DrawingConditionsTabPage)
+        Me.MainTabControl.Controls.Add(Me.CopyrightTabPage)
         Me.MainTabControl.Location = New System.Drawing.Point(12, 12)
         Me.MainTabControl.Name = "TabControl1"
         Me.MainTabControl.SelectedIndex = 0
         Me.MainTabControl.Size = New System.Drawing.Size(383, 212)
         Me.MainTabControl.TabIndex = 0
         '
-        'FirstTabPage
+        'TableTabPage
         '
-        Me.FirstTabPage.Controls.Add(Me.CloseButton)
-        Me.FirstTabPage.Controls.Add(Me.ClearButton)
-        Me.FirstTabPage.Controls.Add(Me.ReloadButton)
-        Me.FirstTabPage.Controls.Add(Me.FirstApplyButton)
-        Me.FirstTabPage.Controls.Add(Me.FirstResetButton)
-        Me.FirstTabPage.Controls.Add(Me.SecondGrid)
-        Me.FirstTabPage.Controls.Add(Me.RecordsGrid)
-        Me.FirstTabPage.Location = New System.Drawing.Point(4, 22)
-        Me.FirstTabPage.Name = "TabPage1"
-        Me.FirstTabPage.Padding = New System.Windows.Forms.Padding(3)
-        Me.FirstTabPage.Size = New System.Drawing.Size(375, 186)
-        Me.FirstTabPage.TabIndex = 0
-        Me.FirstTabPage.Text = "貼り付け用の表"
-        Me.FirstTabPage.UseVisualStyleBackColor = True
+        Me.TableTabPage.Controls.Add(Me.ImageButton3)
+        Me.TableTabPage.Controls.Add(Me.ImageButton4)
+        Me.TableTabPage.Controls.Add(Me.ImageButton2)
+        Me.TableTabPage.Controls.Add(Me.ImageButton5)
+        Me.TableTabPage.Controls.Add(Me.ImageButton1)
+        Me.TableTabPage.Controls.Add(Me.TableGrid)
+        Me.TableTabPage.Controls.Add(Me.AlignmentGrid)
+        Me.TableTabPage.Location = New System.Drawing.Point(4, 22)
+        Me.TableTabPage.Name = "TabPage1"
+        Me.TableTabPage.Padding = New System.Windows.Forms.Padding(3)
+        Me.TableTabPage.Size = New System.Drawing.Size(375, 186)
+        Me.TableTabPage.TabIndex = 0
+        Me.TableTabPage.Text = "貼り付け用の表"
+        Me.TableTabPage.UseVisualStyleBackColor = True
         '
-        'CloseButton
+        'ImageButton3
         '
-        Me.CloseButton.Image = CType(resources.GetObject("Button10.Image"), System.Drawing.Image)
-        Me.CloseButton.Location = New System.Drawing.Point(172, 53)
-        Me.CloseButton.Name = "Button10"
-        Me.CloseButton.Size = New System.Drawing.Size(30, 22)
-        Me.CloseButton.TabIndex = 9
-        Me.CloseButton.UseVisualStyleBackColor = True
+        Me.ImageButton3.Image = CType(resources.GetObject("Button10.Image"), System.Drawing.Image)
+        Me.ImageButton3.Location = New System.Drawing.Point(172, 53)
+        Me.ImageButton3.Name = "Button10"
+        Me.ImageButton3.Size = New System.Drawing.Size(30, 22)
+        Me.ImageButton3.TabIndex = 9
+        Me.ImageButton3.UseVisualStyleBackColor = True
         '
-        'ClearButton
+        'ImageButton4
         '
-        Me.ClearButton.Image = CType(resources.GetObject("Button9.Image"), System.Drawing.Image)
-        Me.ClearButton.Location = New System.Drawing.Point(244, 53)
-        Me.ClearButton.Name = "Button9"
-        Me.ClearButton.Size = New System.Drawing.Size(46, 22)
-        Me.ClearButton.TabIndex = 8
-        Me.ClearButton.UseVisualStyleBackColor = True
+        Me.ImageButton4.Image = CType(resources.GetObject("Button9.Image"), System.Drawing.Image)
+        Me.ImageButton4.Location = New System.Drawing.Point(244, 53)
+        Me.ImageButton4.Name = "Button9"
+        Me.ImageButton4.Size = New System.Drawing.Size(46, 22)
+        Me.ImageButton4.TabIndex = 8
+        Me.ImageButton4.UseVisualStyleBackColor = True
         '
-        'ReloadButton
+        'ImageButton2
         '
-        Me.ReloadButton.Image = CType(resources.GetObject("Button8.Image"), System.Drawing.Image)
-        Me.ReloadButton.Location = New System.Drawing.Point(85, 53)
-        Me.ReloadButton.Name = "Button8"
-        Me.ReloadButton.Size = New System.Drawing.Size(46, 22)
-        Me.ReloadButton.TabIndex = 7
-        Me.ReloadButton.UseVisualStyleBackColor = True
+        Me.ImageButton2.Image = CType(resources.GetObject("Button8.Image"), System.Drawing.Image)
+        Me.ImageButton2.Location = New System.Drawing.Point(85, 53)
+        Me.ImageButton2.Name = "Button8"
+        Me.ImageButton2.Size = New System.Drawing.Size(46, 22)
+        Me.ImageButton2.TabIndex = 7
+        Me.ImageButton2.UseVisualStyleBackColor = True
         '
-        'FirstApplyButton
+        'ImageButton5
         '
-        Me.FirstApplyButton.BackgroundImage = CType(resources.GetObject("Button7.BackgroundImage"), System.Drawing.Image)
-        Me.FirstApplyButton.Image = CType(resources.GetObject("Button7.Image"), System.Drawing.Image)
-        Me.FirstApplyButton.Location = New System.Drawing.Point(300, 53)
-        Me.FirstApplyButton.Name = "Button7"
-        Me.FirstApplyButton.Size = New System.Drawing.Size(67, 22)
-        Me.FirstApplyButton.TabIndex = 6
-        Me.FirstApplyButton.UseVisualStyleBackColor = True
+        Me.ImageButton5.BackgroundImage = CType(resources.GetObject("Button7.BackgroundImage"), System.Drawing.Image)
+        Me.ImageButton5.Image = CType(resources.GetObject("Button7.Image"), System.Drawing.Image)
+        Me.ImageButton5.Location = New System.Drawing.Point(300, 53)
+        Me.ImageButton5.Name = "Button7"
+        Me.ImageButton5.Size = New System.Drawing.Size(67, 22)
+        Me.ImageButton5.TabIndex = 6
+        Me.ImageButton5.UseVisualStyleBackColor = True
         '
-        'FirstResetButton
+        'ImageButton1
         '
-        Me.FirstResetButton.BackgroundImage = CType(resources.GetObject("Button6.BackgroundImage"), System.Drawing.Image)
-        Me.FirstResetButton.Image = CType(resources.GetObject("Button6.Image"), System.Drawing.Image)
-        Me.FirstResetButton.Location = New System.Drawing.Point(6, 53)
-        Me.FirstResetButton.Name = "Button6"
-        Me.FirstResetButton.Size = New System.Drawing.Size(67, 22)
-        Me.FirstResetButton.TabIndex = 5
-        Me.FirstResetButton.UseVisualStyleBackColor = True
+        Me.ImageButton1.BackgroundImage = CType(resources.GetObject("Button6.BackgroundImage"), System.Drawing.Image)
+        Me.ImageButton1.Image = CType(resources.GetObject("Button6.Image"), System.Drawing.Image)
+        Me.ImageButton1.Location = New System.Drawing.Point(6, 53)
+        Me.ImageButton1.Name = "Button6"
+        Me.ImageButton1.Size = New System.Drawing.Size(67, 22)
+        Me.ImageButton1.TabIndex = 5
+        Me.ImageButton1.UseVisualStyleBackColor = True
         '
-        'SecondGrid
+        'TableGrid
         '
-        Me.SecondGrid.AllowUserToAddRows = False
-        Me.SecondGrid.AllowUserToResizeColumns = False
-        Me.SecondGrid.AllowUserToResizeRows = False
-        Me.SecondGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SecondGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.FifthGridColumn, Me.SixthGridColumn, Me.SeventhGridColumn, Me.EighthGridColumn})
-        Me.SecondGrid.Location = New System.Drawing.Point(6, 79)
-        Me.SecondGrid.MultiSelect = False
-        Me.SecondGrid.Name = "DataGridView2"
-        Me.SecondGrid.ReadOnly = True
-        Me.SecondGrid.RowTemplate.Height = 21
-        Me.SecondGrid.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.SecondGrid.Size = New System.Drawing.Size(363, 104)
-        Me.SecondGrid.TabIndex = 1
+        Me.TableGrid.AllowUserToAddRows = False
+        Me.TableGrid.AllowUserToResizeColumns = False
+        Me.TableGrid.AllowUserToResizeRows = False
+        Me.TableGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.TableGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TableColumn1, Me.TableColumn2, Me.TableColumn3, Me.TableColumn4})
+        Me.TableGrid.Location = New System.Drawing.Point(6, 79)
+        Me.TableGrid.MultiSelect = False
+        Me.TableGrid.Name = "DataGridView2"
+        Me.TableGrid.ReadOnly = True
+        Me.TableGrid.RowTemplate.Height = 21
+        Me.TableGrid.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TableGrid.Size = New System.Drawing.Size(363, 104)
+        Me.TableGrid.TabIndex = 1
         '
-        'FifthGridColumn
+        'TableColumn1
         '
-        Me.FifthGridColumn.HeaderText = "Column5"
-        Me.FifthGridColumn.Name = "Column5"
-        Me.FifthGridColumn.ReadOnly = True
-        Me.FifthGridColumn.Width = 80
+        Me.TableColumn1.HeaderText = "Column5"
+        Me.TableColumn1.Name = "Column5"
+        Me.TableColumn1.ReadOnly = True
+        Me.TableColumn1.Width = 80
         '
-        'SixthGridColumn
+        'TableColumn2
         '
-        Me.SixthGridColumn.HeaderText = "Column6"
-        Me.SixthGridColumn.Name = "Column6"
-        Me.SixthGridColumn.ReadOnly = True
-        Me.SixthGridColumn.Width = 80
+        Me.TableColumn2.HeaderText = "Column6"
+        Me.TableColumn2.Name = "Column6"
+        Me.TableColumn2.ReadOnly = True
+        Me.TableColumn2.Width = 80
         '
-        'SeventhGridColumn
+        'TableColumn3
         '
-        Me.SeventhGridColumn.HeaderText = "Column7"
-        Me.SeventhGridColumn.Name = "Column7"
-        Me.SeventhGridColumn.ReadOnly = True
-        Me.SeventhGridColumn.Width = 80
+        Me.TableColumn3.HeaderText = "Column7"
+        Me.TableColumn3.Name = "Column7"
+        Me.TableColumn3.ReadOnly = True
+        Me.TableColumn3.Width = 80
         '
-        'EighthGridColumn
+        'TableColumn4
         '
-        Me.EighthGridColumn.HeaderText = "Column8"
-        Me.EighthGridColumn.Name = "Column8"
-        Me.EighthGridColumn.ReadOnly = True
-        Me.EighthGridColumn.Width = 80
+        Me.TableColumn4.HeaderText = "Column8"
+        Me.TableColumn4.Name = "Column8"
+        Me.TableColumn4.ReadOnly = True
+        Me.TableColumn4.Width = 80
         '
-        'RecordsGrid
+        'AlignmentGrid
         '
-        Me.RecordsGrid.AllowUserToAddRows = False
-        Me.RecordsGrid.AllowUserToResizeColumns = False
-        Me.RecordsGrid.AllowUserToResizeRows = False
-        Me.RecordsGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.RecordsGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.FirstGridColumn, Me.SecondGridColumn, Me.ThirdGridColumn, Me.FourthGridColumn})
-        Me.RecordsGrid.Location = New System.Drawing.Point(6, 6)
-        Me.RecordsGrid.MultiSelect = False
-        Me.RecordsGrid.Name = "DataGridView1"
-        Me.RecordsGrid.ReadOnly = True
-        Me.RecordsGrid.RowTemplate.Height = 21
-        Me.RecordsGrid.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.RecordsGrid.Size = New System.Drawing.Size(363, 44)
-        Me.RecordsGrid.TabIndex = 0
+        Me.AlignmentGrid.AllowUserToAddRows = False
+        Me.AlignmentGrid.AllowUserToResizeColumns = False
+        Me.AlignmentGrid.AllowUserToResizeRows = False
+        Me.AlignmentGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.AlignmentGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AlignmentColumn1, Me.AlignmentColumn2, Me.AlignmentColumn3, Me.AlignmentColumn4})
+        Me.AlignmentGrid.Location = New System.Drawing.Point(6, 6)
+        Me.AlignmentGrid.MultiSelect = False
+        Me.AlignmentGrid.Name = "DataGridView1"
+        Me.AlignmentGrid.ReadOnly = True
+        Me.AlignmentGrid.RowTemplate.Height = 21
+        Me.AlignmentGrid.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.AlignmentGrid.Size = New System.Drawing.Size(363, 44)
+        Me.AlignmentGrid.TabIndex = 0
         '
-        'FirstGridColumn
+        'AlignmentColumn1
         '
-        Me.FirstGridColumn.HeaderText = "Column1"
-        Me.FirstGridColumn.Name = "Column1"
-        Me.FirstGridColumn.ReadOnly = True
+        Me.AlignmentColumn1.HeaderText = "Column1"
+        Me.AlignmentColumn1.Name = "Column1"
+        Me.AlignmentColumn1.ReadOnly = True
         '
-        'SecondGridColumn
+        'AlignmentColumn2
         '
-        Me.SecondGridColumn.HeaderText = "Column2"
-        Me.SecondGridColumn.Name = "Column2"
-        Me.SecondGridColumn.ReadOnly = True
+        Me.AlignmentColumn2.HeaderText = "Column2"
+        Me.AlignmentColumn2.Name = "Column2"
+        Me.AlignmentColumn2.ReadOnly = True
         '
-        'ThirdGridColumn
+        'AlignmentColumn3
         '
-        Me.ThirdGridColumn.HeaderText = "Column3"
-        Me.ThirdGridColumn.Name = "Column3"
-        Me.ThirdGridColumn.ReadOnly = True
+        Me.AlignmentColumn3.HeaderText = "Column3"
+        Me.AlignmentColumn3.Name = "Column3"
+        Me.AlignmentColumn3.ReadOnly = True
         '
-        'FourthGridColumn
+        'AlignmentColumn4
         '
-        Me.FourthGridColumn.HeaderText = "Column4"
-        Me.FourthGridColumn.Name = "Column4"
-        Me.FourthGridColumn.ReadOnly = True
+        Me.AlignmentColumn4.HeaderText = "Column4"
+        Me.AlignmentColumn4.Name = "Column4"
+        Me.AlignmentColumn4.ReadOnly = True
         '
-        'SecondTabPage
+        'ConditionsTabPage
         '
-        Me.SecondTabPage.Controls.Add(Me.RunButton)
-        Me.SecondTabPage.Controls.Add(Me.SecondAlignGroup)
-        Me.SecondTabPage.Controls.Add(Me.ModeComboBox)
-        Me.SecondTabPage.Controls.Add(Me.FirstGroupLabel)
-        Me.SecondTabPage.Controls.Add(Me.SettingLabel)
-        Me.SecondTabPage.Controls.Add(Me.FirstAlignGroup)
-        Me.SecondTabPage.Controls.Add(Me.FirstGroupBox)
-        Me.SecondTabPage.Controls.Add(Me.SecondGroupBox)
-        Me.SecondTabPage.Location = New System.Drawing.Point(4, 22)
-        Me.SecondTabPage.Name = "TabPage2"
-        Me.SecondTabPage.Padding = New System.Windows.Forms.Padding(3)
-        Me.SecondTabPage.Size = New System.Drawing.Size(375, 186)
-        Me.SecondTabPage.TabIndex = 1
-        Me.SecondTabPage.Text = "諸条件"
-        Me.SecondTabPage.UseVisualStyleBackColor = True
+        Me.ConditionsTabPage.Controls.Add(Me.ResetConditionsButton)
+        Me.ConditionsTabPage.Controls.Add(Me.SecondAlignGroup)
+        Me.ConditionsTabPage.Controls.Add(Me.HeaderRowCountComboBox)
+        Me.ConditionsTabPage.Controls.Add(Me.HeaderRowUnitLabel)
+        Me.ConditionsTabPage.Controls.Add(Me.HeaderRowCountLabel)
+        Me.ConditionsTabPage.Controls.Add(Me.FontSizeGroup)
+        Me.ConditionsTabPage.Controls.Add(Me.FrameLineGroup)
+        Me.ConditionsTabPage.Controls.Add(Me.FirstAlignGroup)
+        Me.ConditionsTabPage.Location = New System.Drawing.Point(4, 22)
+        Me.ConditionsTabPage.Name = "TabPage2"
+        Me.ConditionsTabPage.Padding = New System.Windows.Forms.Padding(3)
+        Me.ConditionsTabPage.Size = New System.Drawing.Size(375, 186)
+        Me.ConditionsTabPage.TabIndex = 1
+        Me.ConditionsTabPage.Text = "諸条件"
+        Me.ConditionsTabPage.UseVisualStyleBackColor = True
         '
-        'RunButton
+        'ResetConditionsButton
         '
-        Me.RunButton.Location = New System.Drawing.Point(244, 147)
-        Me.RunButton.Name = "Button5"
-        Me.RunButton.Size = New System.Drawing.Size(125, 31)
-        Me.RunButton.TabIndex = 9
-        Me.RunButton.Text = "作図条件の初期化"
-        Me.RunButton.UseVisualStyleBackColor = True
+        Me.ResetConditionsButton.Location = New System.Drawing.Point(244, 147)
+        Me.ResetConditionsButton.Name = "Button5"
+        Me.ResetConditionsButton.Size = New System.Drawing.Size(125, 31)
+        Me.ResetConditionsButton.TabIndex = 9
+        Me.ResetConditionsButton.Text = "作図条件の初期化"
+        Me.ResetConditionsButton.UseVisualStyleBackColor = True
         '
         'SecondAlignGroup
         '
@@ -343,667 +343,667 @@ Partial Class MainForm
         Me.SecondRightRadio.Text = "右寄せ"
         Me.SecondRightRadio.UseVisualStyleBackColor = True
         '
-        'ModeComboBox
+        'HeaderRowCountComboBox
         '
-        Me.ModeComboBox.FormattingEnabled = True
-        Me.ModeComboBox.Location = New System.Drawing.Point(76, 9)
-        Me.ModeComboBox.Name = "ComboBox1"
-        Me.ModeComboBox.Size = New System.Drawing.Size(36, 20)
-        Me.ModeComboBox.TabIndex = 7
+        Me.HeaderRowCountComboBox.FormattingEnabled = True
+        Me.HeaderRowCountComboBox.Location = New System.Drawing.Point(76, 9)
+        Me.HeaderRowCountComboBox.Name = "ComboBox1"
+        Me.HeaderRowCountComboBox.Size = New System.Drawing.Size(36, 20)
+        Me.HeaderRowCountComboBox.TabIndex = 7
         '
-        'FirstGroupLabel
+        'HeaderRowUnitLabel
         '
-        Me.FirstGroupLabel.Location = New System.Drawing.Point(117, 9)
-        Me.FirstGroupLabel.Name = "Label8"
-        Me.FirstGroupLabel.Size = New System.Drawing.Size(22, 23)
-        Me.FirstGroupLabel.TabIndex = 6
-        Me.FirstGroupLabel.Text = "行"
-        Me.FirstGroupLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.HeaderRowUnitLabel.Location = New System.Drawing.Point(117, 9)
+        Me.HeaderRowUnitLabel.Name = "Label8"
+        Me.HeaderRowUnitLabel.Size = New System.Drawing.Size(22, 23)
+        Me.HeaderRowUnitLabel.TabIndex = 6
+        Me.HeaderRowUnitLabel.Text = "行"
+        Me.HeaderRowUnitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'SettingLabel
+        'HeaderRowCountLabel
         '
-        Me.SettingLabel.Location = New System.Drawing.Point(7, 6)
-        Me.SettingLabel.Name = "Label1"
-        Me.SettingLabel.Size = New System.Drawing.Size(71, 23)
-        Me.SettingLabel.TabIndex = 4
-        Me.SettingLabel.Text = "ﾀｲﾄﾙ行数："
-        Me.SettingLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.HeaderRowCountLabel.Location = New System.Drawing.Point(7, 6)
+        Me.HeaderRowCountLabel.Name = "Label1"
+        Me.HeaderRowCountLabel.Size = New System.Drawing.Size(71, 23)
+        Me.HeaderRowCountLabel.TabIndex = 4
+        Me.HeaderRowCountLabel.Text = "ﾀｲﾄﾙ行数："
+        Me.HeaderRowCountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'FontSizeGroup
+        '
+        Me.FontSizeGroup.Controls.Add(Me.Size10Radio)
+        Me.FontSizeGroup.Controls.Add(Me.Size9Radio)
+        Me.FontSizeGroup.Controls.Add(Me.Size8Radio)
+        Me.FontSizeGroup.Location = New System.Drawing.Point(150, 35)
+        Me.FontSizeGroup.Name = "GroupBox5"
+        Me.FontSizeGroup.Size = New System.Drawing.Size(105, 82)
+        Me.FontSizeGroup.TabIndex = 3
+        Me.FontSizeGroup.TabStop = False
+        Me.FontSizeGroup.Text = "表の文字ｻｲｽﾞ"
+        '
+        'Size10Radio
+        '
+        Me.Size10Radio.AutoSize = True
+        Me.Size10Radio.Location = New System.Drawing.Point(6, 60)
+        Me.Size10Radio.Name = "RadioButton14"
+        Me.Size10Radio.Size = New System.Drawing.Size(66, 16)
+        Me.Size10Radio.TabIndex = 2
+        Me.Size10Radio.TabStop = True
+        Me.Size10Radio.Text = "10ﾎﾟｲﾝﾄ"
+        Me.Size10Radio.UseVisualStyleBackColor = True
+        '
+        'Size9Radio
+        '
+        Me.Size9Radio.AutoSize = True
+        Me.Size9Radio.Location = New System.Drawing.Point(6, 40)
+        Me.Size9Radio.Name = "RadioButton13"
+        Me.Size9Radio.Size = New System.Drawing.Size(60, 16)
+        Me.Size9Radio.TabIndex = 1
+        Me.Size9Radio.TabStop = True
+        Me.Size9Radio.Text = "9ﾎﾟｲﾝﾄ"
+        Me.Size9Radio.UseVisualStyleBackColor = True
+        '
+        'Size8Radio
+        '
+        Me.Size8Radio.AutoSize = True
+        Me.Size8Radio.Location = New System.Drawing.Point(6, 18)
+        Me.Size8Radio.Name = "RadioButton12"
+        Me.Size8Radio.Size = New System.Drawing.Size(60, 16)
+        Me.Size8Radio.TabIndex = 0
+        Me.Size8Radio.TabStop = True
+        Me.Size8Radio.Text = "8ﾎﾟｲﾝﾄ"
+        Me.Size8Radio.UseVisualStyleBackColor = True
+        '
+        'FrameLineGroup
+        '
+        Me.FrameLineGroup.Controls.Add(Me.FrameNotRequiredRadio)
+        Me.FrameLineGroup.Controls.Add(Me.FrameRequiredRadio)
+        Me.FrameLineGroup.Location = New System.Drawing.Point(266, 35)
+        Me.FrameLineGroup.Name = "GroupBox3"
+        Me.FrameLineGroup.Size = New System.Drawing.Size(60, 66)
+        Me.FrameLineGroup.TabIndex = 2
+        Me.FrameLineGroup.TabStop = False
+        Me.FrameLineGroup.Text = "枠線"
+        '
+        'FrameNotRequiredRadio
+        '
+        Me.FrameNotRequiredRadio.AutoSize = True
+        Me.FrameNotRequiredRadio.Location = New System.Drawing.Point(6, 38)
+        Me.FrameNotRequiredRadio.Name = "RadioButton7"
+        Me.FrameNotRequiredRadio.Size = New System.Drawing.Size(47, 16)
+        Me.FrameNotRequiredRadio.TabIndex = 1
+        Me.FrameNotRequiredRadio.TabStop = True
+        Me.FrameNotRequiredRadio.Text = "不要"
+        Me.FrameNotRequiredRadio.UseVisualStyleBackColor = True
+        '
+        'FrameRequiredRadio
+        '
+        Me.FrameRequiredRadio.AutoSize = True
+        Me.FrameRequiredRadio.Location = New System.Drawing.Point(6, 16)
+        Me.FrameRequiredRadio.Name = "RadioButton6"
+        Me.FrameRequiredRadio.Size = New System.Drawing.Size(47, 16)
+        Me.FrameRequiredRadio.TabIndex = 0
+        Me.FrameRequiredRadio.TabStop = True
+        Me.FrameRequiredRadio.Text = "必要"
+        Me.FrameRequiredRadio.UseVisualStyleBackColor = True
         '
         'FirstAlignGroup
         '
+        Me.FirstAlignGroup.BackColor = System.Drawing.Color.MistyRose
         Me.FirstAlignGroup.Controls.Add(Me.FirstRightRadio)
         Me.FirstAlignGroup.Controls.Add(Me.FirstCenterRadio)
         Me.FirstAlignGroup.Controls.Add(Me.FirstLeftRadio)
-        Me.FirstAlignGroup.Location = New System.Drawing.Point(150, 35)
-        Me.FirstAlignGroup.Name = "GroupBox5"
-        Me.FirstAlignGroup.Size = New System.Drawing.Size(105, 82)
-        Me.FirstAlignGroup.TabIndex = 3
+        Me.FirstAlignGroup.Location = New System.Drawing.Point(14, 35)
+        Me.FirstAlignGroup.Name = "GroupBox1"
+        Me.FirstAlignGroup.Size = New System.Drawing.Size(125, 68)
+        Me.FirstAlignGroup.TabIndex = 0
         Me.FirstAlignGroup.TabStop = False
-        Me.FirstAlignGroup.Text = "表の文字ｻｲｽﾞ"
+        Me.FirstAlignGroup.Text = "ﾀｲﾄﾙ行文字位置"
         '
         'FirstRightRadio
         '
         Me.FirstRightRadio.AutoSize = True
-        Me.FirstRightRadio.Location = New System.Drawing.Point(6, 60)
-        Me.FirstRightRadio.Name = "RadioButton14"
-        Me.FirstRightRadio.Size = New System.Drawing.Size(66, 16)
+        Me.FirstRightRadio.Location = New System.Drawing.Point(6, 48)
+        Me.FirstRightRadio.Name = "RadioButton3"
+        Me.FirstRightRadio.Size = New System.Drawing.Size(57, 16)
         Me.FirstRightRadio.TabIndex = 2
         Me.FirstRightRadio.TabStop = True
-        Me.FirstRightRadio.Text = "10ﾎﾟｲﾝﾄ"
+        Me.FirstRightRadio.Text = "右寄せ"
         Me.FirstRightRadio.UseVisualStyleBackColor = True
         '
         'FirstCenterRadio
         '
         Me.FirstCenterRadio.AutoSize = True
-        Me.FirstCenterRadio.Location = New System.Drawing.Point(6, 40)
-        Me.FirstCenterRadio.Name = "RadioButton13"
-        Me.FirstCenterRadio.Size = New System.Drawing.Size(60, 16)
+        Me.FirstCenterRadio.Location = New System.Drawing.Point(6, 32)
+        Me.FirstCenterRadio.Name = "RadioButton2"
+        Me.FirstCenterRadio.Size = New System.Drawing.Size(69, 16)
         Me.FirstCenterRadio.TabIndex = 1
         Me.FirstCenterRadio.TabStop = True
-        Me.FirstCenterRadio.Text = "9ﾎﾟｲﾝﾄ"
+        Me.FirstCenterRadio.Text = "中央寄せ"
         Me.FirstCenterRadio.UseVisualStyleBackColor = True
         '
         'FirstLeftRadio
         '
         Me.FirstLeftRadio.AutoSize = True
-        Me.FirstLeftRadio.Location = New System.Drawing.Point(6, 18)
-        Me.FirstLeftRadio.Name = "RadioButton12"
-        Me.FirstLeftRadio.Size = New System.Drawing.Size(60, 16)
+        Me.FirstLeftRadio.Location = New System.Drawing.Point(6, 16)
+        Me.FirstLeftRadio.Name = "RadioButton1"
+        Me.FirstLeftRadio.Size = New System.Drawing.Size(57, 16)
         Me.FirstLeftRadio.TabIndex = 0
         Me.FirstLeftRadio.TabStop = True
-        Me.FirstLeftRadio.Text = "8ﾎﾟｲﾝﾄ"
+        Me.FirstLeftRadio.Text = "左寄せ"
         Me.FirstLeftRadio.UseVisualStyleBackColor = True
         '
-        'FirstGroupBox
-        '
-        Me.FirstGroupBox.Controls.Add(Me.FourthRadioButton)
-        Me.FirstGroupBox.Controls.Add(Me.FifthRadioButton)
-        Me.FirstGroupBox.Location = New System.Drawing.Point(266, 35)
-        Me.FirstGroupBox.Name = "GroupBox3"
-        Me.FirstGroupBox.Size = New System.Drawing.Size(60, 66)
-        Me.FirstGroupBox.TabIndex = 2
-        Me.FirstGroupBox.TabStop = False
-        Me.FirstGroupBox.Text = "枠線"
-        '
-        'FourthRadioButton
-        '
-        Me.FourthRadioButton.AutoSize = True
-        Me.FourthRadioButton.Location = New System.Drawing.Point(6, 38)
-        Me.FourthRadioButton.Name = "RadioButton7"
-        Me.FourthRadioButton.Size = New System.Drawing.Size(47, 16)
-        Me.FourthRadioButton.TabIndex = 1
-        Me.FourthRadioButton.TabStop = True
-        Me.FourthRadioButton.Text = "不要"
-        Me.FourthRadioButton.UseVisualStyleBackColor = True
-        '
-        'FifthRadioButton
-        '
-        Me.FifthRadioButton.AutoSize = True
-        Me.FifthRadioButton.Location = New System.Drawing.Point(6, 16)
-        Me.FifthRadioButton.Name = "RadioButton6"
-        Me.FifthRadioButton.Size = New System.Drawing.Size(47, 16)
-        Me.FifthRadioButton.TabIndex = 0
-        Me.FifthRadioButton.TabStop = True
-        Me.FifthRadioButton.Text = "必要"
-        Me.FifthRadioButton.UseVisualStyleBackColor = True
-        '
-        'SecondGroupBox
-        '
-        Me.SecondGroupBox.BackColor = System.Drawing.Color.MistyRose
-        Me.SecondGroupBox.Controls.Add(Me.FirstRadioButton)
-        Me.SecondGroupBox.Controls.Add(Me.SecondRadioButton)
-        Me.SecondGroupBox.Controls.Add(Me.ThirdRadioButton)
-        Me.SecondGroupBox.Location = New System.Drawing.Point(14, 35)
-        Me.SecondGroupBox.Name = "GroupBox1"
-        Me.SecondGroupBox.Size = New System.Drawing.Size(125, 68)
-        Me.SecondGroupBox.TabIndex = 0
-        Me.SecondGroupBox.TabStop = False
-        Me.SecondGroupBox.Text = "ﾀｲﾄﾙ行文字位置"
-        '
-        'FirstRadioButton
-        '
-        Me.FirstRadioButton.AutoSize = True
-        Me.FirstRadioButton.Location = New System.Drawing.Point(6, 48)
-        Me.FirstRadioButton.Name = "RadioButton3"
-        Me.FirstRadioButton.Size = New System.Drawing.Size(57, 16)
-        Me.FirstRadioButton.TabIndex = 2
-        Me.FirstRadioButton.TabStop = True
-        Me.FirstRadioButton.Text = "右寄せ"
-        Me.FirstRadioButton.UseVisualStyleBackColor = True
-        '
-        'SecondRadioButton
-        '
-        Me.SecondRadioButton.AutoSize = True
-        Me.SecondRadioButton.Location = New System.Drawing.Point(6, 32)
-        Me.SecondRadioButton.Name = "RadioButton2"
-        Me.SecondRadioButton.Size = New System.Drawing.Size(69, 16)
-        Me.SecondRadioButton.TabIndex = 1
-        Me.SecondRadioButton.TabStop = True
-        Me.SecondRadioButton.Text = "中央寄せ"
-        Me.SecondRadioButton.UseVisualStyleBackColor = True
-        '
-        'ThirdRadioButton
-        '
-        Me.ThirdRadioButton.AutoSize = True
-        Me.ThirdRadioButton.Location = New System.Drawing.Point(6, 16)
-        Me.ThirdRadioButton.Name = "RadioButton1"
-        Me.ThirdRadioButton.Size = New System.Drawing.Size(57, 16)
-        Me.ThirdRadioButton.TabIndex = 0
-        Me.ThirdRadioButton.TabStop = True
-        Me.ThirdRadioButton.Text = "左寄せ"
-        Me.ThirdRadioButton.UseVisualStyleBackColor = True
-        '
-        'ThirdTabPage
-        '
-        Me.ThirdTabPage.Controls.Add(Me.ThirdGroupBox)
-        Me.ThirdTabPage.Location = New System.Drawing.Point(4, 22)
-        Me.ThirdTabPage.Name = "TabPage3"
-        Me.ThirdTabPage.Size = New System.Drawing.Size(375, 186)
-        Me.ThirdTabPage.TabIndex = 2
-        Me.ThirdTabPage.Text = "作図条件"
-        Me.ThirdTabPage.UseVisualStyleBackColor = True
-        '
-        'ThirdGroupBox
-        '
-        Me.ThirdGroupBox.Controls.Add(Me.ValueLabel)
-        Me.ThirdGroupBox.Controls.Add(Me.ThirdTextBox2)
-        Me.ThirdGroupBox.Controls.Add(Me.FourthTextBox2)
-        Me.ThirdGroupBox.Controls.Add(Me.FifthTextBox2)
-        Me.ThirdGroupBox.Controls.Add(Me.SixthTextBox2)
-        Me.ThirdGroupBox.Controls.Add(Me.SeventhTextBox2)
-        Me.ThirdGroupBox.Controls.Add(Me.EighthTextBox2)
-        Me.ThirdGroupBox.Controls.Add(Me.StartupRadio)
-        Me.ThirdGroupBox.Controls.Add(Me.NineteenthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.TwentiethTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.TwentyFirstTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.TwentySecondTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.TwentyThirdTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.PrimaryTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.SeventhTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.EighthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.NinthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.TenthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.EleventhTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.TwelfthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.ThirteenthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.FourteenthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.FifteenthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.SixteenthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.SeventeenthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.EighteenthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.FifthLabel)
-        Me.ThirdGroupBox.Controls.Add(Me.SixthLabel)
-        Me.ThirdGroupBox.Controls.Add(Me.FirstLabel)
-        Me.ThirdGroupBox.Controls.Add(Me.SecondLabel)
-        Me.ThirdGroupBox.Controls.Add(Me.ThirdLabel)
-        Me.ThirdGroupBox.Controls.Add(Me.FourthLabel)
-        Me.ThirdGroupBox.Controls.Add(Me.FourthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.FifthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.SixthTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.FirstTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.SecondTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.ThirdTextBox)
-        Me.ThirdGroupBox.Controls.Add(Me.SixthRadioButton)
-        Me.ThirdGroupBox.Controls.Add(Me.SeventhRadioButton)
-        Me.ThirdGroupBox.Controls.Add(Me.EighthRadioButton)
-        Me.ThirdGroupBox.Controls.Add(Me.NinthRadioButton)
-        Me.ThirdGroupBox.Location = New System.Drawing.Point(11, 9)
-        Me.ThirdGroupBox.Name = "GroupBox4"
-        Me.ThirdGroupBox.Size = New System.Drawing.Size(349, 171)
-        Me.ThirdGroupBox.TabIndex = 0
-        Me.ThirdGroupBox.TabStop = False
-        Me.ThirdGroupBox.Text = "文字種の種類 ＆ 複数列、複数行の作図条件"
-        '
-        'ValueLabel
-        '
-        Me.ValueLabel.AutoSize = True
-        Me.ValueLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ValueLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ValueLabel.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ValueLabel.Location = New System.Drawing.Point(10, 151)
-        Me.ValueLabel.Name = "Label9"
-        Me.ValueLabel.Size = New System.Drawing.Size(322, 14)
-        Me.ValueLabel.TabIndex = 41
-        Me.ValueLabel.Text = "欄をｸﾘｯｸすると黄色に変化、確定時は『Enter』ｷｰを押して下さい。"
-        Me.ValueLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        '
-        'ThirdTextBox2
-        '
-        Me.ThirdTextBox2.Location = New System.Drawing.Point(103, 126)
-        Me.ThirdTextBox2.Name = "TextBox26"
-        Me.ThirdTextBox2.Size = New System.Drawing.Size(29, 19)
-        Me.ThirdTextBox2.TabIndex = 40
-        Me.ThirdTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'FourthTextBox2
-        '
-        Me.FourthTextBox2.Location = New System.Drawing.Point(138, 126)
-        Me.FourthTextBox2.Name = "TextBox27"
-        Me.FourthTextBox2.Size = New System.Drawing.Size(29, 19)
-        Me.FourthTextBox2.TabIndex = 39
-        Me.FourthTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'FifthTextBox2
-        '
-        Me.FifthTextBox2.Location = New System.Drawing.Point(173, 126)
-        Me.FifthTextBox2.Name = "TextBox28"
-        Me.FifthTextBox2.Size = New System.Drawing.Size(29, 19)
-        Me.FifthTextBox2.TabIndex = 38
-        Me.FifthTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SixthTextBox2
-        '
-        Me.SixthTextBox2.Location = New System.Drawing.Point(208, 126)
-        Me.SixthTextBox2.Name = "TextBox29"
-        Me.SixthTextBox2.Size = New System.Drawing.Size(29, 19)
-        Me.SixthTextBox2.TabIndex = 37
-        Me.SixthTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SeventhTextBox2
-        '
-        Me.SeventhTextBox2.Location = New System.Drawing.Point(260, 126)
-        Me.SeventhTextBox2.Name = "TextBox30"
-        Me.SeventhTextBox2.Size = New System.Drawing.Size(29, 19)
-        Me.SeventhTextBox2.TabIndex = 36
-        Me.SeventhTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'EighthTextBox2
-        '
-        Me.EighthTextBox2.Location = New System.Drawing.Point(303, 126)
-        Me.EighthTextBox2.Name = "TextBox31"
-        Me.EighthTextBox2.Size = New System.Drawing.Size(29, 19)
-        Me.EighthTextBox2.TabIndex = 35
-        Me.EighthTextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'StartupRadio
-        '
-        Me.StartupRadio.AutoSize = True
-        Me.StartupRadio.Location = New System.Drawing.Point(6, 127)
-        Me.StartupRadio.Name = "RadioButton4"
-        Me.StartupRadio.Size = New System.Drawing.Size(91, 16)
-        Me.StartupRadio.TabIndex = 34
-        Me.StartupRadio.TabStop = True
-        Me.StartupRadio.Text = "文字条件【５】"
-        Me.StartupRadio.UseVisualStyleBackColor = True
-        '
-        'NineteenthTextBox
-        '
-        Me.NineteenthTextBox.Location = New System.Drawing.Point(103, 103)
-        Me.NineteenthTextBox.Name = "TextBox19"
-        Me.NineteenthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.NineteenthTextBox.TabIndex = 33
-        Me.NineteenthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TwentiethTextBox
-        '
-        Me.TwentiethTextBox.Location = New System.Drawing.Point(138, 103)
-        Me.TwentiethTextBox.Name = "TextBox20"
-        Me.TwentiethTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.TwentiethTextBox.TabIndex = 32
-        Me.TwentiethTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TwentyFirstTextBox
-        '
-        Me.TwentyFirstTextBox.Location = New System.Drawing.Point(173, 103)
-        Me.TwentyFirstTextBox.Name = "TextBox21"
-        Me.TwentyFirstTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.TwentyFirstTextBox.TabIndex = 31
-        Me.TwentyFirstTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TwentySecondTextBox
-        '
-        Me.TwentySecondTextBox.Location = New System.Drawing.Point(208, 103)
-        Me.TwentySecondTextBox.Name = "TextBox22"
-        Me.TwentySecondTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.TwentySecondTextBox.TabIndex = 30
-        Me.TwentySecondTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TwentyThirdTextBox
-        '
-        Me.TwentyThirdTextBox.Location = New System.Drawing.Point(260, 103)
-        Me.TwentyThirdTextBox.Name = "TextBox23"
-        Me.TwentyThirdTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.TwentyThirdTextBox.TabIndex = 29
-        Me.TwentyThirdTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'PrimaryTextBox
-        '
-        Me.PrimaryTextBox.Location = New System.Drawing.Point(303, 103)
-        Me.PrimaryTextBox.Name = "TextBox24"
-        Me.PrimaryTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.PrimaryTextBox.TabIndex = 28
-        Me.PrimaryTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SeventhTextBox
-        '
-        Me.SeventhTextBox.Location = New System.Drawing.Point(103, 80)
-        Me.SeventhTextBox.Name = "TextBox13"
-        Me.SeventhTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.SeventhTextBox.TabIndex = 27
-        Me.SeventhTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'EighthTextBox
-        '
-        Me.EighthTextBox.Location = New System.Drawing.Point(138, 80)
-        Me.EighthTextBox.Name = "TextBox14"
-        Me.EighthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.EighthTextBox.TabIndex = 26
-        Me.EighthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'NinthTextBox
-        '
-        Me.NinthTextBox.Location = New System.Drawing.Point(173, 80)
-        Me.NinthTextBox.Name = "TextBox15"
-        Me.NinthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.NinthTextBox.TabIndex = 25
-        Me.NinthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TenthTextBox
-        '
-        Me.TenthTextBox.Location = New System.Drawing.Point(208, 80)
-        Me.TenthTextBox.Name = "TextBox16"
-        Me.TenthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.TenthTextBox.TabIndex = 24
-        Me.TenthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'EleventhTextBox
-        '
-        Me.EleventhTextBox.Location = New System.Drawing.Point(260, 80)
-        Me.EleventhTextBox.Name = "TextBox17"
-        Me.EleventhTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.EleventhTextBox.TabIndex = 23
-        Me.EleventhTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TwelfthTextBox
-        '
-        Me.TwelfthTextBox.Location = New System.Drawing.Point(303, 80)
-        Me.TwelfthTextBox.Name = "TextBox18"
-        Me.TwelfthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.TwelfthTextBox.TabIndex = 22
-        Me.TwelfthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'ThirteenthTextBox
-        '
-        Me.ThirteenthTextBox.Location = New System.Drawing.Point(103, 58)
-        Me.ThirteenthTextBox.Name = "TextBox7"
-        Me.ThirteenthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.ThirteenthTextBox.TabIndex = 21
-        Me.ThirteenthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'FourteenthTextBox
-        '
-        Me.FourteenthTextBox.Location = New System.Drawing.Point(138, 58)
-        Me.FourteenthTextBox.Name = "TextBox8"
-        Me.FourteenthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.FourteenthTextBox.TabIndex = 20
-        Me.FourteenthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'FifteenthTextBox
-        '
-        Me.FifteenthTextBox.Location = New System.Drawing.Point(173, 58)
-        Me.FifteenthTextBox.Name = "TextBox9"
-        Me.FifteenthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.FifteenthTextBox.TabIndex = 19
-        Me.FifteenthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SixteenthTextBox
-        '
-        Me.SixteenthTextBox.Location = New System.Drawing.Point(208, 58)
-        Me.SixteenthTextBox.Name = "TextBox10"
-        Me.SixteenthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.SixteenthTextBox.TabIndex = 18
-        Me.SixteenthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SeventeenthTextBox
-        '
-        Me.SeventeenthTextBox.Location = New System.Drawing.Point(260, 58)
-        Me.SeventeenthTextBox.Name = "TextBox11"
-        Me.SeventeenthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.SeventeenthTextBox.TabIndex = 17
-        Me.SeventeenthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'EighteenthTextBox
-        '
-        Me.EighteenthTextBox.Location = New System.Drawing.Point(303, 58)
-        Me.EighteenthTextBox.Name = "TextBox12"
-        Me.EighteenthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.EighteenthTextBox.TabIndex = 16
-        Me.EighteenthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'FifthLabel
-        '
-        Me.FifthLabel.Location = New System.Drawing.Point(297, 20)
-        Me.FifthLabel.Name = "Label7"
-        Me.FifthLabel.Size = New System.Drawing.Size(48, 13)
-        Me.FifthLabel.TabIndex = 15
-        Me.FifthLabel.Text = "次の行"
-        Me.FifthLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'SixthLabel
-        '
-        Me.SixthLabel.Location = New System.Drawing.Point(254, 20)
-        Me.SixthLabel.Name = "Label6"
-        Me.SixthLabel.Size = New System.Drawing.Size(44, 13)
-        Me.SixthLabel.TabIndex = 14
-        Me.SixthLabel.Text = "次の列"
-        Me.SixthLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'FirstLabel
-        '
-        Me.FirstLabel.Location = New System.Drawing.Point(201, 20)
-        Me.FirstLabel.Name = "Label5"
-        Me.FirstLabel.Size = New System.Drawing.Size(47, 13)
-        Me.FirstLabel.TabIndex = 13
-        Me.FirstLabel.Text = "ﾍﾟﾝ番号"
-        Me.FirstLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'SecondLabel
-        '
-        Me.SecondLabel.Location = New System.Drawing.Point(171, 20)
-        Me.SecondLabel.Name = "Label4"
-        Me.SecondLabel.Size = New System.Drawing.Size(29, 13)
-        Me.SecondLabel.TabIndex = 12
-        Me.SecondLabel.Text = "間隔"
-        Me.SecondLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'ThirdLabel
-        '
-        Me.ThirdLabel.Location = New System.Drawing.Point(138, 20)
-        Me.ThirdLabel.Name = "Label3"
-        Me.ThirdLabel.Size = New System.Drawing.Size(29, 13)
-        Me.ThirdLabel.TabIndex = 11
-        Me.ThirdLabel.Text = "高さ"
-        Me.ThirdLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'FourthLabel
-        '
-        Me.FourthLabel.Location = New System.Drawing.Point(103, 20)
-        Me.FourthLabel.Name = "Label2"
-        Me.FourthLabel.Size = New System.Drawing.Size(29, 13)
-        Me.FourthLabel.TabIndex = 10
-        Me.FourthLabel.Text = "幅"
-        Me.FourthLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        '
-        'FourthTextBox
-        '
-        Me.FourthTextBox.Location = New System.Drawing.Point(303, 36)
-        Me.FourthTextBox.Name = "TextBox6"
-        Me.FourthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.FourthTextBox.TabIndex = 9
-        Me.FourthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'FifthTextBox
-        '
-        Me.FifthTextBox.Location = New System.Drawing.Point(260, 36)
-        Me.FifthTextBox.Name = "TextBox5"
-        Me.FifthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.FifthTextBox.TabIndex = 8
-        Me.FifthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SixthTextBox
-        '
-        Me.SixthTextBox.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
-        Me.SixthTextBox.Location = New System.Drawing.Point(208, 36)
-        Me.SixthTextBox.Name = "TextBox4"
-        Me.SixthTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.SixthTextBox.TabIndex = 7
-        Me.SixthTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'FirstTextBox
-        '
-        Me.FirstTextBox.Location = New System.Drawing.Point(173, 35)
-        Me.FirstTextBox.Name = "TextBox3"
-        Me.FirstTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.FirstTextBox.TabIndex = 6
-        Me.FirstTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SecondTextBox
-        '
-        Me.SecondTextBox.Location = New System.Drawing.Point(138, 35)
-        Me.SecondTextBox.Name = "TextBox2"
-        Me.SecondTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.SecondTextBox.TabIndex = 5
-        Me.SecondTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'ThirdTextBox
-        '
-        Me.ThirdTextBox.Location = New System.Drawing.Point(103, 35)
-        Me.ThirdTextBox.Name = "TextBox1"
-        Me.ThirdTextBox.Size = New System.Drawing.Size(29, 19)
-        Me.ThirdTextBox.TabIndex = 4
-        Me.ThirdTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'SixthRadioButton
-        '
-        Me.SixthRadioButton.AutoSize = True
-        Me.SixthRadioButton.Location = New System.Drawing.Point(6, 106)
-        Me.SixthRadioButton.Name = "RadioButton11"
-        Me.SixthRadioButton.Size = New System.Drawing.Size(91, 16)
-        Me.SixthRadioButton.TabIndex = 3
-        Me.SixthRadioButton.TabStop = True
-        Me.SixthRadioButton.Text = "文字条件【４】"
-        Me.SixthRadioButton.UseVisualStyleBackColor = True
-        '
-        'SeventhRadioButton
-        '
-        Me.SeventhRadioButton.AutoSize = True
-        Me.SeventhRadioButton.Location = New System.Drawing.Point(6, 83)
-        Me.SeventhRadioButton.Name = "RadioButton10"
-        Me.SeventhRadioButton.Size = New System.Drawing.Size(91, 16)
-        Me.SeventhRadioButton.TabIndex = 2
-        Me.SeventhRadioButton.TabStop = True
-        Me.SeventhRadioButton.Text = "文字条件【３】"
-        Me.SeventhRadioButton.UseVisualStyleBackColor = True
-        '
-        'EighthRadioButton
-        '
-        Me.EighthRadioButton.AutoSize = True
-        Me.EighthRadioButton.Location = New System.Drawing.Point(6, 61)
-        Me.EighthRadioButton.Name = "RadioButton9"
-        Me.EighthRadioButton.Size = New System.Drawing.Size(91, 16)
-        Me.EighthRadioButton.TabIndex = 1
-        Me.EighthRadioButton.TabStop = True
-        Me.EighthRadioButton.Text = "文字条件【２】"
-        Me.EighthRadioButton.UseVisualStyleBackColor = True
-        '
-        'NinthRadioButton
-        '
-        Me.NinthRadioButton.AutoSize = True
-        Me.NinthRadioButton.Location = New System.Drawing.Point(6, 36)
-        Me.NinthRadioButton.Name = "RadioButton8"
-        Me.NinthRadioButton.Size = New System.Drawing.Size(91, 16)
-        Me.NinthRadioButton.TabIndex = 0
-        Me.NinthRadioButton.TabStop = True
-        Me.NinthRadioButton.Text = "文字条件【１】"
-        Me.NinthRadioButton.UseVisualStyleBackColor = True
-        '
-        'FourthTabPage
-        '
-        Me.FourthTabPage.Controls.Add(Me.SecondaryTextBox)
-        Me.FourthTabPage.Location = New System.Drawing.Point(4, 22)
-        Me.FourthTabPage.Name = "TabPage4"
-        Me.FourthTabPage.Size = New System.Drawing.Size(375, 186)
-        Me.FourthTabPage.TabIndex = 3
-        Me.FourthTabPage.Text = "著作権など"
-        Me.FourthTabPage.UseVisualStyleBackColor = True
-        '
-        'SecondaryTextBox
-        '
-        Me.SecondaryTextBox.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.SecondaryTextBox.Location = New System.Drawing.Point(11, 10)
-        Me.SecondaryTextBox.Multiline = True
-        Me.SecondaryTextBox.Name = "TextBox25"
-        Me.SecondaryTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.SecondaryTextBox.Size = New System.Drawing.Size(354, 168)
-        Me.SecondaryTextBox.TabIndex = 0
-        '
-        'FirstButton
-        '
-        Me.FirstButton.Location = New System.Drawing.Point(12, 226)
-        Me.FirstButton.Name = "Button1"
-        Me.FirstButton.Size = New System.Drawing.Size(64, 27)
-        Me.FirstButton.TabIndex = 1
-        Me.FirstButton.Text = "終　了"
-        Me.FirstButton.UseVisualStyleBackColor = True
-        '
-        'SecondButton
-        '
-        Me.SecondButton.Location = New System.Drawing.Point(91, 226)
-        Me.SecondButton.Name = "Button2"
-        Me.SecondButton.Size = New System.Drawing.Size(74, 27)
-        Me.SecondButton.TabIndex = 2
-        Me.SecondButton.Text = "表に貼付け"
-        Me.SecondButton.UseVisualStyleBackColor = True
-        '
-        'ThirdButton
-        '
-        Me.ThirdButton.Location = New System.Drawing.Point(188, 226)
-        Me.ThirdButton.Name = "Button3"
-        Me.ThirdButton.Size = New System.Drawing.Size(79, 27)
-        Me.ThirdButton.TabIndex = 3
-        Me.ThirdButton.Text = "jwwに作表"
-        Me.ThirdButton.UseVisualStyleBackColor = True
-        '
-        'FourthButton
-        '
-        Me.FourthButton.Location = New System.Drawing.Point(293, 226)
-        Me.FourthButton.Name = "Button4"
-        Me.FourthButton.Size = New System.Drawing.Size(102, 27)
-        Me.FourthButton.TabIndex = 4
-        Me.FourthButton.Text = "貼付け後作表"
-        Me.FourthButton.UseVisualStyleBackColor = True
+        'DrawingConditionsTabPage
+        '
+        Me.DrawingConditionsTabPage.Controls.Add(Me.CharacterTypeGroup)
+        Me.DrawingConditionsTabPage.Location = New System.Drawing.Point(4, 22)
+        Me.DrawingConditionsTabPage.Name = "TabPage3"
+        Me.DrawingConditionsTabPage.Size = New System.Drawing.Size(375, 186)
+        Me.DrawingConditionsTabPage.TabIndex = 2
+        Me.DrawingConditionsTabPage.Text = "作図条件"
+        Me.DrawingConditionsTabPage.UseVisualStyleBackColor = True
+        '
+        'CharacterTypeGroup
+        '
+        Me.CharacterTypeGroup.Controls.Add(Me.GuideLabel)
+        Me.CharacterTypeGroup.Controls.Add(Me.Width5TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Height5TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Gap5TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.PenNumber5TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.ColumnMargin5TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.LineGap5TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Option5Radio)
+        Me.CharacterTypeGroup.Controls.Add(Me.Width4TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Height4TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Gap4TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.PenNumber4TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.ColumnMargin4TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.LineGap4TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Width3TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Height3TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Gap3TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.PenNumber3TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.ColumnMargin3TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.LineGap3TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Width2TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Height2TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Gap2TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.PenNumber2TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.ColumnMargin2TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.LineGap2TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.LineGapLabel)
+        Me.CharacterTypeGroup.Controls.Add(Me.ColumnMarginLabel)
+        Me.CharacterTypeGroup.Controls.Add(Me.PenNumberLabel)
+        Me.CharacterTypeGroup.Controls.Add(Me.GapLabel)
+        Me.CharacterTypeGroup.Controls.Add(Me.HeightLabel)
+        Me.CharacterTypeGroup.Controls.Add(Me.WidthLabel)
+        Me.CharacterTypeGroup.Controls.Add(Me.LineGap1TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.ColumnMargin1TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.PenNumber1TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Gap1TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Height1TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Width1TextBox)
+        Me.CharacterTypeGroup.Controls.Add(Me.Option4Radio)
+        Me.CharacterTypeGroup.Controls.Add(Me.Option3Radio)
+        Me.CharacterTypeGroup.Controls.Add(Me.Option2Radio)
+        Me.CharacterTypeGroup.Controls.Add(Me.Option1Radio)
+        Me.CharacterTypeGroup.Location = New System.Drawing.Point(11, 9)
+        Me.CharacterTypeGroup.Name = "GroupBox4"
+        Me.CharacterTypeGroup.Size = New System.Drawing.Size(349, 171)
+        Me.CharacterTypeGroup.TabIndex = 0
+        Me.CharacterTypeGroup.TabStop = False
+        Me.CharacterTypeGroup.Text = "文字種の種類 ＆ 複数列、複数行の作図条件"
+        '
+        'GuideLabel
+        '
+        Me.GuideLabel.AutoSize = True
+        Me.GuideLabel.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.GuideLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.GuideLabel.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.GuideLabel.Location = New System.Drawing.Point(10, 151)
+        Me.GuideLabel.Name = "Label9"
+        Me.GuideLabel.Size = New System.Drawing.Size(322, 14)
+        Me.GuideLabel.TabIndex = 41
+        Me.GuideLabel.Text = "欄をｸﾘｯｸすると黄色に変化、確定時は『Enter』ｷｰを押して下さい。"
+        Me.GuideLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'Width5TextBox
+        '
+        Me.Width5TextBox.Location = New System.Drawing.Point(103, 126)
+        Me.Width5TextBox.Name = "TextBox26"
+        Me.Width5TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Width5TextBox.TabIndex = 40
+        Me.Width5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Height5TextBox
+        '
+        Me.Height5TextBox.Location = New System.Drawing.Point(138, 126)
+        Me.Height5TextBox.Name = "TextBox27"
+        Me.Height5TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Height5TextBox.TabIndex = 39
+        Me.Height5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Gap5TextBox
+        '
+        Me.Gap5TextBox.Location = New System.Drawing.Point(173, 126)
+        Me.Gap5TextBox.Name = "TextBox28"
+        Me.Gap5TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Gap5TextBox.TabIndex = 38
+        Me.Gap5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'PenNumber5TextBox
+        '
+        Me.PenNumber5TextBox.Location = New System.Drawing.Point(208, 126)
+        Me.PenNumber5TextBox.Name = "TextBox29"
+        Me.PenNumber5TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.PenNumber5TextBox.TabIndex = 37
+        Me.PenNumber5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnMargin5TextBox
+        '
+        Me.ColumnMargin5TextBox.Location = New System.Drawing.Point(260, 126)
+        Me.ColumnMargin5TextBox.Name = "TextBox30"
+        Me.ColumnMargin5TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.ColumnMargin5TextBox.TabIndex = 36
+        Me.ColumnMargin5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LineGap5TextBox
+        '
+        Me.LineGap5TextBox.Location = New System.Drawing.Point(303, 126)
+        Me.LineGap5TextBox.Name = "TextBox31"
+        Me.LineGap5TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.LineGap5TextBox.TabIndex = 35
+        Me.LineGap5TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Option5Radio
+        '
+        Me.Option5Radio.AutoSize = True
+        Me.Option5Radio.Location = New System.Drawing.Point(6, 127)
+        Me.Option5Radio.Name = "RadioButton4"
+        Me.Option5Radio.Size = New System.Drawing.Size(91, 16)
+        Me.Option5Radio.TabIndex = 34
+        Me.Option5Radio.TabStop = True
+        Me.Option5Radio.Text = "文字条件【５】"
+        Me.Option5Radio.UseVisualStyleBackColor = True
+        '
+        'Width4TextBox
+        '
+        Me.Width4TextBox.Location = New System.Drawing.Point(103, 103)
+        Me.Width4TextBox.Name = "TextBox19"
+        Me.Width4TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Width4TextBox.TabIndex = 33
+        Me.Width4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Height4TextBox
+        '
+        Me.Height4TextBox.Location = New System.Drawing.Point(138, 103)
+        Me.Height4TextBox.Name = "TextBox20"
+        Me.Height4TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Height4TextBox.TabIndex = 32
+        Me.Height4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Gap4TextBox
+        '
+        Me.Gap4TextBox.Location = New System.Drawing.Point(173, 103)
+        Me.Gap4TextBox.Name = "TextBox21"
+        Me.Gap4TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Gap4TextBox.TabIndex = 31
+        Me.Gap4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'PenNumber4TextBox
+        '
+        Me.PenNumber4TextBox.Location = New System.Drawing.Point(208, 103)
+        Me.PenNumber4TextBox.Name = "TextBox22"
+        Me.PenNumber4TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.PenNumber4TextBox.TabIndex = 30
+        Me.PenNumber4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnMargin4TextBox
+        '
+        Me.ColumnMargin4TextBox.Location = New System.Drawing.Point(260, 103)
+        Me.ColumnMargin4TextBox.Name = "TextBox23"
+        Me.ColumnMargin4TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.ColumnMargin4TextBox.TabIndex = 29
+        Me.ColumnMargin4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LineGap4TextBox
+        '
+        Me.LineGap4TextBox.Location = New System.Drawing.Point(303, 103)
+        Me.LineGap4TextBox.Name = "TextBox24"
+        Me.LineGap4TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.LineGap4TextBox.TabIndex = 28
+        Me.LineGap4TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Width3TextBox
+        '
+        Me.Width3TextBox.Location = New System.Drawing.Point(103, 80)
+        Me.Width3TextBox.Name = "TextBox13"
+        Me.Width3TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Width3TextBox.TabIndex = 27
+        Me.Width3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Height3TextBox
+        '
+        Me.Height3TextBox.Location = New System.Drawing.Point(138, 80)
+        Me.Height3TextBox.Name = "TextBox14"
+        Me.Height3TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Height3TextBox.TabIndex = 26
+        Me.Height3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Gap3TextBox
+        '
+        Me.Gap3TextBox.Location = New System.Drawing.Point(173, 80)
+        Me.Gap3TextBox.Name = "TextBox15"
+        Me.Gap3TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Gap3TextBox.TabIndex = 25
+        Me.Gap3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'PenNumber3TextBox
+        '
+        Me.PenNumber3TextBox.Location = New System.Drawing.Point(208, 80)
+        Me.PenNumber3TextBox.Name = "TextBox16"
+        Me.PenNumber3TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.PenNumber3TextBox.TabIndex = 24
+        Me.PenNumber3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnMargin3TextBox
+        '
+        Me.ColumnMargin3TextBox.Location = New System.Drawing.Point(260, 80)
+        Me.ColumnMargin3TextBox.Name = "TextBox17"
+        Me.ColumnMargin3TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.ColumnMargin3TextBox.TabIndex = 23
+        Me.ColumnMargin3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LineGap3TextBox
+        '
+        Me.LineGap3TextBox.Location = New System.Drawing.Point(303, 80)
+        Me.LineGap3TextBox.Name = "TextBox18"
+        Me.LineGap3TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.LineGap3TextBox.TabIndex = 22
+        Me.LineGap3TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Width2TextBox
+        '
+        Me.Width2TextBox.Location = New System.Drawing.Point(103, 58)
+        Me.Width2TextBox.Name = "TextBox7"
+        Me.Width2TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Width2TextBox.TabIndex = 21
+        Me.Width2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Height2TextBox
+        '
+        Me.Height2TextBox.Location = New System.Drawing.Point(138, 58)
+        Me.Height2TextBox.Name = "TextBox8"
+        Me.Height2TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Height2TextBox.TabIndex = 20
+        Me.Height2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Gap2TextBox
+        '
+        Me.Gap2TextBox.Location = New System.Drawing.Point(173, 58)
+        Me.Gap2TextBox.Name = "TextBox9"
+        Me.Gap2TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Gap2TextBox.TabIndex = 19
+        Me.Gap2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'PenNumber2TextBox
+        '
+        Me.PenNumber2TextBox.Location = New System.Drawing.Point(208, 58)
+        Me.PenNumber2TextBox.Name = "TextBox10"
+        Me.PenNumber2TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.PenNumber2TextBox.TabIndex = 18
+        Me.PenNumber2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnMargin2TextBox
+        '
+        Me.ColumnMargin2TextBox.Location = New System.Drawing.Point(260, 58)
+        Me.ColumnMargin2TextBox.Name = "TextBox11"
+        Me.ColumnMargin2TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.ColumnMargin2TextBox.TabIndex = 17
+        Me.ColumnMargin2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LineGap2TextBox
+        '
+        Me.LineGap2TextBox.Location = New System.Drawing.Point(303, 58)
+        Me.LineGap2TextBox.Name = "TextBox12"
+        Me.LineGap2TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.LineGap2TextBox.TabIndex = 16
+        Me.LineGap2TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LineGapLabel
+        '
+        Me.LineGapLabel.Location = New System.Drawing.Point(297, 20)
+        Me.LineGapLabel.Name = "Label7"
+        Me.LineGapLabel.Size = New System.Drawing.Size(48, 13)
+        Me.LineGapLabel.TabIndex = 15
+        Me.LineGapLabel.Text = "次の行"
+        Me.LineGapLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ColumnMarginLabel
+        '
+        Me.ColumnMarginLabel.Location = New System.Drawing.Point(254, 20)
+        Me.ColumnMarginLabel.Name = "Label6"
+        Me.ColumnMarginLabel.Size = New System.Drawing.Size(44, 13)
+        Me.ColumnMarginLabel.TabIndex = 14
+        Me.ColumnMarginLabel.Text = "次の列"
+        Me.ColumnMarginLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'PenNumberLabel
+        '
+        Me.PenNumberLabel.Location = New System.Drawing.Point(201, 20)
+        Me.PenNumberLabel.Name = "Label5"
+        Me.PenNumberLabel.Size = New System.Drawing.Size(47, 13)
+        Me.PenNumberLabel.TabIndex = 13
+        Me.PenNumberLabel.Text = "ﾍﾟﾝ番号"
+        Me.PenNumberLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'GapLabel
+        '
+        Me.GapLabel.Location = New System.Drawing.Point(171, 20)
+        Me.GapLabel.Name = "Label4"
+        Me.GapLabel.Size = New System.Drawing.Size(29, 13)
+        Me.GapLabel.TabIndex = 12
+        Me.GapLabel.Text = "間隔"
+        Me.GapLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'HeightLabel
+        '
+        Me.HeightLabel.Location = New System.Drawing.Point(138, 20)
+        Me.HeightLabel.Name = "Label3"
+        Me.HeightLabel.Size = New System.Drawing.Size(29, 13)
+        Me.HeightLabel.TabIndex = 11
+        Me.HeightLabel.Text = "高さ"
+        Me.HeightLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'WidthLabel
+        '
+        Me.WidthLabel.Location = New System.Drawing.Point(103, 20)
+        Me.WidthLabel.Name = "Label2"
+        Me.WidthLabel.Size = New System.Drawing.Size(29, 13)
+        Me.WidthLabel.TabIndex = 10
+        Me.WidthLabel.Text = "幅"
+        Me.WidthLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'LineGap1TextBox
+        '
+        Me.LineGap1TextBox.Location = New System.Drawing.Point(303, 36)
+        Me.LineGap1TextBox.Name = "TextBox6"
+        Me.LineGap1TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.LineGap1TextBox.TabIndex = 9
+        Me.LineGap1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'ColumnMargin1TextBox
+        '
+        Me.ColumnMargin1TextBox.Location = New System.Drawing.Point(260, 36)
+        Me.ColumnMargin1TextBox.Name = "TextBox5"
+        Me.ColumnMargin1TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.ColumnMargin1TextBox.TabIndex = 8
+        Me.ColumnMargin1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'PenNumber1TextBox
+        '
+        Me.PenNumber1TextBox.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
+        Me.PenNumber1TextBox.Location = New System.Drawing.Point(208, 36)
+        Me.PenNumber1TextBox.Name = "TextBox4"
+        Me.PenNumber1TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.PenNumber1TextBox.TabIndex = 7
+        Me.PenNumber1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Gap1TextBox
+        '
+        Me.Gap1TextBox.Location = New System.Drawing.Point(173, 35)
+        Me.Gap1TextBox.Name = "TextBox3"
+        Me.Gap1TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Gap1TextBox.TabIndex = 6
+        Me.Gap1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Height1TextBox
+        '
+        Me.Height1TextBox.Location = New System.Drawing.Point(138, 35)
+        Me.Height1TextBox.Name = "TextBox2"
+        Me.Height1TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Height1TextBox.TabIndex = 5
+        Me.Height1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Width1TextBox
+        '
+        Me.Width1TextBox.Location = New System.Drawing.Point(103, 35)
+        Me.Width1TextBox.Name = "TextBox1"
+        Me.Width1TextBox.Size = New System.Drawing.Size(29, 19)
+        Me.Width1TextBox.TabIndex = 4
+        Me.Width1TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Option4Radio
+        '
+        Me.Option4Radio.AutoSize = True
+        Me.Option4Radio.Location = New System.Drawing.Point(6, 106)
+        Me.Option4Radio.Name = "RadioButton11"
+        Me.Option4Radio.Size = New System.Drawing.Size(91, 16)
+        Me.Option4Radio.TabIndex = 3
+        Me.Option4Radio.TabStop = True
+        Me.Option4Radio.Text = "文字条件【４】"
+        Me.Option4Radio.UseVisualStyleBackColor = True
+        '
+        'Option3Radio
+        '
+        Me.Option3Radio.AutoSize = True
+        Me.Option3Radio.Location = New System.Drawing.Point(6, 83)
+        Me.Option3Radio.Name = "RadioButton10"
+        Me.Option3Radio.Size = New System.Drawing.Size(91, 16)
+        Me.Option3Radio.TabIndex = 2
+        Me.Option3Radio.TabStop = True
+        Me.Option3Radio.Text = "文字条件【３】"
+        Me.Option3Radio.UseVisualStyleBackColor = True
+        '
+        'Option2Radio
+        '
+        Me.Option2Radio.AutoSize = True
+        Me.Option2Radio.Location = New System.Drawing.Point(6, 61)
+        Me.Option2Radio.Name = "RadioButton9"
+        Me.Option2Radio.Size = New System.Drawing.Size(91, 16)
+        Me.Option2Radio.TabIndex = 1
+        Me.Option2Radio.TabStop = True
+        Me.Option2Radio.Text = "文字条件【２】"
+        Me.Option2Radio.UseVisualStyleBackColor = True
+        '
+        'Option1Radio
+        '
+        Me.Option1Radio.AutoSize = True
+        Me.Option1Radio.Location = New System.Drawing.Point(6, 36)
+        Me.Option1Radio.Name = "RadioButton8"
+        Me.Option1Radio.Size = New System.Drawing.Size(91, 16)
+        Me.Option1Radio.TabIndex = 0
+        Me.Option1Radio.TabStop = True
+        Me.Option1Radio.Text = "文字条件【１】"
+        Me.Option1Radio.UseVisualStyleBackColor = True
+        '
+        'CopyrightTabPage
+        '
+        Me.CopyrightTabPage.Controls.Add(Me.CopyrightTextBox)
+        Me.CopyrightTabPage.Location = New System.Drawing.Point(4, 22)
+        Me.CopyrightTabPage.Name = "TabPage4"
+        Me.CopyrightTabPage.Size = New System.Drawing.Size(375, 186)
+        Me.CopyrightTabPage.TabIndex = 3
+        Me.CopyrightTabPage.Text = "著作権など"
+        Me.CopyrightTabPage.UseVisualStyleBackColor = True
+        '
+        'CopyrightTextBox
+        '
+        Me.CopyrightTextBox.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.CopyrightTextBox.Location = New System.Drawing.Point(11, 10)
+        Me.CopyrightTextBox.Multiline = True
+        Me.CopyrightTextBox.Name = "TextBox25"
+        Me.CopyrightTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.CopyrightTextBox.Size = New System.Drawing.Size(354, 168)
+        Me.CopyrightTextBox.TabIndex = 0
+        '
+        'ExitButton
+        '
+        Me.ExitButton.Location = New System.Drawing.Point(12, 226)
+        Me.ExitButton.Name = "Button1"
+        Me.ExitButton.Size = New System.Drawing.Size(64, 27)
+        Me.ExitButton.TabIndex = 1
+        Me.ExitButton.Text = "終　了"
+        Me.ExitButton.UseVisualStyleBackColor = True
+        '
+        'PasteButton
+        '
+        Me.PasteButton.Location = New System.Drawing.Point(91, 226)
+        Me.PasteButton.Name = "Button2"
+        Me.PasteButton.Size = New System.Drawing.Size(74, 27)
+        Me.PasteButton.TabIndex = 2
+        Me.PasteButton.Text = "表に貼付け"
+        Me.PasteButton.UseVisualStyleBackColor = True
+        '
+        'DrawButton
+        '
+        Me.DrawButton.Location = New System.Drawing.Point(188, 226)
+        Me.DrawButton.Name = "Button3"
+        Me.DrawButton.Size = New System.Drawing.Size(79, 27)
+        Me.DrawButton.TabIndex = 3
+        Me.DrawButton.Text = "jwwに作表"
+        Me.DrawButton.UseVisualStyleBackColor = True
+        '
+        'PasteAndDrawButton
+        '
+        Me.PasteAndDrawButton.Location = New System.Drawing.Point(293, 226)
+        Me.PasteAndDrawButton.Name = "Button4"
+        Me.PasteAndDrawButton.Size = New System.Drawing.Size(102, 27)
+        Me.PasteAndDrawButton.TabIndex = 4
+        Me.PasteAndDrawButton.Text = "貼付け後作表"
+        Me.PasteAndDrawButton.UseVisualStyleBackColor = True
         '
         'MainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(407, 256)
-        Me.Controls.Add(Me.FourthButton)
-        Me.Controls.Add(Me.ThirdButton)
-        Me.Controls.Add(Me.SecondButton)
-        Me.Controls.Add(Me.FirstButton)
+        Me.Controls.Add(Me.PasteAndDrawButton)
+        Me.Controls.Add(Me.DrawButton)
+        Me.Controls.Add(Me.PasteButton)
+        Me.Controls.Add(Me.ExitButton)
         Me.Controls.Add(Me.MainTabControl)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "Form1"
         Me.Text = "あははっ　簡単!!　jww作表　2013年02月26日版"
         Me.MainTabControl.ResumeLayout(False)
-        Me.FirstTabPage.ResumeLayout(False)
-        CType(Me.SecondGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.RecordsGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.SecondTabPage.ResumeLayout(False)
+        Me.TableTabPage.ResumeLayout(False)
+        CType(Me.TableGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AlignmentGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ConditionsTabPage.ResumeLayout(False)
         Me.SecondAlignGroup.ResumeLayout(False)
         Me.SecondAlignGroup.PerformLayout()
+        Me.FontSizeGroup.ResumeLayout(False)
+        Me.FontSizeGroup.PerformLayout()
+        Me.FrameLineGroup.ResumeLayout(False)
+        Me.FrameLineGroup.PerformLayout()
         Me.FirstAlignGroup.ResumeLayout(False)
         Me.FirstAlignGroup.PerformLayout()
-        Me.FirstGroupBox.ResumeLayout(False)
-        Me.FirstGroupBox.PerformLayout()
-        Me.SecondGroupBox.ResumeLayout(False)
-        Me.SecondGroupBox.PerformLayout()
-        Me.ThirdTabPage.ResumeLayout(False)
-        Me.ThirdGroupBox.ResumeLayout(False)
-        Me.ThirdGroupBox.PerformLayout()
-        Me.FourthTabPage.ResumeLayout(False)
-        Me.FourthTabPage.PerformLayout()
+        Me.DrawingConditionsTabPage.ResumeLayout(False)
+        Me.CharacterTypeGroup.ResumeLayout(False)
+        Me.CharacterTypeGroup.PerformLayout()
+        Me.CopyrightTabPage.ResumeLayout(False)
+        Me.CopyrightTabPage.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub

@@ -5,53 +5,52 @@ Namespace AlignmentDialog
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents PrimaryTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents SecondaryTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents FirstGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents SecondGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ThirdGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents FourthGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents FirstAlignGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents FirstLeftRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents FirstCenterRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents FirstRightRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents FirstGroupLabel As System.Windows.Forms.Label
-    Friend WithEvents SettingLabel As System.Windows.Forms.Label
-    Friend WithEvents ModeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents LineGap4TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CopyrightTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AlignmentColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AlignmentColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AlignmentColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AlignmentColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FontSizeGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents Size8Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents Size9Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents Size10Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents HeaderRowUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents HeaderRowCountLabel As System.Windows.Forms.Label
+    Friend WithEvents HeaderRowCountComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents SecondAlignGroup As System.Windows.Forms.GroupBox
     Friend WithEvents SecondLeftRadio As System.Windows.Forms.RadioButton
     Friend WithEvents SecondCenterRadio As System.Windows.Forms.RadioButton
     Friend WithEvents SecondRightRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents FirstApplyButton As System.Windows.Forms.Button
-    Friend WithEvents FirstResetButton As System.Windows.Forms.Button
-    Friend WithEvents SecondGrid As System.Windows.Forms.DataGridView
-    Friend WithEvents FifthGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents SixthGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents SeventhGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents EighthGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ReloadButton As System.Windows.Forms.Button
-    Friend WithEvents ClearButton As System.Windows.Forms.Button
-    Friend WithEvents CloseButton As System.Windows.Forms.Button
-    Friend WithEvents ThirdTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents FourthTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents FifthTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents SixthTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents SeventhTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents EighthTextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents StartupRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents ValueLabel As System.Windows.Forms.Label
-    Friend WithEvents RunButton As System.Windows.Forms.Button
+    Friend WithEvents ImageButton5 As System.Windows.Forms.Button
+    Friend WithEvents ImageButton1 As System.Windows.Forms.Button
+    Friend WithEvents TableGrid As System.Windows.Forms.DataGridView
+    Friend WithEvents TableColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TableColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TableColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TableColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ImageButton2 As System.Windows.Forms.Button
+    Friend WithEvents ImageButton4 As System.Windows.Forms.Button
+    Friend WithEvents ImageButton3 As System.Windows.Forms.Button
+    Friend WithEvents Width5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Height5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Gap5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PenNumber5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ColumnMargin5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LineGap5TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Option5Radio As System.Windows.Forms.RadioButton
+    Friend WithEvents GuideLabel As System.Windows.Forms.Label
+    Friend WithEvents ResetConditionsButton As System.Windows.Forms.Button
 
     ''' <summary>
     ''' CheckedChanged fires both for the radio being checked and for the one being unchecked, so
-    ''' the Checked test keeps only the newly selected button writing state. ThirdRadioButton is the
-    ''' left choice, SecondRadioButton is centre and FirstRadioButton is right.
+    ''' the Checked test keeps only the newly selected button writing state.
     ''' </summary>
-    Private Sub OnFirstLeftAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdRadioButton.CheckedChanged
+    Private Sub OnFirstLeftAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstLeftRadio.CheckedChanged
 
         ' Events raised before StartupStatus becomes "起動完了" are ignored.
         If AppState.StartupStatus = "起動完了" Then
-            If ThirdRadioButton.Checked Then
+            If FirstLeftRadio.Checked Then
                 ' RefreshGridAlignment matches the short code, not the display text, so the short
                 ' code must stay one of 左寄, 中央 or 右寄.
                 AppState.FirstAlignmentSetting = "左寄せ" : AppState.FirstAlignment = "左寄"
@@ -62,20 +61,20 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub OnFirstCenterAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondRadioButton.CheckedChanged
+    Private Sub OnFirstCenterAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstCenterRadio.CheckedChanged
 
         If AppState.StartupStatus = "起動完了" Then
-            If SecondRadioButton.Checked Then
+            If FirstCenterRadio.Checked Then
                 AppState.FirstAlignmentSetting = "中央寄" : AppState.FirstAlignment = "中央"
                 If AppState.LoadStatus = "読込み済み" Then Call ApplyFirstGroupAlignment()
             End If
         End If
 
     End Sub
-    Private Sub OnFirstRightAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstRadioButton.CheckedChanged
+    Private Sub OnFirstRightAlignChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstRightRadio.CheckedChanged
 
         If AppState.StartupStatus = "起動完了" Then
-            If FirstRadioButton.Checked Then
+            If FirstRightRadio.Checked Then
                 AppState.FirstAlignmentSetting = "右寄せ" : AppState.FirstAlignment = "右寄"
                 If AppState.LoadStatus = "読込み済み" Then Call ApplyFirstGroupAlignment()
             End If
@@ -156,10 +155,10 @@ Partial Public Class MainForm
                     Case "中央" : alignment = DataGridViewContentAlignment.MiddleCenter
                     Case "右寄" : alignment = DataGridViewContentAlignment.MiddleRight
                 End Select
-                RecordsGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
-                ' Row 0 of RecordsGrid shows the first group's code and row 1 shows the second's,
+                AlignmentGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+                ' Row 0 of AlignmentGrid shows the first group's code and row 1 shows the second's,
                 ' so the grid needs at least two rows.
-                RecordsGrid.Item(columnIndex, 0).Value = AppState.FirstAlignment
+                AlignmentGrid.Item(columnIndex, 0).Value = AppState.FirstAlignment
             Next
             For f As Integer = 1 To AppState.LastColumnIndex + 1
                 columnIndex = f - 1 : AppState.SecondAlignment = AppState.SecondAlignments(f)
@@ -170,8 +169,8 @@ Partial Public Class MainForm
                 End Select
                 ' A cell Style overrides the column DefaultCellStyle, so row 1 shows the second
                 ' alignment while row 0 keeps the column's first alignment.
-                RecordsGrid.Rows(1).Cells(f - 1).Style.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
-                RecordsGrid.Item(columnIndex, 1).Value = AppState.SecondAlignment
+                AlignmentGrid.Rows(1).Cells(f - 1).Style.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+                AlignmentGrid.Item(columnIndex, 1).Value = AppState.SecondAlignment
             Next
             For f As Integer = 1 To AppState.LastColumnIndex + 1
                 columnIndex = f - 1 : AppState.SecondAlignment = AppState.SecondAlignments(f)
@@ -180,10 +179,10 @@ Partial Public Class MainForm
                     Case "中央" : alignment = DataGridViewContentAlignment.MiddleCenter
                     Case "右寄" : alignment = DataGridViewContentAlignment.MiddleRight
                 End Select
-                ' In SecondGrid the column default is the second alignment. The loop below
+                ' In TableGrid the column default is the second alignment. The loop below
                 ' overrides rows 0 to DataRowCount - 1 with the first alignment, so only rows past
                 ' that count keep the second.
-                SecondGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+                TableGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
             Next
             For f As Integer = 1 To AppState.LastColumnIndex + 1
                 columnIndex = f - 1 : AppState.FirstAlignment = AppState.FirstAlignments(f)
@@ -193,13 +192,13 @@ Partial Public Class MainForm
                     Case "中央" : rowAlignment = DataGridViewContentAlignment.MiddleCenter
                     Case "右寄" : rowAlignment = DataGridViewContentAlignment.MiddleRight
                 End Select
-                ' With no data rows nothing is overridden. Otherwise SecondGrid must hold at least
+                ' With no data rows nothing is overridden. Otherwise TableGrid must hold at least
                 ' DataRowCount rows.
                 Select Case AppState.HeaderRowCount
                     Case 0
                     Case Is >= 1
                         For rowIndex = 0 To AppState.HeaderRowCount - 1
-                            SecondGrid.Rows(rowIndex).Cells(f - 1).Style.Alignment = CType(rowAlignment, System.Windows.Forms.DataGridViewContentAlignment)
+                            TableGrid.Rows(rowIndex).Cells(f - 1).Style.Alignment = CType(rowAlignment, System.Windows.Forms.DataGridViewContentAlignment)
                         Next
                 End Select
             Next
@@ -209,47 +208,46 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub OnRequiredChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthRadioButton.CheckedChanged
+    Private Sub OnRequiredChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrameRequiredRadio.CheckedChanged
 
         If AppState.StartupStatus = "起動完了" Then AppState.FrameLineSetting = "必要"
 
     End Sub
-    Private Sub OnNotRequiredChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthRadioButton.CheckedChanged
+    Private Sub OnNotRequiredChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FrameNotRequiredRadio.CheckedChanged
 
         If AppState.StartupStatus = "起動完了" Then AppState.FrameLineSetting = "不要"
 
     End Sub
-    Private Sub OnHeaderRowCountSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeComboBox.SelectedIndexChanged
+    Private Sub OnHeaderRowCountSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeaderRowCountComboBox.SelectedIndexChanged
 
-        If AppState.StartupStatus = "起動完了" Then AppState.HeaderRowCount = ModeComboBox.SelectedItem
+        If AppState.StartupStatus = "起動完了" Then AppState.HeaderRowCount = HeaderRowCountComboBox.SelectedItem
 
     End Sub
-    Private Sub OnOption1Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NinthRadioButton.CheckedChanged
+    Private Sub OnOption1Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option1Radio.CheckedChanged
 
         ' In a single-line If, both statements after Then are conditional, so LoadInputValues runs
-        ' only for the button being checked. The number is fixed per handler: NinthRadioButton is
-        ' 1, counting down to StartupRadio as 5.
-        If AppState.StartupStatus = "起動完了" And NinthRadioButton.Checked Then AppState.SelectedOption = 1 : Call LoadInputValues()
+        ' only for the button being checked. Each handler sets the number in its radio's name.
+        If AppState.StartupStatus = "起動完了" And Option1Radio.Checked Then AppState.SelectedOption = 1 : Call LoadInputValues()
 
     End Sub
-    Private Sub OnOption2Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EighthRadioButton.CheckedChanged
+    Private Sub OnOption2Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option2Radio.CheckedChanged
 
-        If AppState.StartupStatus = "起動完了" And EighthRadioButton.Checked Then AppState.SelectedOption = 2 : Call LoadInputValues()
-
-    End Sub
-    Private Sub OnOption3Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeventhRadioButton.CheckedChanged
-
-        If AppState.StartupStatus = "起動完了" And SeventhRadioButton.Checked Then AppState.SelectedOption = 3 : Call LoadInputValues()
+        If AppState.StartupStatus = "起動完了" And Option2Radio.Checked Then AppState.SelectedOption = 2 : Call LoadInputValues()
 
     End Sub
-    Private Sub OnOption4Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixthRadioButton.CheckedChanged
+    Private Sub OnOption3Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option3Radio.CheckedChanged
 
-        If AppState.StartupStatus = "起動完了" And SixthRadioButton.Checked Then AppState.SelectedOption = 4 : Call LoadInputValues()
+        If AppState.StartupStatus = "起動完了" And Option3Radio.Checked Then AppState.SelectedOption = 3 : Call LoadInputValues()
 
     End Sub
-    Private Sub OnOption5Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartupRadio.CheckedChanged
+    Private Sub OnOption4Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option4Radio.CheckedChanged
 
-        If AppState.StartupStatus = "起動完了" And StartupRadio.Checked Then AppState.SelectedOption = 5 : Call LoadInputValues()
+        If AppState.StartupStatus = "起動完了" And Option4Radio.Checked Then AppState.SelectedOption = 4 : Call LoadInputValues()
+
+    End Sub
+    Private Sub OnOption5Checked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Option5Radio.CheckedChanged
+
+        If AppState.StartupStatus = "起動完了" And Option5Radio.Checked Then AppState.SelectedOption = 5 : Call LoadInputValues()
 
     End Sub
 
