@@ -24,27 +24,26 @@ Module AppState
     Public FirstAlignments(), SecondAlignments() As String
 
     ' 表
-    Public ColumnCount, LastColumnIndex, FirstColumnIndex, LastRowIndex, i_ As Integer
+    Public ColumnCount, LastColumnIndex, FirstColumnIndex, LastRowIndex, LastFieldIndex As Integer
     Public CellTexts(,) As String
-    Public X() As String
+    Public ClipboardLines() As String
 
     ' 表の文字 (8, 9, 10 ﾎﾟｲﾝﾄ)
-    Public oy As New System.Drawing.Font("ＭＳ ゴシック", 8)
-    Public ox As New System.Drawing.Font("ＭＳ ゴシック", 9)
-    Public ow As New System.Drawing.Font("ＭＳ ゴシック", 10)
-    Public GridFont As System.Drawing.Font = ox
+    Public GridFont8 As New System.Drawing.Font("ＭＳ ゴシック", 8)
+    Public GridFont9 As New System.Drawing.Font("ＭＳ ゴシック", 9)
+    Public GridFont10 As New System.Drawing.Font("ＭＳ ゴシック", 10)
+    Public GridFont As System.Drawing.Font = GridFont9
 
     ' 作図条件 (選んだ文字条件の 幅, 高さ, 間隔, ﾍﾟﾝ番号, 次の列, 次の行)
-    Public CharWidthText, CharHeightText, CharGapText, oi, oj, LineGapText As String
-    Public CharWidth, CharHeight, CharGap, op, ColumnMargin, LineGap As Single
+    Public CharWidthText, CharHeightText, CharGapText, PenNumberText, ColumnMarginText, LineGapText As String
+    Public CharWidth, CharHeight, CharGap, PenNumber, ColumnMargin, LineGap As Single
 
     ' 作図
-    Public FilePath, OutputLine, ob, nx As String
+    Public FilePath, OutputLine As String
     Public FileLines() As String
     Public OutputFileNumber As Integer
     Public OriginX, OriginY, ScaleFactor, CharPitchX, RowPitch As Single
     Public ScaleIndex As String
-    Public nz As Integer
 
 End Module
 End Namespace

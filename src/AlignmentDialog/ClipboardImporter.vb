@@ -24,27 +24,27 @@ Module ClipboardImporter
         AppState.LastRowIndex = 0
         Gyou = 0
         MOJI = ""
-        AppState.X = Split(DataMOJI, vbCrLf)
-        MOJI_1gyou = AppState.X(0)
+        AppState.ClipboardLines = Split(DataMOJI, vbCrLf)
+        MOJI_1gyou = AppState.ClipboardLines(0)
         Dim RetuKazu As Integer
-        Dim GyouKazu As Integer = UBound(AppState.X)
+        Dim GyouKazu As Integer = UBound(AppState.ClipboardLines)
         GyouKazu -= 1
         Dim NiRanReturn As Integer
         ' Text with no CRLF leaves GyouKazu at -1, so this index throws and the import reports 失敗.
         Try
-            Dim STRNIYO As String = AppState.X(GyouKazu)
+            Dim STRNIYO As String = AppState.ClipboardLines(GyouKazu)
         Catch ex As Exception
             AppState.LoadResult = "失敗"
             Exit Sub
         End Try
         AppState.LastRowIndex = GyouKazu
-        ReDim Preserve AppState.X(AppState.LastRowIndex)
+        ReDim Preserve AppState.ClipboardLines(AppState.LastRowIndex)
         ReDim STR(1000)
         STR = Split(MOJI_1gyou, vbTab)
-        AppState.i_ = UBound(STR)
-        ' The first row's field count sizes the grid, so a later row may hold at most MAX_GYO+1
+        AppState.LastFieldIndex = UBound(STR)
+        ' The first row's field count sizes the grid, so a later row may hold at most ColumnCount+1
         ' fields.
-        AppState.ColumnCount = AppState.i_ + 1
+        AppState.ColumnCount = AppState.LastFieldIndex + 1
         STR = Split(DataMOJI, vbTab)
         S = STR(0)
         RetuKazu = UBound(STR)
@@ -55,10 +55,10 @@ Module ClipboardImporter
         STR_ = ""
         '=========　　通常ｼｽﾃﾑ
         For L As Integer = 0 To AppState.LastRowIndex
-            MOJI = AppState.X(L)
+            MOJI = AppState.ClipboardLines(L)
             STR = Split(MOJI, vbTab)
-            AppState.i_ = UBound(STR)
-            For K As Integer = 0 To AppState.i_
+            AppState.LastFieldIndex = UBound(STR)
+            For K As Integer = 0 To AppState.LastFieldIndex
                 IchiRanSTR = STR(K)
                 NiRanReturn = K
                 Call MJ_STR_4(IchiRanSTR, STR_, NiRanReturn)

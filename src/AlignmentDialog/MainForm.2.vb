@@ -9,34 +9,33 @@ Partial Public Class MainForm
 #Region "メニュー関連"
     Private Sub LoadInputValues()
 
-        ' nw picks which of the five text-box groups (1 to 5) is loaded; any other value leaves
-        ' every field unchanged. Each text is kept as typed and also converted with CSng, which
+        ' SelectedOption picks which of the five text-box groups (1 to 5) is loaded; any other
+        ' value leaves every field unchanged. Each text is kept as typed and also converted with CSng, which
         ' throws InvalidCastException on text that is not a number. The box order per group
         ' matches WriteCharacterTypeFile, so change both together.
         Select Case AppState.SelectedOption
             Case 1
                 AppState.CharWidthText = Width1TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height1TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = Gap1TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber1TextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = ColumnMargin1TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap1TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharGapText = Gap1TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.PenNumberText = PenNumber1TextBox.Text : AppState.PenNumber = CSng(AppState.PenNumberText)
+                AppState.ColumnMarginText = ColumnMargin1TextBox.Text : AppState.ColumnMargin = CSng(AppState.ColumnMarginText) : AppState.LineGapText = LineGap1TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 2
                 AppState.CharWidthText = Width2TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height2TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = Gap2TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber2TextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = ColumnMargin2TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap2TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharGapText = Gap2TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.PenNumberText = PenNumber2TextBox.Text : AppState.PenNumber = CSng(AppState.PenNumberText)
+                AppState.ColumnMarginText = ColumnMargin2TextBox.Text : AppState.ColumnMargin = CSng(AppState.ColumnMarginText) : AppState.LineGapText = LineGap2TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 3
                 AppState.CharWidthText = Width3TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height3TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = Gap3TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber3TextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = ColumnMargin3TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap3TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharGapText = Gap3TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.PenNumberText = PenNumber3TextBox.Text : AppState.PenNumber = CSng(AppState.PenNumberText)
+                AppState.ColumnMarginText = ColumnMargin3TextBox.Text : AppState.ColumnMargin = CSng(AppState.ColumnMarginText) : AppState.LineGapText = LineGap3TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 4
                 AppState.CharWidthText = Width4TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height4TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = Gap4TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber4TextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = ColumnMargin4TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap4TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharGapText = Gap4TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.PenNumberText = PenNumber4TextBox.Text : AppState.PenNumber = CSng(AppState.PenNumberText)
+                AppState.ColumnMarginText = ColumnMargin4TextBox.Text : AppState.ColumnMargin = CSng(AppState.ColumnMarginText) : AppState.LineGapText = LineGap4TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
             Case 5
                 AppState.CharWidthText = Width5TextBox.Text : AppState.CharWidth = CSng(AppState.CharWidthText) : AppState.CharHeightText = Height5TextBox.Text : AppState.CharHeight = CSng(AppState.CharHeightText)
-                AppState.CharGapText = Gap5TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.oi = PenNumber5TextBox.Text : AppState.op = CSng(AppState.oi)
-                AppState.oj = ColumnMargin5TextBox.Text : AppState.ColumnMargin = CSng(AppState.oj) : AppState.LineGapText = LineGap5TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
+                AppState.CharGapText = Gap5TextBox.Text : AppState.CharGap = CSng(AppState.CharGapText) : AppState.PenNumberText = PenNumber5TextBox.Text : AppState.PenNumber = CSng(AppState.PenNumberText)
+                AppState.ColumnMarginText = ColumnMargin5TextBox.Text : AppState.ColumnMargin = CSng(AppState.ColumnMarginText) : AppState.LineGapText = LineGap5TextBox.Text : AppState.LineGap = CSng(AppState.LineGapText)
         End Select
 
-        AppState.nz = AppState.nz
         PasteButton.Focus()
     End Sub
 
@@ -47,7 +46,8 @@ Partial Public Class MainForm
         ' redraw the grids.
         If AppState.StartupStatus = "起動完了" Then
 
-            ' pt is stored even before any data is loaded, so the grids built later use this size.
+            ' TextSizeOption is stored even before any data is loaded, so the grids built later use
+            ' this size.
             AppState.TextSizeOption = 8 : state = AppState.LoadStatus
             Select Case state
                 Case "未読込み"
@@ -55,7 +55,7 @@ Partial Public Class MainForm
                     ' CheckedChanged also fires on the radio being cleared, so this check keeps
                     ' the work to the newly chosen size.
                     If Size8Radio.Checked = True Then
-                        AlignmentGrid.Font = AppState.oy : TableGrid.Font = AppState.oy : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                        AlignmentGrid.Font = AppState.GridFont8 : TableGrid.Font = AppState.GridFont8 : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
                     End If
             End Select
         End If
@@ -71,7 +71,7 @@ Partial Public Class MainForm
                 Case "未読込み"
                 Case "読込み済み"
                     If Size9Radio.Checked = True Then
-                        AlignmentGrid.Font = AppState.ox : TableGrid.Font = AppState.ox : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                        AlignmentGrid.Font = AppState.GridFont9 : TableGrid.Font = AppState.GridFont9 : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
                     End If
             End Select
         End If
@@ -87,7 +87,7 @@ Partial Public Class MainForm
                 Case "未読込み"
                 Case "読込み済み"
                     If Size10Radio.Checked = True Then
-                        AlignmentGrid.Font = AppState.ow : TableGrid.Font = AppState.ow : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
+                        AlignmentGrid.Font = AppState.GridFont10 : TableGrid.Font = AppState.GridFont10 : ApplyRowHeightsAndColumnWidths() : MainTabControl.SelectedIndex = 0
                     End If
             End Select
         End If
@@ -103,9 +103,9 @@ Partial Public Class MainForm
         Dim row1 As System.Windows.Forms.DataGridViewRow : For Each row1 In AlignmentGrid.Rows : row1.Height = rowHeight : Next
         Dim row2 As System.Windows.Forms.DataGridViewRow : For Each row2 In TableGrid.Rows : row2.Height = rowHeight : Next
         ' AllCells sizing is switched on only to measure the content width of each column.
-        AppState.nz = AppState.nz : AlignmentGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells : TableGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        AlignmentGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells : TableGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
-        ' Both grids must have at least pr + 1 columns.
+        ' Both grids must have at least LastColumnIndex + 1 columns.
         Dim widths() As Integer : ReDim widths(AppState.LastColumnIndex) : Dim colNo As Integer : For colNo = 1 To AppState.LastColumnIndex + 1
             Dim colIndex As Integer = colNo - 1
             Dim leftWidth As Single = AlignmentGrid.Columns(colIndex).Width : Dim rightWidth As Single = TableGrid.Columns(colIndex).Width
@@ -116,14 +116,14 @@ Partial Public Class MainForm
             ' example 45 and 60 give 61.
             maxWidth = maxWidth + 1
 
-            widths(colIndex) = maxWidth : AppState.nz = AppState.nz : Next
+            widths(colIndex) = maxWidth : Next
         ' Sizing is turned off before the widths are set, or the grid would size the columns
         ' again.
         AlignmentGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None : TableGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
 
         Dim colNo2 As Integer : For colNo2 = 1 To AppState.LastColumnIndex + 1
             Dim colIndex As Integer = colNo2 - 1
-            Dim maxWidth As Single = widths(colIndex) : AlignmentGrid.Columns(colIndex).Width = maxWidth : TableGrid.Columns(colIndex).Width = maxWidth : AppState.nz = AppState.nz
+            Dim maxWidth As Single = widths(colIndex) : AlignmentGrid.Columns(colIndex).Width = maxWidth : TableGrid.Columns(colIndex).Width = maxWidth
         Next
     End Sub
 
@@ -143,15 +143,15 @@ Partial Public Class MainForm
 
         ' The settings files are written before the log, because End below stops the process at
         ' once.
-        AppState.nz = AppState.nz : WriteCharacterTypeFile() : WriteConditionsFile()
+        WriteCharacterTypeFile() : WriteConditionsFile()
 
         Dim logPath As String : logPath = AppState.WorkFolder & "\繰り返し確認.txt"
         ' OpenMode.Output replaces any earlier log.
         Dim f As Integer = FreeFile() : FileOpen(f, logPath, OpenMode.Output)
 
-        AppState.nx = "外部変形の終了　----→　" & Date.Now.ToString : PrintLine(f, AppState.nx)
-        AppState.nx = "" : PrintLine(f, AppState.nx)
-        AppState.nx = "著作権者　→　山田太郎　2013.1.17" : PrintLine(f, AppState.nx)
+        AppState.OutputLine = "外部変形の終了　----→　" & Date.Now.ToString : PrintLine(f, AppState.OutputLine)
+        AppState.OutputLine = "" : PrintLine(f, AppState.OutputLine)
+        AppState.OutputLine = "著作権者　→　山田太郎　2013.1.17" : PrintLine(f, AppState.OutputLine)
 
         ' End ends the process without the form's closing events.
         FileClose(f) : End
@@ -199,11 +199,11 @@ Partial Public Class MainForm
                     b3 = PenNumber5TextBox.Text : b4 = ColumnMargin5TextBox.Text : b5 = LineGap5TextBox.Text
             End Select
 
-            AppState.nx = ""
-            AppState.nx = AppState.nx & """" & ex & """" & "," & """" & b1 & """" & ","
-            AppState.nx = AppState.nx & """" & b2 & """" & "," & """" & b3 & """" & ","
-            AppState.nx = AppState.nx & """" & b4 & """" & "," & """" & b5 & """"
-            PrintLine(f, AppState.nx)
+            AppState.OutputLine = ""
+            AppState.OutputLine = AppState.OutputLine & """" & ex & """" & "," & """" & b1 & """" & ","
+            AppState.OutputLine = AppState.OutputLine & """" & b2 & """" & "," & """" & b3 & """" & ","
+            AppState.OutputLine = AppState.OutputLine & """" & b4 & """" & "," & """" & b5 & """"
+            PrintLine(f, AppState.OutputLine)
         Next
         FileClose(f)
 
@@ -212,15 +212,16 @@ Partial Public Class MainForm
     Private Sub WriteConditionsFile()
 
         Dim f As Short : f = 9 : Dim filePath As String
-        ' ny runs from 0 to 9; index 0 is not written, and the entries 1 to 9 keep a fixed order
-        ' in the file.
+        ' KomokuMei runs from 0 to 9; index 0 is not written, and the entries 1 to 9 keep a fixed
+        ' order in the file.
         filePath = AppState.WorkFolder & "\諸条件.dat" : ReDim AppState.KomokuMei(f)
 
         AppState.KomokuMei(1) = Me.Top : AppState.KomokuMei(2) = Me.Left
         AppState.KomokuMei(3) = AppState.FirstAlignmentSetting : AppState.KomokuMei(4) = AppState.SecondAlignmentSetting : AppState.KomokuMei(5) = AppState.HeaderRowCount
-        ' Entry 6 is the group number nw, entry 8 the font size pt and entry 9 the data folder nn.
+        ' Entry 6 is the group number SelectedOption, entry 8 the font size TextSizeOption and
+        ' entry 9 the data folder WorkFolder.
         AppState.KomokuMei(6) = AppState.SelectedOption.ToString : AppState.KomokuMei(7) = AppState.FrameLineSetting : AppState.KomokuMei(8) = AppState.TextSizeOption : AppState.KomokuMei(9) = AppState.WorkFolder
-        ' ny is shrunk again once the file is written.
+        ' KomokuMei is shrunk again once the file is written.
         ClipboardImporter.SaveLines(f, filePath) : ReDim AppState.KomokuMei(1)
 
     End Sub
@@ -234,7 +235,8 @@ Partial Public Class MainForm
 
     Private Sub LoadClipboardData()
 
-        ' pv is preset to failure, so the message below shows unless the import sets success.
+        ' LoadResult is preset to failure, so the message below shows unless the import sets
+        ' success.
         AppState.LoadResult = "失敗" : ClipboardImporter.ImportClipboard() : Dim status As String : status = AppState.LoadResult : Select Case status
 
             Case "失敗"
@@ -244,7 +246,8 @@ Partial Public Class MainForm
                 MsgBox(message, , "4152_ｸﾘｯﾌﾟﾎﾞｰﾄﾞに適切なﾃﾞｰﾀが無い？？")
 
             Case "成功"
-                ' qc and qd are filled from index 1 to pr + 1; index 0 is left unset.
+                ' FirstAlignments and SecondAlignments are filled from index 1 to LastColumnIndex + 1;
+                ' index 0 is left unset.
                 ReDim AppState.FirstAlignments(AppState.LastColumnIndex + 1)
                 Dim ia As Integer : For ia = 1 To AppState.LastColumnIndex + 1
                     AppState.FirstAlignments(ia) = AppState.FirstAlignment
@@ -270,7 +273,6 @@ Partial Public Class MainForm
                 TableGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
                 MainTabControl.SelectedIndex = 0
         End Select
-        AppState.nz = AppState.nz
     End Sub
 
     Private Sub InitializeLeftGrid()
@@ -281,16 +283,16 @@ Partial Public Class MainForm
 
         Select Case AppState.TextSizeOption
             Case 8
-                AlignmentGrid.Font = AppState.oy
+                AlignmentGrid.Font = AppState.GridFont8
             Case 9
-                AlignmentGrid.Font = AppState.ox
+                AlignmentGrid.Font = AppState.GridFont9
             Case 10
-                AlignmentGrid.Font = AppState.ow
+                AlignmentGrid.Font = AppState.GridFont10
         End Select
 
         ir = 0 : ic = 0
-        ' The first column is 30 wide and the next ones 60; the last column (index pr) keeps its
-        ' default width until the widths are applied.
+        ' The first column is 30 wide and the next ones 60; the last column (index LastColumnIndex)
+        ' keeps its default width until the widths are applied.
         Dim ix As Integer : For ix = 1 To AppState.LastColumnIndex
             ir = ix - 1 : If ix = 1 Then : ic = 30 : Else : ic = 60 : End If : AlignmentGrid.Columns(ir).Width = ic
         Next
@@ -309,7 +311,7 @@ Partial Public Class MainForm
     Private Sub InitializeRightGrid()
 
         TableGrid.ColumnCount = AppState.LastColumnIndex + 1
-        ' One row per record, from index 0 to pq.
+        ' One row per record, from index 0 to LastRowIndex.
         TableGrid.RowCount = AppState.LastRowIndex + 1
 
         TableGrid.ColumnHeadersVisible = False
@@ -317,11 +319,11 @@ Partial Public Class MainForm
 
         Select Case AppState.TextSizeOption
             Case 8
-                TableGrid.Font = AppState.oy
+                TableGrid.Font = AppState.GridFont8
             Case 9
-                TableGrid.Font = AppState.ox
+                TableGrid.Font = AppState.GridFont9
             Case 10
-                TableGrid.Font = AppState.ow
+                TableGrid.Font = AppState.GridFont10
         End Select
 
         Dim ir, ic As Integer : ir = 0 : ic = 0
@@ -342,20 +344,20 @@ Partial Public Class MainForm
 
         Dim ic2 As Integer : For ic2 = 0 To AppState.LastRowIndex
 
-            ' Column 0 holds a row number counting from 1; the data fill columns 1 to ps + 1, so
-            ' ps must be less than pr.
+            ' Column 0 holds a row number counting from 1; the data fill columns 1 to LastFieldIndex
+            ' + 1, so LastFieldIndex must be less than LastColumnIndex.
             bg = bg + 1 : ib = ic2 : TableGrid.Item(0, ib).Value = bg
 
-            Dim id As Integer : For id = 0 To AppState.i_
-                st = AppState.CellTexts(id, ic2) : TableGrid.Item(id + 1, ib).Value = st : AppState.nz = AppState.nz
+            Dim id As Integer : For id = 0 To AppState.LastFieldIndex
+                st = AppState.CellTexts(id, ic2) : TableGrid.Item(id + 1, ib).Value = st
             Next
 
-            If ic2 >= 500 Then : AppState.nz = AppState.nz : End If
 
         Next
 
         Dim iv As Integer : For iv = 1 To AppState.LastColumnIndex + 1
-            ' The first py rows are shaded across all columns; py must not exceed pq + 1.
+            ' The first HeaderRowCount rows are shaded across all columns; HeaderRowCount must
+            ' not exceed LastRowIndex + 1.
             ir = iv - 1 : Select Case AppState.HeaderRowCount
                 Case 0
                 Case Is >= 1
@@ -386,7 +388,7 @@ Partial Public Class MainForm
             Select Case kariStr
 
                 Case Chr(9)
-                    AppState.nz = AppState.nz : tabs = tabs + 1
+                    tabs = tabs + 1
                     If tabs >= 1 Then
                         currentField = ""
                     End If
@@ -396,18 +398,18 @@ Partial Public Class MainForm
                     ' a tab. For 3 lines of 4 fields: 9 tabs plus 3 line feeds give 12, and 12 / 3
                     ' = 4 fields per line.
                     tabs = tabs + 1 : lineCount = lineCount + 1
-                    If lineCount >= 1 Then : currentField = "------------- " & lineCount.ToString & " ---" : currentField = "" : End If : AppState.nz = AppState.nz
+                    If lineCount >= 1 Then : currentField = "------------- " & lineCount.ToString & " ---" : currentField = "" : End If
 
                 Case Else
                     currentField = currentField + kariStr
 
-            End Select : AppState.nz = AppState.nz
+            End Select
 
         Next
 
         ' The text needs at least one line feed, or lineCount is 0 here. The quotient is rounded
         ' into an Integer.
-        Dim tab As Integer = tabs / lineCount : AppState.nz = AppState.nz
+        Dim tab As Integer = tabs / lineCount
         If tab = expectedCount Then
         Else
             ' result is only set on a mismatch; on a match it keeps the caller's value.
@@ -428,7 +430,7 @@ Partial Public Class MainForm
     Private Sub PlotDrawing()
 
         ReDim RecordStore.Records(AppState.LastColumnIndex) : Dim answer As String : answer = ""
-        ' pq of 0 is taken to mean there is no data to draw.
+        ' LastRowIndex of 0 is taken to mean there is no data to draw.
         If AppState.LastRowIndex = 0 Then : Beep()
             answer = "作図するデータがありません．" & vbNewLine & vbNewLine
             answer = answer & "作図不可能です．" & vbNewLine & vbNewLine
@@ -443,17 +445,17 @@ Partial Public Class MainForm
 
     Private Sub WriteDrawingFile()
 
-        ' The two steps before this prepare the command file under oc, and the closing lines here
-        ' are written to it before it is closed.
-        PreprocessSourceFile() : WriteLayoutLines() : AppState.nx = "cn0 20 30 0 2" : PrintLine(AppState.OutputFileNumber, AppState.nx)
-        AppState.nx = "cn " & Chr(34) & "$" & "<ＭＳ ゴシック>  " : PrintLine(AppState.OutputFileNumber, AppState.nx)
+        ' The two steps before this prepare the command file under OutputFileNumber, and the
+        ' closing lines here are written to it before it is closed.
+        PreprocessSourceFile() : WriteLayoutLines() : AppState.OutputLine = "cn0 20 30 0 2" : PrintLine(AppState.OutputFileNumber, AppState.OutputLine)
+        AppState.OutputLine = "cn " & Chr(34) & "$" & "<ＭＳ ゴシック>  " : PrintLine(AppState.OutputFileNumber, AppState.OutputLine)
 
-        AppState.nx = "h#---  ｊｗｗ作表  (" & AppState.VersionText & ")  by T.Yamada ---" : PrintLine(AppState.OutputFileNumber, AppState.nx) : FileClose(AppState.OutputFileNumber)
+        AppState.OutputLine = "h#---  ｊｗｗ作表  (" & AppState.VersionText & ")  by T.Yamada ---" : PrintLine(AppState.OutputFileNumber, AppState.OutputLine) : FileClose(AppState.OutputFileNumber)
 
-        ' Writes the same completion log as the exit button, keeping its path in ob.
-        AppState.ob = AppState.WorkFolder & "\繰り返し確認.txt" : Dim f As Integer : f = FreeFile()
-        FileOpen(f, AppState.ob, OpenMode.Output) : AppState.nx = "外部変形の終了　----→　" & Date.Now.ToString : PrintLine(f, AppState.nx)
-        AppState.nx = "" : PrintLine(f, AppState.nx) : AppState.nx = "著作権者　→　山田太郎　2013.1.15" : PrintLine(f, AppState.nx) : FileClose(f)
+        ' Writes the same completion log as the exit button, keeping its path in FilePath.
+        AppState.FilePath = AppState.WorkFolder & "\繰り返し確認.txt" : Dim f As Integer : f = FreeFile()
+        FileOpen(f, AppState.FilePath, OpenMode.Output) : AppState.OutputLine = "外部変形の終了　----→　" & Date.Now.ToString : PrintLine(f, AppState.OutputLine)
+        AppState.OutputLine = "" : PrintLine(f, AppState.OutputLine) : AppState.OutputLine = "著作権者　→　山田太郎　2013.1.15" : PrintLine(f, AppState.OutputLine) : FileClose(f)
 
     End Sub
 #End Region

@@ -466,7 +466,7 @@ Partial Public Class MainForm
 
         AppState.StartupStatus = "起動完了"
 
-        ' StartupOption 1–5 selects a radio button. Any other value halts at Stop.
+        ' SelectedOption 1–5 selects a radio button. Any other value halts at Stop.
         Select Case AppState.SelectedOption
             Case 1 : Option1Radio.Checked = True
             Case 2 : Option2Radio.Checked = True

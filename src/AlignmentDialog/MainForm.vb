@@ -180,7 +180,7 @@ Partial Public Class MainForm
                     Case "右寄" : alignment = DataGridViewContentAlignment.MiddleRight
                 End Select
                 ' In TableGrid the column default is the second alignment. The loop below
-                ' overrides rows 0 to DataRowCount - 1 with the first alignment, so only rows past
+                ' overrides rows 0 to HeaderRowCount - 1 with the first alignment, so only rows past
                 ' that count keep the second.
                 TableGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
             Next
@@ -193,7 +193,7 @@ Partial Public Class MainForm
                     Case "右寄" : rowAlignment = DataGridViewContentAlignment.MiddleRight
                 End Select
                 ' With no data rows nothing is overridden. Otherwise TableGrid must hold at least
-                ' DataRowCount rows.
+                ' HeaderRowCount rows.
                 Select Case AppState.HeaderRowCount
                     Case 0
                     Case Is >= 1
