@@ -2,34 +2,25 @@ Namespace AlignmentDialog
 Module ClipboardImporter
     Public Sub ImportClipboard()
         MainForm.PasteButton.TabIndex = 0
-        Dim Gyou As Integer
-        Dim IchiRanSTR, STR_ As String
+        Dim STR_ As String
         Dim MS As String = ""
-        Dim boolKuppuBod As Boolean = System.Windows.Forms.Clipboard.ContainsText
-        If boolKuppuBod = False Then
-            MS = ""
+        If System.Windows.Forms.Clipboard.ContainsText = False Then
             MS &= "   ｸﾘｯﾌﾟﾎﾞｰﾄﾞにﾃｷｽﾄﾃﾞｰﾀが無いと思われます。   " & vbCrLf & vbCrLf
             MS &= "          ﾃﾞｰﾀがあるにもかかわらず            " & vbCrLf & vbCrLf
             MS &= "このﾒｯｾｰｼﾞが発生する時は、作者に御連絡下さい。" & vbCrLf
             MsgBox(MS, MsgBoxStyle.OkOnly, "7845_ｸﾘｯﾌﾟﾎﾞｰﾄﾞにﾃﾞｰﾀが無い？？")
             Exit Sub
         End If
-        Dim S As String
         Dim STR() As String
         Dim MOJI_1gyou As String
         Dim DataMOJI As String = System.Windows.Forms.Clipboard.GetText
-        Dim byte数 As ULong = CULng(DataMOJI.Length)
         Dim MOJI As String
-        Dim VBTHIS_GOSA As Integer = 0
         AppState.LastRowIndex = 0
-        Gyou = 0
         MOJI = ""
         AppState.ClipboardLines = Split(DataMOJI, vbCrLf)
         MOJI_1gyou = AppState.ClipboardLines(0)
-        Dim RetuKazu As Integer
         Dim GyouKazu As Integer = UBound(AppState.ClipboardLines)
         GyouKazu -= 1
-        Dim NiRanReturn As Integer
         ' Text with no CRLF leaves GyouKazu at -1, so this index throws and the import reports 失敗.
         Try
             Dim STRNIYO As String = AppState.ClipboardLines(GyouKazu)
@@ -39,19 +30,12 @@ Module ClipboardImporter
         End Try
         AppState.LastRowIndex = GyouKazu
         ReDim Preserve AppState.ClipboardLines(AppState.LastRowIndex)
-        ReDim STR(1000)
         STR = Split(MOJI_1gyou, vbTab)
         AppState.LastFieldIndex = UBound(STR)
         ' The first row's field count sizes the grid, so a later row may hold at most ColumnCount+1
         ' fields.
         AppState.ColumnCount = AppState.LastFieldIndex + 1
-        STR = Split(DataMOJI, vbTab)
-        S = STR(0)
-        RetuKazu = UBound(STR)
-        ReDim Preserve STR(RetuKazu)
         ReDim AppState.CellTexts(AppState.ColumnCount, AppState.LastRowIndex)
-        IchiRanSTR = ""
-        NiRanReturn = 0
         STR_ = ""
         '=========　　通常ｼｽﾃﾑ
         For L As Integer = 0 To AppState.LastRowIndex
@@ -59,14 +43,11 @@ Module ClipboardImporter
             STR = Split(MOJI, vbTab)
             AppState.LastFieldIndex = UBound(STR)
             For K As Integer = 0 To AppState.LastFieldIndex
-                IchiRanSTR = STR(K)
-                NiRanReturn = K
-                Call MJ_STR_4(IchiRanSTR, STR_, NiRanReturn)
+                Call MJ_STR_4(STR(K), STR_, K)
                 ' The grid is indexed column first, then row.
                 AppState.CellTexts(K, L) = STR_
             Next
         Next
-        STR_ = AppState.CellTexts(1, AppState.LastRowIndex)
         AppState.LoadResult = "成功"
     End Sub
 
@@ -102,12 +83,11 @@ Module ClipboardImporter
         STR_ = DD_STR_
     End Sub
 
-    Public Sub SaveLines(ByVal BOD As Object, ByVal Ltbox As Object)
-        Dim GY As Object
+    Public Sub SaveLines(ByVal BOD As Object, ByVal filePath As String)
+        Dim GY As Integer
         Dim iRetu As Integer
         Dim SENTO As String
-        Dim LEN_, LEN_COMMENT, KENSU As Object
-        Dim LL As String = ""
+        Dim LEN_COMMENT, KENSU As Integer
         SENTO = ""
         Dim KOMOKUMEI_, SrcName, MOJI As String
         Dim STR2 As String = ""
@@ -115,9 +95,7 @@ Module ClipboardImporter
         ' This holds 51 lines of the settings file at first and grows with a longer file.
         ReDim Tst(50)
         KENSU = FreeFile()
-        Dim Ks1 As String
-        Ks1 = CStr(Ltbox)
-        FileOpen(KENSU, Ks1, OpenMode.Input)
+        FileOpen(KENSU, filePath, OpenMode.Input)
 
         GY = 0
         Do While Not EOF(KENSU)
@@ -131,16 +109,15 @@ Module ClipboardImporter
         GY -= 1
         FileClose(KENSU)
         KENSU = FreeFile()
-        FileOpen(KENSU, Ks1, OpenMode.Output)
+        FileOpen(KENSU, filePath, OpenMode.Output)
         iRetu = 0
-        For i As Object = 0 To GY
+        For i As Integer = 0 To GY
             MOJI = Tst(i)              '1rowｽﾄﾘﾝｸﾞを取得
             SENTO = Mid$(MOJI, 1, 1)
 
             If SENTO = ";" Then
                 PrintLine(KENSU, Chr(34) & MOJI & Chr(34))
             Else
-                LEN_ = Len(MOJI)
                 LEN_COMMENT = InStr(MOJI, "=")
                 ' This keeps the text through the "=". A line without "=" keeps nothing and
                 ' becomes only the item name.

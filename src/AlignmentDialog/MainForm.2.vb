@@ -1,5 +1,3 @@
-Imports microsoft.VisualBasic.FileIO
-
 Namespace AlignmentDialog
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
@@ -40,16 +38,14 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SelectSize8Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Size8Radio.CheckedChanged
-        Dim state As String
-
         ' Only acts after startup has finished, so setting the radio buttons during load does not
         ' redraw the grids.
         If AppState.StartupStatus = "起動完了" Then
 
             ' TextSizeOption is stored even before any data is loaded, so the grids built later use
             ' this size.
-            AppState.TextSizeOption = 8 : state = AppState.LoadStatus
-            Select Case state
+            AppState.TextSizeOption = 8
+            Select Case AppState.LoadStatus
                 Case "未読込み"
                 Case "読込み済み"
                     ' CheckedChanged also fires on the radio being cleared, so this check keeps
@@ -62,12 +58,10 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SelectSize9Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Size9Radio.CheckedChanged
-        Dim state As String
-
         If AppState.StartupStatus = "起動完了" Then
 
-            AppState.TextSizeOption = 9 : state = AppState.LoadStatus
-            Select Case state
+            AppState.TextSizeOption = 9
+            Select Case AppState.LoadStatus
                 Case "未読込み"
                 Case "読込み済み"
                     If Size9Radio.Checked = True Then
@@ -78,12 +72,10 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SelectSize10Font(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Size10Radio.CheckedChanged
-        Dim state As String
-
         If AppState.StartupStatus = "起動完了" Then
 
-            AppState.TextSizeOption = 10 : state = AppState.LoadStatus
-            Select Case state
+            AppState.TextSizeOption = 10
+            Select Case AppState.LoadStatus
                 Case "未読込み"
                 Case "読込み済み"
                     If Size10Radio.Checked = True Then
@@ -129,7 +121,6 @@ Partial Public Class MainForm
 
     Private Sub ShowCopyrightText()
 
-        Dim fileNo As Integer : fileNo = FreeFile()
         Dim filePath As String : filePath = AppState.WorkFolder & "\著作権など.dat"
 
         ' The file is read with the system default ANSI encoding. A read error is shown in a
@@ -162,7 +153,6 @@ Partial Public Class MainForm
 
     Private Sub WriteCharacterTypeFile()
 
-        Dim ia As Integer : ia = 0 'ヘルプでの必要な文字種
         Dim f As Integer 'ファイル番号
         Dim ex As String : ex = ""
         Dim b1 As String : b1 = ""
@@ -237,7 +227,7 @@ Partial Public Class MainForm
 
         ' LoadResult is preset to failure, so the message below shows unless the import sets
         ' success.
-        AppState.LoadResult = "失敗" : ClipboardImporter.ImportClipboard() : Dim status As String : status = AppState.LoadResult : Select Case status
+        AppState.LoadResult = "失敗" : ClipboardImporter.ImportClipboard() : Select Case AppState.LoadResult
 
             Case "失敗"
                 Dim message As String : message = "" : message = message & " ｸﾘｯﾌﾟﾎﾞｰﾄﾞ適切なﾃｷｽﾄﾃﾞｰﾀが無いと思われます。" & vbCrLf & vbCrLf
@@ -337,8 +327,7 @@ Partial Public Class MainForm
             ir2 = iu - 1 : TableGrid.Rows(ir2).Height = el2
         Next
 
-        Dim sdt As String : sdt = ""
-        Dim element(10) As String : Dim st As String : st = "" : Dim ct As String : ct = ""
+        Dim st As String : st = ""
 
         Dim bg, ib, if1 As Integer : bg = 0 : ib = 0
 
@@ -434,8 +423,7 @@ Partial Public Class MainForm
         If AppState.LastRowIndex = 0 Then : Beep()
             answer = "作図するデータがありません．" & vbNewLine & vbNewLine
             answer = answer & "作図不可能です．" & vbNewLine & vbNewLine
-            Dim msgskip As MsgBoxResult
-            msgskip = MsgBox(answer, , "4736_データなし、作図不可能") : Exit Sub
+            MsgBox(answer, , "4736_データなし、作図不可能") : Exit Sub
         Else
             ' The drawing file is written first, then the settings, and End closes the program
             ' once the command files are done.

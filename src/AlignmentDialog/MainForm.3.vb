@@ -109,17 +109,17 @@ Partial Public Class MainForm
             Case "0" To "9"
                 AppState.ScaleFactor = 単位ベクトル(Val(AppState.ScaleIndex))
             Case "A"
-                AppState.ScaleFactor = 単位ベクトル(Val(10))
+                AppState.ScaleFactor = 単位ベクトル(10)
             Case "B"
-                AppState.ScaleFactor = 単位ベクトル(Val(11))
+                AppState.ScaleFactor = 単位ベクトル(11)
             Case "C"
-                AppState.ScaleFactor = 単位ベクトル(Val(12))
+                AppState.ScaleFactor = 単位ベクトル(12)
             Case "D"
-                AppState.ScaleFactor = 単位ベクトル(Val(13))
+                AppState.ScaleFactor = 単位ベクトル(13)
             Case "E"
-                AppState.ScaleFactor = 単位ベクトル(Val(14))
+                AppState.ScaleFactor = 単位ベクトル(14)
             Case "F"
-                AppState.ScaleFactor = 単位ベクトル(Val(15))
+                AppState.ScaleFactor = 単位ベクトル(15)
             Case Else
         End Select
 
@@ -695,8 +695,6 @@ Partial Public Class MainForm
         Dim 文字列6 As String = ""
 
         読込記録 = 0
-
-        ファイル番号 = FreeFile()
 
         ファイル番号 = FreeFile() 'フリーディスクリプタ番号の取得
         AppState.FilePath = AppState.WorkFolder & "\文字種.dat" '作業フォルダのパス

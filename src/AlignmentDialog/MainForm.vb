@@ -138,7 +138,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub RefreshGridAlignment()
 
-        Dim alignment As Integer, rowAlignment As Integer
+        Dim alignment As DataGridViewContentAlignment, rowAlignment As DataGridViewContentAlignment
         Dim columnIndex As Integer, rowIndex As Integer
 
         'ﾃﾞｰﾀｸﾘｱ時
@@ -155,7 +155,7 @@ Partial Public Class MainForm
                     Case "中央" : alignment = DataGridViewContentAlignment.MiddleCenter
                     Case "右寄" : alignment = DataGridViewContentAlignment.MiddleRight
                 End Select
-                AlignmentGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+                AlignmentGrid.Columns(columnIndex).DefaultCellStyle.Alignment = alignment
                 ' Row 0 of AlignmentGrid shows the first group's code and row 1 shows the second's,
                 ' so the grid needs at least two rows.
                 AlignmentGrid.Item(columnIndex, 0).Value = AppState.FirstAlignment
@@ -169,7 +169,7 @@ Partial Public Class MainForm
                 End Select
                 ' A cell Style overrides the column DefaultCellStyle, so row 1 shows the second
                 ' alignment while row 0 keeps the column's first alignment.
-                AlignmentGrid.Rows(1).Cells(f - 1).Style.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+                AlignmentGrid.Rows(1).Cells(f - 1).Style.Alignment = alignment
                 AlignmentGrid.Item(columnIndex, 1).Value = AppState.SecondAlignment
             Next
             For f As Integer = 1 To AppState.LastColumnIndex + 1
@@ -182,7 +182,7 @@ Partial Public Class MainForm
                 ' In TableGrid the column default is the second alignment. The loop below
                 ' overrides rows 0 to HeaderRowCount - 1 with the first alignment, so only rows past
                 ' that count keep the second.
-                TableGrid.Columns(columnIndex).DefaultCellStyle.Alignment = CType(alignment, System.Windows.Forms.DataGridViewContentAlignment)
+                TableGrid.Columns(columnIndex).DefaultCellStyle.Alignment = alignment
             Next
             For f As Integer = 1 To AppState.LastColumnIndex + 1
                 columnIndex = f - 1 : AppState.FirstAlignment = AppState.FirstAlignments(f)
@@ -198,7 +198,7 @@ Partial Public Class MainForm
                     Case 0
                     Case Is >= 1
                         For rowIndex = 0 To AppState.HeaderRowCount - 1
-                            TableGrid.Rows(rowIndex).Cells(f - 1).Style.Alignment = CType(rowAlignment, System.Windows.Forms.DataGridViewContentAlignment)
+                            TableGrid.Rows(rowIndex).Cells(f - 1).Style.Alignment = rowAlignment
                         Next
                 End Select
             Next
