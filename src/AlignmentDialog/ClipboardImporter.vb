@@ -23,7 +23,7 @@ Module ClipboardImporter
         GyouKazu -= 1
         ' Text with no CRLF leaves GyouKazu at -1, so this index throws and the import reports 失敗.
         Try
-            Dim STRNIYO As String = AppState.ClipboardLines(GyouKazu)
+            Dim lastLine As String = AppState.ClipboardLines(GyouKazu)
         Catch ex As Exception
             AppState.LoadResult = "失敗"
             Exit Sub
@@ -43,7 +43,7 @@ Module ClipboardImporter
             STR = Split(MOJI, vbTab)
             AppState.LastFieldIndex = UBound(STR)
             For K As Integer = 0 To AppState.LastFieldIndex
-                Call MJ_STR_4(STR(K), STR_, K)
+                Call CleanField(STR(K), STR_, K)
                 ' The grid is indexed column first, then row.
                 AppState.CellTexts(K, L) = STR_
             Next
@@ -54,7 +54,7 @@ Module ClipboardImporter
     ''' <summary>
     ''' Trims the field, then removes Chr(22), CR, LF and tab characters.
     ''' </summary>
-    Private Sub MJ_STR_4(ByVal STR As Object, ByRef STR_ As Object, ByVal ｼｮｷ3 As Object)
+    Private Sub CleanField(ByVal STR As Object, ByRef STR_ As Object, ByVal columnIndex As Object)
         STR_ = Trim(CStr(STR))
         Dim N_LEN As Integer = Len(STR_)
         Dim RTN_MOJI As String
@@ -83,7 +83,7 @@ Module ClipboardImporter
         STR_ = DD_STR_
     End Sub
 
-    Public Sub SaveLines(ByVal BOD As Object, ByVal filePath As String)
+    Public Sub SaveLines(ByVal entryCount As Object, ByVal filePath As String)
         Dim GY As Integer
         Dim iRetu As Integer
         Dim SENTO As String

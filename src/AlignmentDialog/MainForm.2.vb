@@ -100,10 +100,10 @@ Partial Public Class MainForm
         ' Both grids must have at least LastColumnIndex + 1 columns.
         Dim widths() As Integer : ReDim widths(AppState.LastColumnIndex) : Dim colNo As Integer : For colNo = 1 To AppState.LastColumnIndex + 1
             Dim colIndex As Integer = colNo - 1
-            Dim leftWidth As Single = AlignmentGrid.Columns(colIndex).Width : Dim rightWidth As Single = TableGrid.Columns(colIndex).Width
+            Dim alignmentWidth As Single = AlignmentGrid.Columns(colIndex).Width : Dim tableWidth As Single = TableGrid.Columns(colIndex).Width
 
-            Dim maxWidth As Single : maxWidth = leftWidth : If maxWidth < rightWidth Then
-                maxWidth = rightWidth : End If
+            Dim maxWidth As Single : maxWidth = alignmentWidth : If maxWidth < tableWidth Then
+                maxWidth = tableWidth : End If
             ' Both grids get the wider of the two widths plus 1, so their columns line up; for
             ' example 45 and 60 give 61.
             maxWidth = maxWidth + 1
@@ -154,12 +154,12 @@ Partial Public Class MainForm
     Private Sub WriteCharacterTypeFile()
 
         Dim f As Integer 'ファイル番号
-        Dim ex As String : ex = ""
-        Dim b1 As String : b1 = ""
-        Dim b2 As String : b2 = ""
-        Dim b3 As String : b3 = ""
-        Dim b4 As String : b4 = ""
-        Dim b5 As String : b5 = ""
+        Dim widthText As String : widthText = ""
+        Dim heightText As String : heightText = ""
+        Dim gapText As String : gapText = ""
+        Dim penNumberText As String : penNumberText = ""
+        Dim columnMarginText As String : columnMarginText = ""
+        Dim lineGapText As String : lineGapText = ""
 
         Dim filePath As String : filePath = AppState.WorkFolder & "\文字種.dat"
 
@@ -173,26 +173,26 @@ Partial Public Class MainForm
 
             Select Case ie
                 Case 1
-                    ex = Width1TextBox.Text : b1 = Height1TextBox.Text : b2 = Gap1TextBox.Text
-                    b3 = PenNumber1TextBox.Text : b4 = ColumnMargin1TextBox.Text : b5 = LineGap1TextBox.Text
+                    widthText = Width1TextBox.Text : heightText = Height1TextBox.Text : gapText = Gap1TextBox.Text
+                    penNumberText = PenNumber1TextBox.Text : columnMarginText = ColumnMargin1TextBox.Text : lineGapText = LineGap1TextBox.Text
                 Case 2
-                    ex = Width2TextBox.Text : b1 = Height2TextBox.Text : b2 = Gap2TextBox.Text
-                    b3 = PenNumber2TextBox.Text : b4 = ColumnMargin2TextBox.Text : b5 = LineGap2TextBox.Text
+                    widthText = Width2TextBox.Text : heightText = Height2TextBox.Text : gapText = Gap2TextBox.Text
+                    penNumberText = PenNumber2TextBox.Text : columnMarginText = ColumnMargin2TextBox.Text : lineGapText = LineGap2TextBox.Text
                 Case 3
-                    ex = Width3TextBox.Text : b1 = Height3TextBox.Text : b2 = Gap3TextBox.Text
-                    b3 = PenNumber3TextBox.Text : b4 = ColumnMargin3TextBox.Text : b5 = LineGap3TextBox.Text
+                    widthText = Width3TextBox.Text : heightText = Height3TextBox.Text : gapText = Gap3TextBox.Text
+                    penNumberText = PenNumber3TextBox.Text : columnMarginText = ColumnMargin3TextBox.Text : lineGapText = LineGap3TextBox.Text
                 Case 4
-                    ex = Width4TextBox.Text : b1 = Height4TextBox.Text : b2 = Gap4TextBox.Text
-                    b3 = PenNumber4TextBox.Text : b4 = ColumnMargin4TextBox.Text : b5 = LineGap4TextBox.Text
+                    widthText = Width4TextBox.Text : heightText = Height4TextBox.Text : gapText = Gap4TextBox.Text
+                    penNumberText = PenNumber4TextBox.Text : columnMarginText = ColumnMargin4TextBox.Text : lineGapText = LineGap4TextBox.Text
                 Case 5
-                    ex = Width5TextBox.Text : b1 = Height5TextBox.Text : b2 = Gap5TextBox.Text
-                    b3 = PenNumber5TextBox.Text : b4 = ColumnMargin5TextBox.Text : b5 = LineGap5TextBox.Text
+                    widthText = Width5TextBox.Text : heightText = Height5TextBox.Text : gapText = Gap5TextBox.Text
+                    penNumberText = PenNumber5TextBox.Text : columnMarginText = ColumnMargin5TextBox.Text : lineGapText = LineGap5TextBox.Text
             End Select
 
             AppState.OutputLine = ""
-            AppState.OutputLine = AppState.OutputLine & """" & ex & """" & "," & """" & b1 & """" & ","
-            AppState.OutputLine = AppState.OutputLine & """" & b2 & """" & "," & """" & b3 & """" & ","
-            AppState.OutputLine = AppState.OutputLine & """" & b4 & """" & "," & """" & b5 & """"
+            AppState.OutputLine = AppState.OutputLine & """" & widthText & """" & "," & """" & heightText & """" & ","
+            AppState.OutputLine = AppState.OutputLine & """" & gapText & """" & "," & """" & penNumberText & """" & ","
+            AppState.OutputLine = AppState.OutputLine & """" & columnMarginText & """" & "," & """" & lineGapText & """"
             PrintLine(f, AppState.OutputLine)
         Next
         FileClose(f)
@@ -201,10 +201,10 @@ Partial Public Class MainForm
 
     Private Sub WriteConditionsFile()
 
-        Dim f As Short : f = 9 : Dim filePath As String
+        Dim entryCount As Short : entryCount = 9 : Dim filePath As String
         ' KomokuMei runs from 0 to 9; index 0 is not written, and the entries 1 to 9 keep a fixed
         ' order in the file.
-        filePath = AppState.WorkFolder & "\諸条件.dat" : ReDim AppState.KomokuMei(f)
+        filePath = AppState.WorkFolder & "\諸条件.dat" : ReDim AppState.KomokuMei(entryCount)
 
         AppState.KomokuMei(1) = Me.Top : AppState.KomokuMei(2) = Me.Left
         AppState.KomokuMei(3) = AppState.FirstAlignmentSetting : AppState.KomokuMei(4) = AppState.SecondAlignmentSetting : AppState.KomokuMei(5) = AppState.HeaderRowCount
@@ -212,7 +212,7 @@ Partial Public Class MainForm
         ' entry 9 the data folder WorkFolder.
         AppState.KomokuMei(6) = AppState.SelectedOption.ToString : AppState.KomokuMei(7) = AppState.FrameLineSetting : AppState.KomokuMei(8) = AppState.TextSizeOption : AppState.KomokuMei(9) = AppState.WorkFolder
         ' KomokuMei is shrunk again once the file is written.
-        ClipboardImporter.SaveLines(f, filePath) : ReDim AppState.KomokuMei(1)
+        ClipboardImporter.SaveLines(entryCount, filePath) : ReDim AppState.KomokuMei(1)
 
     End Sub
 #End Region
@@ -256,7 +256,7 @@ Partial Public Class MainForm
                 TableGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
                 ' The grids are built first, then row heights and shared column widths are
                 ' applied, because those need the filled cells.
-                InitializeLeftGrid() : InitializeRightGrid() : RefreshGridAlignment() : ApplyRowHeightsAndColumnWidths()
+                InitializeAlignmentGrid() : InitializeTableGrid() : RefreshGridAlignment() : ApplyRowHeightsAndColumnWidths()
                 AlignmentGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
                 TableGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
                 AlignmentGrid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
@@ -265,7 +265,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub InitializeLeftGrid()
+    Private Sub InitializeAlignmentGrid()
 
         ' The top grid always has two rows; only the first row is shaded.
         AlignmentGrid.ColumnCount = AppState.LastColumnIndex + 1 : Dim ir, ic, ia As Integer : AlignmentGrid.RowCount = 2
@@ -298,7 +298,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub InitializeRightGrid()
+    Private Sub InitializeTableGrid()
 
         TableGrid.ColumnCount = AppState.LastColumnIndex + 1
         ' One row per record, from index 0 to LastRowIndex.

@@ -348,7 +348,7 @@ Partial Public Class MainForm
     ''' PlotDrawing runs only on "成功". On "失敗", focus moves to PasteButton, and any other result
     ''' does nothing.
     ''' </summary>
-    Private Sub HandleCompletion(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteAndDrawButton.Click
+    Private Sub OnPasteAndDrawClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteAndDrawButton.Click
 
         LoadClipboardData()
         Select Case AppState.LoadResult
