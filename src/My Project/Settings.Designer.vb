@@ -1,14 +1,14 @@
 Option Strict On
 Option Explicit On
 
-Namespace Settings
+Namespace My
 
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "9.0.0.0"),  _
      Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Partial Friend NotInheritable Class AppSettings
+    Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
-        Private Shared defaultInstance As AppSettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New AppSettings()), AppSettings)
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
 
 #Region "My.Settings Auto-Save Functionality"
     Private Shared addedHandler As Boolean
@@ -18,12 +18,12 @@ Namespace Settings
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
     Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
         If My.Application.SaveMySettingsOnExit Then
-            SettingsAccessor.Settings.Save()
+            My.Settings.Save()
         End If
     End Sub
 #End Region
 
-        Public Shared ReadOnly Property [Default]() As AppSettings
+        Public Shared ReadOnly Property [Default]() As MySettings
             Get
                If Not addedHandler Then
                     SyncLock addedHandlerLockObject
@@ -39,16 +39,16 @@ Namespace Settings
     End Class
 End Namespace
 
-Namespace Settings
+Namespace My
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Module SettingsAccessor
+    Friend Module MySettingsProperty
 
         <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-        Friend ReadOnly Property Settings() As AppSettings
+        Friend ReadOnly Property Settings() As MySettings
             Get
-                Return AppSettings.Default
+                Return MySettings.Default
             End Get
         End Property
     End Module
