@@ -2,8 +2,6 @@ Namespace AlignmentDialog
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
-
 #Region "メニュー関連"
     Private Sub LoadInputValues()
 

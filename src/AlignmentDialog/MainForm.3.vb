@@ -2,8 +2,6 @@ Namespace AlignmentDialog
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents pageTextBox As System.Windows.Forms.TextBox
-
     Private Sub PreprocessSourceFile()
         '--------------------------------------------------------------------------------
         '   JWC_TEMP_Copy.txt ⇒ JWC_TEMP.txt
