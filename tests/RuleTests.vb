@@ -40,7 +40,7 @@ Public Class RuleTests
         Using work As New Work()
             Dim path As String = work.FilePath("lines.dat")
             File.WriteAllLines(path, {";comment", """a=1""", "b=2", "no equals"})
-            AppState.KomokuMei = {"", "x", "y", "z"}
+            AppState.ConditionValues = {"", "x", "y", "z"}
             ClipboardImporter.SaveLines(9, path)
             Assert.Equal({""";comment""", """a=x""", """b=y""", """z"""}, File.ReadAllLines(path))
         End Using

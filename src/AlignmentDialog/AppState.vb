@@ -16,7 +16,7 @@ Module AppState
     Public FrameLineSetting As String       ' 枠線 必要 / 不要
     Public TextSizeOption As Integer        ' 表の文字ｻｲｽﾞ 8 / 9 / 10
     Public WorkFolder, PreviousWorkFolder As String
-    Public KomokuMei() As String            ' SaveLines が書く値 (index 1 から)
+    Public ConditionValues() As String      ' SaveLines が書く値 (index 1 から)
     Public VersionText As String
 
     ' 文字位置の略号 左寄 / 中央 / 右寄

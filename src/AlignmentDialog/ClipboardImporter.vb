@@ -89,7 +89,7 @@ Module ClipboardImporter
         Dim SENTO As String
         Dim LEN_COMMENT, KENSU As Integer
         SENTO = ""
-        Dim KOMOKUMEI_, SrcName, MOJI As String
+        Dim VALUE_, LINE_, MOJI As String
         Dim STR2 As String = ""
         Dim Tst() As String
         ' This holds 51 lines of the settings file at first and grows with a longer file.
@@ -120,14 +120,14 @@ Module ClipboardImporter
             Else
                 LEN_COMMENT = InStr(MOJI, "=")
                 ' This keeps the text through the "=". A line without "=" keeps nothing and
-                ' becomes only the item name.
+                ' becomes only the value.
                 MOJI = Mid$(MOJI, 1, LEN_COMMENT)
 
                 iRetu += 1
-                ' Names are taken from index 1, one per non-comment line, in file order.
-                KOMOKUMEI_ = AppState.KomokuMei(iRetu)
-                SrcName = Chr(34) & MOJI & KOMOKUMEI_ & Chr(34)
-                PrintLine(KENSU, SrcName)
+                ' Values are taken from index 1, one per non-comment line, in file order.
+                VALUE_ = AppState.ConditionValues(iRetu)
+                LINE_ = Chr(34) & MOJI & VALUE_ & Chr(34)
+                PrintLine(KENSU, LINE_)
             End If
         Next
         FileClose(KENSU)

@@ -200,17 +200,17 @@ Partial Public Class MainForm
     Private Sub WriteConditionsFile()
 
         Dim entryCount As Short : entryCount = 9 : Dim filePath As String
-        ' KomokuMei runs from 0 to 9; index 0 is not written, and the entries 1 to 9 keep a fixed
-        ' order in the file.
-        filePath = AppState.WorkFolder & "\諸条件.dat" : ReDim AppState.KomokuMei(entryCount)
+        ' ConditionValues runs from 0 to 9; index 0 is not written, and the entries 1 to 9 keep a
+        ' fixed order in the file.
+        filePath = AppState.WorkFolder & "\諸条件.dat" : ReDim AppState.ConditionValues(entryCount)
 
-        AppState.KomokuMei(1) = Me.Top : AppState.KomokuMei(2) = Me.Left
-        AppState.KomokuMei(3) = AppState.FirstAlignmentSetting : AppState.KomokuMei(4) = AppState.SecondAlignmentSetting : AppState.KomokuMei(5) = AppState.HeaderRowCount
+        AppState.ConditionValues(1) = Me.Top : AppState.ConditionValues(2) = Me.Left
+        AppState.ConditionValues(3) = AppState.FirstAlignmentSetting : AppState.ConditionValues(4) = AppState.SecondAlignmentSetting : AppState.ConditionValues(5) = AppState.HeaderRowCount
         ' Entry 6 is the group number SelectedOption, entry 8 the font size TextSizeOption and
         ' entry 9 the data folder WorkFolder.
-        AppState.KomokuMei(6) = AppState.SelectedOption.ToString : AppState.KomokuMei(7) = AppState.FrameLineSetting : AppState.KomokuMei(8) = AppState.TextSizeOption : AppState.KomokuMei(9) = AppState.WorkFolder
-        ' KomokuMei is shrunk again once the file is written.
-        ClipboardImporter.SaveLines(entryCount, filePath) : ReDim AppState.KomokuMei(1)
+        AppState.ConditionValues(6) = AppState.SelectedOption.ToString : AppState.ConditionValues(7) = AppState.FrameLineSetting : AppState.ConditionValues(8) = AppState.TextSizeOption : AppState.ConditionValues(9) = AppState.WorkFolder
+        ' ConditionValues is shrunk again once the file is written.
+        ClipboardImporter.SaveLines(entryCount, filePath) : ReDim AppState.ConditionValues(1)
 
     End Sub
 #End Region
