@@ -27,7 +27,7 @@ Partial Class MainForm
         Me.AlignmentColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.AlignmentColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ConditionsTabPage = New System.Windows.Forms.TabPage
-        Me.ResetConditionsButton = New System.Windows.Forms.Button
+        Me.ResetDrawingConditionsButton = New System.Windows.Forms.Button
         Me.SecondAlignGroup = New System.Windows.Forms.GroupBox
         Me.SecondLeftRadio = New System.Windows.Forms.RadioButton
         Me.SecondCenterRadio = New System.Windows.Forms.RadioButton
@@ -272,7 +272,7 @@ Partial Class MainForm
         '
         'ConditionsTabPage
         '
-        Me.ConditionsTabPage.Controls.Add(Me.ResetConditionsButton)
+        Me.ConditionsTabPage.Controls.Add(Me.ResetDrawingConditionsButton)
         Me.ConditionsTabPage.Controls.Add(Me.SecondAlignGroup)
         Me.ConditionsTabPage.Controls.Add(Me.HeaderRowCountComboBox)
         Me.ConditionsTabPage.Controls.Add(Me.HeaderRowUnitLabel)
@@ -288,14 +288,14 @@ Partial Class MainForm
         Me.ConditionsTabPage.Text = "諸条件"
         Me.ConditionsTabPage.UseVisualStyleBackColor = True
         '
-        'ResetConditionsButton
+        'ResetDrawingConditionsButton
         '
-        Me.ResetConditionsButton.Location = New System.Drawing.Point(244, 147)
-        Me.ResetConditionsButton.Name = "Button5"
-        Me.ResetConditionsButton.Size = New System.Drawing.Size(125, 31)
-        Me.ResetConditionsButton.TabIndex = 9
-        Me.ResetConditionsButton.Text = "作図条件の初期化"
-        Me.ResetConditionsButton.UseVisualStyleBackColor = True
+        Me.ResetDrawingConditionsButton.Location = New System.Drawing.Point(244, 147)
+        Me.ResetDrawingConditionsButton.Name = "Button5"
+        Me.ResetDrawingConditionsButton.Size = New System.Drawing.Size(125, 31)
+        Me.ResetDrawingConditionsButton.TabIndex = 9
+        Me.ResetDrawingConditionsButton.Text = "作図条件の初期化"
+        Me.ResetDrawingConditionsButton.UseVisualStyleBackColor = True
         '
         'SecondAlignGroup
         '

@@ -40,7 +40,7 @@ Partial Public Class MainForm
     Friend WithEvents LineGap5TextBox As System.Windows.Forms.TextBox
     Friend WithEvents Option5Radio As System.Windows.Forms.RadioButton
     Friend WithEvents GuideLabel As System.Windows.Forms.Label
-    Friend WithEvents ResetConditionsButton As System.Windows.Forms.Button
+    Friend WithEvents ResetDrawingConditionsButton As System.Windows.Forms.Button
 
     ''' <summary>
     ''' CheckedChanged fires both for the radio being checked and for the one being unchecked, so
