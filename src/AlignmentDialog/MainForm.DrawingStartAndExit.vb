@@ -32,10 +32,10 @@ Partial Public Class MainForm
         AppState.OutputFileNumber = FreeFile()
         FileOpen(AppState.OutputFileNumber, AppState.FilePath, OpenMode.Output)
 
-        Dim 単位ベクトル() As String
-        Dim 読込文字列, 書込文字列 As String
+        Dim 縮尺一覧() As String
+        Dim 読込文字列, 縮尺文字列 As String
         読込文字列 = ""
-        書込文字列 = ""
+        縮尺文字列 = ""
         For i As Integer = 1 To 作業行数
             読込文字列 = AppState.FileLines(i)
             ' Lines starting with "hq" are left out of the rewritten JWC_TEMP.txt. Every other
@@ -91,7 +91,7 @@ Partial Public Class MainForm
             If Mid(読込文字列, 1, 2) = "hs" Then
                 Dim ピッチベクトル As String
                 ピッチベクトル = Mid(読込文字列, 3, Len(読込文字列) - 2)
-                書込文字列 = LTrim(ピッチベクトル)
+                縮尺文字列 = LTrim(ピッチベクトル)
             End If
             ' Only the third character is kept, upper-cased. It selects an entry of the "hs" list
             ' below.
@@ -100,24 +100,24 @@ Partial Public Class MainForm
         ' The output is closed here and reopened in Append mode below. The later "ch" and frame
         ' lines therefore follow the copied lines.
         FileClose(AppState.OutputFileNumber)
-        単位ベクトル = Split(書込文字列, " ")
+        縮尺一覧 = Split(縮尺文字列, " ")
         ' Digits 0–9 select entries 0–9 and A–F select entries 10–15, so "lg5" takes the sixth
         ' value. Any other character leaves ScaleFactor unchanged.
         Select Case AppState.ScaleIndex
             Case "0" To "9"
-                AppState.ScaleFactor = 単位ベクトル(Val(AppState.ScaleIndex))
+                AppState.ScaleFactor = 縮尺一覧(Val(AppState.ScaleIndex))
             Case "A"
-                AppState.ScaleFactor = 単位ベクトル(10)
+                AppState.ScaleFactor = 縮尺一覧(10)
             Case "B"
-                AppState.ScaleFactor = 単位ベクトル(11)
+                AppState.ScaleFactor = 縮尺一覧(11)
             Case "C"
-                AppState.ScaleFactor = 単位ベクトル(12)
+                AppState.ScaleFactor = 縮尺一覧(12)
             Case "D"
-                AppState.ScaleFactor = 単位ベクトル(13)
+                AppState.ScaleFactor = 縮尺一覧(13)
             Case "E"
-                AppState.ScaleFactor = 単位ベクトル(14)
+                AppState.ScaleFactor = 縮尺一覧(14)
             Case "F"
-                AppState.ScaleFactor = 単位ベクトル(15)
+                AppState.ScaleFactor = 縮尺一覧(15)
             Case Else
         End Select
 
@@ -134,9 +134,9 @@ Partial Public Class MainForm
         '   表の文字と枠線の書込み
         '--------------------------------------------------------------------------------
 
-        Dim Px0, Py0, Px, Py1, Py, Dx, Dy As Single
-        Dim 幅, X0, Y値 As Single
-        Dim 文字, 作業文字, 文字位置, 作業位置, X々, 作業文字列, 書込文字列, 作業欄幅 As String
+        Dim Px0, Py0, Px, Px1, Py, Dx, Dy As Single
+        Dim 幅, 上端Y, Y値 As Single
+        Dim 文字, 作業文字, 作業位置, 文字Y位置, 作業文字列, 書込文字列, 横線Y位置 As String
         Dim 縦線位置, 縦線上端, 縦線下端 As String
         Dim 端部線開始位置, 端部線終了位置 As String
         Dim 文字数 As Integer
@@ -191,13 +191,12 @@ Partial Public Class MainForm
             Else
                 RecordStore.Records(i).StartX = RecordStore.Records(i - 1).EndX
             End If
-            ' Py1 and Px hold X positions here.
-            Py1 = RecordStore.Records(i).StartX
-            Px = Py1 + Dx + 幅 + Dx
+            Px1 = RecordStore.Records(i).StartX
+            Px = Px1 + Dx + 幅 + Dx
             RecordStore.Records(i).EndX = Px
-            RecordStore.Records(i).LeftX = Py1
+            RecordStore.Records(i).LeftX = Px1
             RecordStore.Records(i).RightX = Px
-            RecordStore.Records(i).CenterX = Py1 + (Px - Py1) / 2
+            RecordStore.Records(i).CenterX = Px1 + (Px - Px1) / 2
         Next
 
         作業文字列 = ""
@@ -212,12 +211,11 @@ Partial Public Class MainForm
             ' Each row moves down one RowPitch before writing, so the first row's bottom edge is
             ' one pitch below OriginY. Text sits Dy above that edge.
             Py0 = Py0 - AppState.RowPitch '行の下端
-            X々 = Str(Py0 + Dy) '文字の高さ位置
+            文字Y位置 = Str(Py0 + Dy) '文字の高さ位置
             文字数 = 文字数 + 1
             For Y列 = 1 To AppState.ColumnCount
                 作業文字 = Trim(AppState.CellTexts(Y列 - 1, X行))
-                文字位置 = 作業文字
-                Call MeasureTextWidth(文字位置, 幅)
+                Call MeasureTextWidth(作業文字, 幅)
                 ' The row counter starts at 1, so the first HeaderRowCount rows use header
                 ' alignment. A count of 0 sends every row to body alignment.
                 Select Case 文字数
@@ -248,7 +246,7 @@ Partial Public Class MainForm
                 End Select
                 作業位置 = Str(Px0) & " " ' 書込位置の文字列化
 
-                作業文字列 = "ch " & 作業位置 & X々 & " 0 0 "
+                作業文字列 = "ch " & 作業位置 & 文字Y位置 & " 0 0 "
                 書込文字列 = 作業文字列 & Chr(34) & 作業文字        '文字列の前に「"」の追加
 
                 PrintLine(AppState.OutputFileNumber, 書込文字列)
@@ -257,21 +255,21 @@ Partial Public Class MainForm
             ' 1's start to the last column's end.
             Select Case AppState.FrameLineSetting
                 Case "必要"
-                    Py1 = RecordStore.Records(1).StartX
+                    Px1 = RecordStore.Records(1).StartX
                     Px = RecordStore.Records(AppState.ColumnCount).EndX
                     Y値 = Py0 + AppState.RowPitch
-                    端部線開始位置 = Str(Py1) & " "
+                    端部線開始位置 = Str(Px1) & " "
                     端部線終了位置 = Str(Px) & " "
-                    作業欄幅 = Str(Y値)
-                    書込文字列 = 端部線開始位置 & 作業欄幅 & 端部線終了位置 & 作業欄幅
+                    横線Y位置 = Str(Y値)
+                    書込文字列 = 端部線開始位置 & 横線Y位置 & 端部線終了位置 & 横線Y位置
                     PrintLine(AppState.OutputFileNumber, 書込文字列)
                 Case "不要"
             End Select
             'X行=0の値を保存(印刷枠を作成用)
             If X行 = 0 Then
-                ' X0 keeps the first row's top edge. It becomes the upper end of every vertical
+                ' 上端Y keeps the first row's top edge. It becomes the upper end of every vertical
                 ' line.
-                X0 = Y値
+                上端Y = Y値
             End If
         Next
 
@@ -282,16 +280,16 @@ Partial Public Class MainForm
             Case "必要"
                 Py0 = Py0 - AppState.RowPitch
                 Y値 = Py0 + AppState.RowPitch
-                作業欄幅 = Str(Y値)
-                書込文字列 = 端部線開始位置 & 作業欄幅 & 端部線終了位置 & 作業欄幅
+                横線Y位置 = Str(Y値)
+                書込文字列 = 端部線開始位置 & 横線Y位置 & 端部線終了位置 & 横線Y位置
                 PrintLine(AppState.OutputFileNumber, 書込文字列)
                 Py = Y値
-                ' This draws column 1's left edge once, then each column's right edge, all from X0
+                ' This draws column 1's left edge once, then each column's right edge, all from 上端Y
                 ' down to the bottom line.
                 For Y列 = 1 To AppState.ColumnCount
                     If Y列 = 1 Then
                         縦線位置 = Str(RecordStore.Records(Y列).StartX) & " "
-                        縦線上端 = Str(X0) ' X行=0の値を呼び出す
+                        縦線上端 = Str(上端Y) ' X行=0の値を呼び出す
                         縦線下端 = Str(Py)
                         書込文字列 = 縦線位置 & 縦線上端 & 縦線位置 & 縦線下端
                         PrintLine(AppState.OutputFileNumber, 書込文字列)
@@ -310,25 +308,25 @@ Partial Public Class MainForm
     ''' gap is then removed, sized by the last character's kind. With pitch 350, gap 0.5 and scale
     ''' 100, "A1" gives 175 + 175 − 25 = 325. An empty string gives 0.
     ''' </summary>
-    Private Sub MeasureTextWidth(ByVal 文字 As Object, ByRef 位置 As Object)
+    Private Sub MeasureTextWidth(ByVal 文字 As Object, ByRef 幅 As Object)
         '-----------------------------------------------------------------
         '　各文字の幅測定を行う
         '-----------------------------------------------------------------
-        Dim 作業位置, Dl0 As Single
+        Dim 作業幅, Dl0 As Single
         Dim 作業文字列, 全半角 As String
         Dim 文字長さ, 文字数 As Integer
         文字長さ = Len(文字)
         作業文字列 = ""
         全半角 = ""
-        作業位置 = 0
-        位置 = 0
+        作業幅 = 0
+        幅 = 0
         For 文字数 = 1 To 文字長さ
             作業文字列 = Mid(文字, 文字数, 1)
             If 0 <= Asc(作業文字列) And Asc(作業文字列) <= 255 Then
-                作業位置 = 作業位置 + (AppState.CharPitchX / 2)
+                作業幅 = 作業幅 + (AppState.CharPitchX / 2)
                 全半角 = "半角"
             Else
-                作業位置 = 作業位置 + AppState.CharPitchX
+                作業幅 = 作業幅 + AppState.CharPitchX
                 全半角 = "全角"
             End If
         Next
@@ -339,7 +337,7 @@ Partial Public Class MainForm
                 Dl0 = AppState.CharGap * AppState.ScaleFactor
             Case Else
         End Select
-        位置 = 作業位置 - Dl0
+        幅 = 作業幅 - Dl0
     End Sub
 
     ''' <summary>
@@ -483,7 +481,7 @@ Partial Public Class MainForm
         '--------------------------------------------------------------------------------
 
         Const D行数 As Integer = 2
-        Const D文字数 As Integer = 10
+        Const D表行数 As Integer = 10
 
         ' The grids always have 20 columns. AlignmentGrid has 2 rows and TableGrid has 10, and the
         ' first row of each shows the column numbers 1–20.
@@ -497,7 +495,7 @@ Partial Public Class MainForm
         WL = D行数
         AlignmentGrid.RowCount = WL
 
-        WR = D文字数
+        WR = D表行数
         TableGrid.RowCount = WR
 
         AlignmentGrid.ColumnHeadersVisible = False
@@ -550,7 +548,7 @@ Partial Public Class MainForm
         '--------------------------------------------------------------------------------
 
         Dim 作業読込文字列, 作業文字列, 作業書込文字列 As String
-        Dim 文字数, 行数 As Integer
+        Dim 文字数, 等号位置 As Integer
 
         Dim 読込記録 As Integer
         読込記録 = 0
@@ -569,8 +567,8 @@ Partial Public Class MainForm
             ' Lines starting with ";" are comments. Quotes are stripped before this check.
             If Mid(作業書込文字列, 1, 1) <> ";" Then
                 文字数 = Len(作業書込文字列)
-                行数 = InStr(作業書込文字列, "=")
-                作業文字列 = Mid(作業書込文字列, 行数 + 1, 文字数 - 行数 + 1)
+                等号位置 = InStr(作業書込文字列, "=")
+                作業文字列 = Mid(作業書込文字列, 等号位置 + 1, 文字数 - 等号位置 + 1)
                 読込記録 = 読込記録 + 1
                 Select Case 読込記録
                     Case 1
