@@ -6,8 +6,8 @@ Partial Public Class MainForm
     Private Sub LoadInputValues()
 
         ' SelectedOption picks which of the five text-box groups (1 to 5) is loaded; any other
-        ' value leaves every field unchanged. Each text is kept as typed and also converted with CSng, which
-        ' throws InvalidCastException on text that is not a number. The box order per group
+        ' value leaves every field unchanged. Each text is kept as typed and also converted with
+        ' CSng, which throws InvalidCastException on text that is not a number. The box order per group
         ' matches WriteCharacterTypeFile, so change both together.
         Select Case AppState.SelectedOption
             Case 1
